@@ -1,0 +1,57 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabG_9 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_5 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlDesign As System.Windows.Forms.Panel
+    Friend WithEvents pnlType As System.Windows.Forms.Panel
+    Friend WithEvents pnlLabel0 As System.Windows.Forms.Panel
+    Friend WithEvents lblPanelOut0 As System.Windows.Forms.Label
+    Friend WithEvents outsidePic_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlLabel3 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut3 As System.Windows.Forms.Label
+    Friend WithEvents pnlLabel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblPanelOut2 As System.Windows.Forms.Label
+    Friend WithEvents outsidePic_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlLabel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblPanelOut1 As System.Windows.Forms.Label
+    Friend WithEvents outsidePic_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblDoorSwing As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel0 As System.Windows.Forms.Panel
+    Friend WithEvents InsideMark2 As System.Windows.Forms.Label
+    Friend WithEvents insideMark0 As System.Windows.Forms.Label
+    Friend WithEvents InsideMark1 As System.Windows.Forms.Label
+    Public WithEvents OutsidePanel_raceway As System.Windows.Forms.Panel
+    Friend WithEvents lblGG2 As System.Windows.Forms.Label
+    Friend WithEvents lblGG1 As System.Windows.Forms.Label
+    Friend WithEvents InsideTopcap As System.Windows.Forms.Panel
+    Friend WithEvents OutsidePanel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents OutSideTopcap As System.Windows.Forms.Panel
+    Friend WithEvents InsidePanel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents lblInside As System.Windows.Forms.Label
+    Friend WithEvents lblOutside As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel_raceway As System.Windows.Forms.Panel
+    Friend WithEvents lblGG4 As System.Windows.Forms.Label
+    Friend WithEvents lblGG3 As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+End Class

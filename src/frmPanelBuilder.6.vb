@@ -1,0 +1,682 @@
+Imports System.Drawing.Drawing2D
+Imports System.IO
+Imports DragButton.PBDragButton
+Imports PBComm.cComm
+Imports PBComm.cPanelBuilder
+Imports PBPrint
+Imports OBNOVO.HAPAD
+
+Partial Public Class frmPanelBuilder
+  Inherits System.Windows.Forms.Form
+
+  'panels
+
+  Protected WithEvents mnuMain As System.Windows.Forms.MenuStrip
+
+#Region "** Private function and sub **"
+  Private Function ColorTextLabel() As String
+    Dim PanelTypeLoc As String = ""
+    Dim PanelF As String = ""
+    Dim Pc(16) As String
+    Dim Pf(16) As String
+    Dim z1, z2 As Integer
+    Dim i As Integer = 0
+    ' The 17 tile slots are 0 to 16, so the 17-entry label arrays can never overflow.
+    Do Until i > 16
+      If cTile(i).Placed Then
+        If cTile(i).PanelLocation = PanelLocations.Top Then
+          Pf(z2) = FindTileColorLabel(cTile(i).ButtonColor, i)
+          ' While the string is still empty, an empty label is replaced by the next one, so
+          ' leading empty labels vanish and later ones leave an empty field between commas.
+          If PanelF = "" Then 'string is empty
+            PanelF = Pf(z2)
+          Else
+            PanelF = PanelF & "," & Pf(z2)
+          End If
+          z2 = z2 + 1
+        End If
+        If cTile(i).PanelLocation = PanelLocations.Bottom Then
+          Pc(z1) = FindTileColorLabel(cTile(i).ButtonColor, i)
+
+          If PanelTypeLoc = "" Then 'string is empty
+            PanelTypeLoc = Pc(z1)
+          Else
+            PanelTypeLoc = PanelTypeLoc & "," & Pc(z1)
+          End If
+          z1 = z1 + 1
+        End If
+      End If
+      i = i + 1
+    Loop
+    ' Bottom labels come first, then top; e.g. bottom Plains and Tool with a top Markerboard give
+    ' "Plains,Tool|MARKBD".
+    Return PanelTypeLoc & "|" & PanelF
+  End Function
+
+  Private Function FindTileColorLabel(ByVal TilesColor As Color, ByVal Index As Integer) As String
+    Dim tileColorName As String
+    Dim i As Short
+    Dim tileType As TileTypes
+
+    ' A colour whose OLE value is 0 yields no label, even for fabric or typed tiles.
+    If ColorTranslator.ToOle(TilesColor) = 0 Then
+      Return ""
+    End If
+
+    tileType = cTile(Index).Type
+    If cTile(Index).Tag.ToString = "Fabric" Then
+      tileColorName = ""
+      ' Only colour entries 1 to 10 are compared; a fabric colour that matches none gives an empty
+      ' label.
+      For i = 1 To 10
+        If TilesColor.ToString = ColorColor(i).ToString Then
+          tileColorName = ColorText(i)
+          Exit For
+        End If
+      Next
+      Return tileColorName
+    End If
+
+    Select Case tileType
+      Case TileTypes.Markerboard
+        Return "MARKBD"
+      Case TileTypes.Glass_Clear
+        Return "ClearGls"
+      Case TileTypes.Glass_Frosted
+        Return "FrostedGls"
+      Case TileTypes.Plains
+        Return "Plains"
+      Case TileTypes.SecurenFit
+        Return "SecFit"
+      Case TileTypes.Slotted_Tool
+        Return "Tool"
+      Case TileTypes.Special
+        Return "Special"
+      Case TileTypes.Painted
+        Return "Painted"
+      Case TileTypes.PassThru
+        Return "PassThru"
+      Case TileTypes.HardSurface
+        Return "HardSurface"
+      Case TileTypes.CustomKit
+        Return "CustomKit"
+      ' Tile types not listed here, such as the backside glass and pass-thru types, give an empty
+      ' label.
+      Case Else
+        Return ""
+    End Select
+
+  End Function
+#End Region
+
+#Region " Private function/sub Common to Panel and Tile "
+
+  Public Sub SetupPanelOptionStructure(ByVal m As Integer)
+    Dim z As Integer
+    Dim ctr As Integer
+    Dim j, i As Integer
+
+    For u As Integer = 0 To 3
+      If Outsidepanel(u).Visible Then
+        i = cPanel(u).GTable_Counter
+        If i > 0 Then
+          ' Slot 0 belongs to panel 0; any later panel increments z before writing, so slot 0
+          ' stays empty when panel 0 adds nothing.
+          If u > 0 Then
+            z = z + 1
+          End If
+          ReDim Preserve PanelOptionPreview(m)
+          ReDim Preserve PanelOptionPreview(m).PN(z), PanelOptionPreview(m).OC(z), PanelOptionPreview(m).OD(z), PanelOptionPreview(m).UL(z), PanelOptionPreview(m).Side(z), PanelOptionPreview(m).IndexLevel(z)
+
+          With PanelOptionPreview(m)
+            .PN(z) = cPanel(u).PartNumber
+            .Side(z) = " "
+            ' Panel rows carry level u + 8 (8 to 11), while tile rows carry the tile's own level.
+            .IndexLevel(z) = u + 8
+            ctr = cPanel(u).GTable_Counter
+            For j = 1 To ctr
+              Dim k As Integer = cPanel(u).FrameON_Level(j)
+              For i = 1 To k
+                ' Panel options with an empty option number are skipped, and so are their
+                ' description and list entries.
+                If cPanel(u).sifData.ONs(j, i) <> "" Then
+                  If .OC(z) = "" Then
+                    .OC(z) = cPanel(u).sifData.ONs(j, i)
+                  Else
+                    .OC(z) &= Environment.NewLine & cPanel(u).sifData.ONs(j, i)
+                  End If
+
+                  If .OD(z) = "" Then
+                    .OD(z) = cPanel(u).sifData.ODs(j, i)
+                  Else
+                    .OD(z) &= Environment.NewLine & cPanel(u).sifData.ODs(j, i)
+                  End If
+
+                  If .UL(z) = "" Then
+                    .UL(z) = cPanel(u).sifData.OLs(j, i)
+                  Else
+                    .UL(z) &= Environment.NewLine & cPanel(u).sifData.OLs(j, i)
+                  End If
+                End If
+              Next
+            Next
+          End With
+        End If
+      End If
+    Next
+
+    For i = 0 To 16
+      With cTile(i)
+        If .Placed Then
+          Dim k As Integer = .GTable_Counter
+          If k > 0 Then
+            ' Tiles always take the next slot after the panels, so tile rows start at z + 1.
+            z = z + 1
+            ReDim Preserve PanelOptionPreview(m)
+            ReDim Preserve PanelOptionPreview(m).PN(z), PanelOptionPreview(m).OC(z), PanelOptionPreview(m).OD(z), PanelOptionPreview(m).UL(z), PanelOptionPreview(m).Side(z), PanelOptionPreview(m).IndexLevel(z)
+            PanelOptionPreview(m).PN(z) = .PartNumber
+            PanelOptionPreview(m).Side(z) = mTileInfo.ConvertTileLocation_Str(.PanelLocation)
+            PanelOptionPreview(m).IndexLevel(z) = .Level
+
+            ctr = .GTable_Counter
+            For j = 1 To ctr
+              Dim l As Integer = .TileON_Level(j)
+              ' Unlike the panel loop, every tile option entry is appended, empty ones included.
+              For p As Integer = 1 To l
+                If PanelOptionPreview(m).OC(z) = "" Then
+                  PanelOptionPreview(m).OC(z) = .sifData.ONs(j, p)
+                Else
+                  PanelOptionPreview(m).OC(z) &= Environment.NewLine & .sifData.ONs(j, p)
+                End If
+
+                If PanelOptionPreview(m).OD(z) = "" Then
+                  PanelOptionPreview(m).OD(z) = .sifData.ODs(j, p)
+                Else
+                  PanelOptionPreview(m).OD(z) &= Environment.NewLine & .sifData.ODs(j, p)
+                End If
+
+                If PanelOptionPreview(m).UL(z) = "" Then
+                  PanelOptionPreview(m).UL(z) = .sifData.OLs(j, p)
+                Else
+                  PanelOptionPreview(m).UL(z) &= Environment.NewLine & .sifData.OLs(j, p)
+                End If
+              Next
+            Next
+
+          End If
+        End If
+      End With
+    Next
+
+    ' ItemCount holds the last slot index written, not the number of slots; with slots 0 to 3
+    ' filled it is 3.
+    PanelOptionPreview(m).ItemCount = z
+  End Sub
+
+  Public Sub SetPrintVariables(ByVal pnlIndex As Integer, ByVal pnlTypeName() As String)
+    Dim z, j As Integer
+    Dim i As Integer
+    ' Per-type arrays are zero-based with SelectedListIndex slots, but the two colour label arrays
+    ' are indexed from 1, so they get one extra slot.
+    ReDim PreviewPanelType(SelectedListIndex - 1)
+    ReDim TileColorTextLabel(SelectedListIndex)
+    ReDim TileColorTextLabelTop(SelectedListIndex)
+    ReDim PanelTypeBitmap(SelectedListIndex - 1)
+    ReDim strFabricLegend(SelectedListIndex - 1, 1)
+    ReDim Text_Notes(SelectedListIndex - 1, 2)
+    ReDim PreviewPanelTypeDescription(SelectedListIndex - 1)
+    ' Option data from an earlier run is dropped here; SetupPanelOptionStructure then grows the
+    ' array one type at a time.
+    ReDim PanelOptionPreview(0)
+    PrintPreview = True
+    ' i counts only types that loaded, so empty names in pnlTypeName leave no gap in the preview
+    ' arrays.
+    i = 1 'global index for print
+    For z = 0 To pnlIndex
+      If pnlTypeName(z) <> "" Then
+        ' Each load replaces the panel and tile state that the label, bitmap and option steps
+        ' below read, so those steps must stay after it.
+        If Load_PTY(strTheProjectPath & "\" & pnlTypeName(z)) Then
+          ' Pending window messages, repaints included, are processed before pnlDesign is
+          ' captured.
+          Application.DoEvents()
+          PreviewPanelType(i - 1) = strTheProjectPath & "\" & strPanelTypeName & ".bmp"
+          PreviewPanelTypeDescription(i - 1) = cPanel(0).TypeDescription
+
+          TileColorTextLabel(i) = ColorTextLabel()
+          TileColorTextLabelTop(i) = ColorTextLabelTop()
+          PanelTypeBitmap(i - 1) = cCopy.GetFormImage(pnlDesign)
+          SetupPanelOptionStructure(i - 1)
+
+          For j = 0 To 1 'legend(0,1)
+            strFabricLegend(i - 1, j) = FabricColorLegend()
+          Next
+          For j = 0 To 2 'txt(0,1,2)
+            Text_Notes(i - 1, j) = Text_Note(j)
+          Next
+          i = i + 1
+          Application.DoEvents()
+        Else
+          ' One failed load ends the whole run: no INI writes, no preview, the form stays visible
+          ' and PrintPreview stays True.
+          Exit Sub
+        End If
+      End If
+    Next
+
+
+    ' Both print flags are written before the form hides and the preview opens.
+    cmm.INI_Write("Print", "MeVisible", "False", strPathINI)
+    cmm.INI_Write("Print", "PrintClosed", "False", strPathINI)
+    Me.Visible = False
+    ShowPrintPreview(SelectedListIndex)
+  End Sub
+#End Region
+
+#Region "** private event sub **"
+
+#Region "  Catalog view  "
+  '----------------------------- Catalog popup
+  Private Sub mnuCatalogView_Tile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    GetTileCatalogView()
+
+  End Sub
+
+  Private Sub mnuCatalogView_Panel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCatalogView_Panel.Click
+    If EditTopcap Then
+      CatalogView_Panel(selectedPanelIndex, True, True, True)
+      EditTopcap = False
+    Else
+      CatalogView_Panel(selectedPanelIndex, True, True, False)
+      EditFrame = False
+    End If
+    ' After the catalog closes, the selection falls back to panel 0.
+    selectedPanelIndex = 0
+
+    ' newProperty is True only while the property window is shown and updated.
+    newProperty = True
+    ShowPropertyWindow(False)
+    PropertyWindowUpdtated(False)
+    newProperty = False
+  End Sub
+#End Region
+
+#Region "  Panel Frame  "
+  '-----------------------------
+
+  Private Sub PanelFrame_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles OutsidePanel0.MouseDown, OutsidePanel1.MouseDown, _
+  OutsidePanel3.MouseDown, OutsidePanel2.MouseDown, _
+  InsidePanel0.MouseDown, InsidePanel1.MouseDown, InsidePanel2.MouseDown, InsidePanel3.MouseDown 'panl0, 1, 2, 3
+
+    ' Each frame's Tag holds its panel index as text.
+    selectedPanelIndex = cmm.ConvertStrToInt(CType(sender, System.Windows.Forms.Panel).Tag.ToString)
+
+  End Sub
+
+  Private Sub outSideBeam_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles outSideBeam.MouseDown
+    selectedPanelIndex = 0
+  End Sub
+#End Region
+
+#Region "   Panel Label  "
+  Private Sub lblPanelOut_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblPanelOut0.MouseDown, lblPanelOut1.MouseDown, _
+     lblPanelOut2.MouseDown, lblPanelOut3.MouseDown
+
+    selectedPanelIndex = cmm.ConvertStrToInt(CType(sender, System.Windows.Forms.Label).Tag.ToString)
+  End Sub
+#End Region
+
+#Region "   PicturePannel  "
+  '------------------------------
+  Private Sub outsidePic_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles outsidePic_0.MouseDown, outsidePic_1.MouseDown, _
+outsidePic_2.MouseDown, outsidePic_3.MouseDown
+
+    selectedPanelIndex = cmm.ConvertStrToInt(CType(sender, System.Windows.Forms.PictureBox).Tag.ToString)
+    If e.Button = System.Windows.Forms.MouseButtons.Left Then
+      CatalogView_Panel(selectedPanelIndex, True, True, False)
+    End If
+
+  End Sub
+
+  Private Sub outsidePic_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles outsidePic_0.MouseLeave, outsidePic_1.MouseLeave, _
+  outsidePic_2.MouseLeave, outsidePic_3.MouseLeave
+    ' The single ToolTip component is shared by all controls, so the info title and icon set for a
+    ' panel are cleared on leave.
+    ToolTip.ToolTipIcon = ToolTipIcon.None
+    ToolTip.ToolTipTitle = Nothing
+  End Sub
+
+  Private Sub outsidePic_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles outsidePic_1.MouseHover, outsidePic_2.MouseHover, _
+outsidePic_0.MouseHover, outsidePic_3.MouseHover
+    selectedPanelIndex = cmm.ConvertStrToInt(CType(sender, System.Windows.Forms.PictureBox).Tag.ToString)
+    ' While Ctrl is held, hover and move show no option text.
+    If Not CtrL_Down Then
+      If cPanel(selectedPanelIndex).FrameON_Counter > 0 Then
+        ShowPanelColorOption(selectedPanelIndex, sender, cPanel(selectedPanelIndex).PartNumber)
+      End If
+    End If
+  End Sub
+
+  Private Sub outsidePic_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles outsidePic_0.MouseMove, outsidePic_1.MouseMove, _
+outsidePic_2.MouseMove, outsidePic_3.MouseMove
+    selectedPanelIndex = cmm.ConvertStrToInt(CType(sender, System.Windows.Forms.PictureBox).Tag.ToString)
+    If Not CtrL_Down Then
+      If cPanel(selectedPanelIndex).Complete Then
+        Status_Text_Icon("Right click for changing options.", Nothing)
+      Else
+        Status_Text_Icon("Option incomplete. Right click for Options.", Nothing)
+      End If
+    End If
+  End Sub
+
+  Public Function ShowPanelColorOption(ByVal index As Integer, ByVal sender As Object, Optional ByVal Title As String = "") As String
+    Dim x As String = OptionsOnToolTip(1, "Option", "Description") 'heading
+    x = x & "-----------------------------------------------------"
+    Dim a As String
+    With cPanel(index)
+      a = .sifData.PD & vbCr & vbCr
+      a = a & x & vbCr
+
+      ' With no option table the tip is just the description and heading; with a table but no
+      ' frame options it is empty.
+      If .GTable_Counter > 0 Then
+        If cPanel(index).FrameON_Counter > 0 Then
+          Dim z As Integer = .GTable_Counter
+          For level As Integer = 1 To z
+            Dim j As Integer = .FrameON_Level(level)
+            For i As Integer = 1 To j
+              a = a & OptionsOnToolTip(cPanel(index).FrameON_Counter, cPanel(index).sifData.ONs(level, i), cPanel(index).sifData.ODs(level, i))
+            Next
+          Next
+        Else
+          a = ""
+        End If
+      End If
+    End With
+    SetToolTips(sender, a, Title, ToolTipIcon.Info)
+    Status_Text_Icon("Right click for Options", Nothing)
+    Return a
+  End Function
+
+  Private Sub SetToolTips(ByVal sender As Object, ByVal text As String, Optional ByVal title As String = "", _
+    Optional ByVal ico As ToolTipIcon = ToolTipIcon.None)
+    ' Toolbar and menu tooltips follow the tips setting on every call, even when nothing else is
+    ' set.
+    Me.MnuToolBar.ShowItemToolTips = boolViewTips
+    Me.tlbPanelType.ShowItemToolTips = boolViewTips
+    Me.mnuMain.ShowItemToolTips = boolViewTips
+
+    ToolTip.Active = boolViewTips
+    ' With tips off, neither the tooltip nor the status text is updated.
+    If boolViewTips Then
+      With ToolTip
+        .ToolTipTitle = title
+        .ToolTipIcon = ico
+        .SetToolTip(sender, text)
+        Status_Text_Icon(text, Nothing)
+      End With
+    End If
+  End Sub
+#End Region
+
+#Region " Menu option "
+  Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Me.Close()
+  End Sub
+
+  Private Sub mnuNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Menu_Click("New")
+  End Sub
+
+  Private Sub mnuGraphic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Menu_Click("Graph")
+  End Sub
+
+  Private Sub mnuPN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Menu_Click("PN")
+  End Sub
+
+  Private Sub Menu_Click(ByVal mnuName As String)
+    Select Case mnuName
+      Case "Open"
+        Dim dlgOpen1 As New System.Windows.Forms.OpenFileDialog()
+        With dlgOpen1
+          .DefaultExt = "pty"
+          .Title = "Open PTY File"
+          .FileName = ""
+          .Filter = "pty files (*.pty)|*.pty|All files (*.*)|*.*"
+          .InitialDirectory = strTheProjectPath
+          If .ShowDialog() = DialogResult.OK Then
+            ' The name must contain ".pty" with exactly that case; a file picked through the All
+            ' files filter without it is ignored silently.
+            Dim i As Integer = InStrRev(.FileName, ".pty", -1, CompareMethod.Binary)
+            If i <= 0 Then Exit Sub
+            If IsFileOpened(.FileName) Then Exit Sub
+
+            Dim myStream As Stream
+            myStream = .OpenFile()
+            ' The stream stays open while the file loads and is closed afterwards whether or not
+            ' the load succeeds.
+            If (myStream IsNot Nothing) Then
+              If Load_PTY(.FileName) Then
+                Dim j As Integer = InStrRev(.FileName, "\", -1, CompareMethod.Binary)
+                If j > 0 Then
+                  ' Takes the name between the last backslash and the four-character extension;
+                  ' for "C:\p\A12.pty", j is 5 and the length is 12 - 5 - 4 = 3, giving "A12".
+                  strPanelTypeName = .FileName.ToCharArray(j, .FileName.Length - j - 4)
+                End If
+                PicturePanelType()
+              Else
+                ' A failed load resets the list index.
+                SelectedListIndex = 0 'create new project
+              End If
+              myStream.Close()
+            End If
+          End If
+        End With
+      Case "PN"
+        boolViewPartNumber = Not boolViewPartNumber
+        ViewPN()
+      Case "Graph"
+        boolViewImgOnTile = Not boolViewImgOnTile
+        ViewImg()
+      Case "New"
+        ClearFrame()
+        If Not Me.TabG_5.Checked Then
+          Me.TabG_5.Checked = True
+        End If
+      Case "OnTop"
+        boolAlwaysOnTop = Not boolAlwaysOnTop
+        AllWaysOnTop()
+      Case "StatusBar"
+        boolViewStatusBar = Not boolViewStatusBar
+        ViewStatusbar()
+      Case "Help"
+        Dim Version As String = My.Application.Info.Copyright
+        Dim obj As New cPBHA
+        cmm.ShowSplash(True, obj.PanelBuilderBitmap, "Version: " & strVersion, Version)
+    End Select
+
+  End Sub
+
+  Private Sub mnuPath_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    cmm.ShowProjectPath(strTheProjectPath)
+  End Sub
+
+  Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Menu_Click("OnTop")
+  End Sub
+
+  Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Menu_Click("Help")
+  End Sub
+
+  Private Sub mnuStatusbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Menu_Click("StatusBar")
+  End Sub
+
+  Private Sub mnuShowTip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    boolViewTips = Not boolViewTips
+    ShowTips()
+  End Sub
+
+  Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    sifOption_Color(False)
+  End Sub
+
+  Private Sub mnuSIFTag1Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    sifOption_Color(True)
+  End Sub
+
+  Private Sub mnuSIFTag4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag4.Click
+    mnuSIFTag4.Checked = Not mnuSIFTag4.Checked
+    bool_TAG4 = mnuSIFTag4.Checked
+    ' The checked state is saved at once so it persists across sessions.
+    My.Settings.Tag4 = bool_TAG4
+    My.Settings.Save()
+  End Sub
+
+  Private Sub mnuSIFTAG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ' TopMost is dropped so the input box is not hidden behind the form, then restored from the
+    ' user's setting.
+    Me.TopMost = False
+    Dim str1 As String = strsifTag3
+    Dim str2 As String
+    str2 = InputBox("Enter the new SIF Tag 3 value below:", "SIF Tag 3 Value", str1)
+    ' An empty reply, which is also what Cancel returns, keeps the old tag value.
+    If str2 <> "" Then
+      strsifTag3 = str2
+      UpdateFrameProperty(0)
+    End If
+    Me.TopMost = boolAlwaysOnTop
+  End Sub
+
+  '----------------------context menu item--------------------------
+  Private Sub mnuRemoveTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveTop.Click
+    AddOn_Remove(cPanel(0).StackOnCount) 'remove topcap
+  End Sub
+
+  Private Sub mnuRemoveAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveAll.Click
+    RemoveAllAddOns()
+  End Sub
+
+  Private Sub mnuClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    If CheckIfTilesPlaced() Then
+      ClearAllTiles()
+    End If
+  End Sub
+
+  Private Sub mnuCClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCClearAll.Click
+    If CheckIfTilesPlaced() Then
+      ClearAllTiles()
+    End If
+  End Sub
+
+  '-----------
+  Private Sub mnuProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCProperties.Click
+    If EditTopcap Then
+      UpdateToptrimProperty()
+    Else
+      UpdateFrameProperty(selectedPanelIndex)
+    End If
+  End Sub
+
+  Private Sub mnuDeleteTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ' The insert fabric tile goes with its host tile; it is reparented to the form before it is
+    ' cleared.
+    If cTile(IntcurrentTile).FabricTileIndex >= 0 Then
+      cTile(cTile(IntcurrentTile).FabricTileIndex).Parent = Me
+      ClearTile(cTile(IntcurrentTile).FabricTileIndex)
+    End If
+    ClearTile(IntcurrentTile)
+    CheckForStrays()
+  End Sub
+
+  Private Sub mnuTileProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTileProperties.Click
+    UpdatePadProperty(IntcurrentTile)
+  End Sub
+
+  Private Sub mnuInputSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    UseSpecialName = True
+    Dim frm As New frmInput
+    frm.ShowDialog()
+    cTile(IntcurrentTile).PartNumber = FindPartNumber_Tile(IntcurrentTile, ConvertTileHeight_TH_STR(cTile(IntcurrentTile).TileHeight), "xx")
+    AssignTilePartnumber(IntcurrentTile)
+  End Sub
+
+#Region " Matching option - Matching in panel TabG_5 "
+
+  Private Sub mnuMatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    MatchInside2Outside()
+  End Sub
+
+  Private Sub mnuCMatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCMatch.Click
+    MatchInside2Outside()
+  End Sub
+
+  Private Sub MatchInside2Outside()
+    Dim i As Short
+    ' clear out tile only, do not clear out entire panel, then position inside panel tiles to outside panel tiles
+    For i = 0 To 16
+      If cTile(i).PanelLocation = PanelLocations.Top Then
+        If cTile(i).Placed Then
+          If cTile(i).Type <> TileTypes.Glass_Clear_Bk And cTile(i).Type <> TileTypes.Glass_Frosted_Bk _
+          And cTile(i).Type <> TileTypes.passThru_Bk Then
+            If cTile(i).OnPassThruIndex < 0 Then
+              ClearTile(i)
+            End If
+          End If
+        End If
+      End If
+    Next
+
+    Dim intTileBottom, intTileTop As Short  'OuterTile ~ outside panel tile
+    For intTile As Short = 0 To 16
+      With cTile(intTile)
+        If .Placed And .PanelLocation = PanelLocations.Bottom Then
+          ' Clear glass, frosted glass and pass-thru tiles are not copied; the top tiles kept
+          ' above cover them.
+          If .Type = TileTypes.Glass_Clear _
+          Or .Type = TileTypes.Glass_Frosted _
+          Or .Type = TileTypes.PassThru Then
+          Else
+            intTileBottom = FindAvailableTileIndex()
+            ' 100 means no free tile index was found, so the tile is not copied.
+            If intTileBottom <> 100 Then
+              If .OnPassThruIndex < 0 Then
+                DoMatch(intTileBottom, PanelLocations.Top, intTile, -1)
+              Else
+
+                intTileTop = FindTile_OppositeSide_Idx(.OnPassThruIndex)
+                If intTileTop <> 100 Then   '<> 100:   got it
+                  With cTile(intTileTop)
+                    ' The opposite tile's fabric insert is removed and unlinked before the match,
+                    ' so the copied tile replaces it.
+                    If .FabricTileIndex >= 0 Then
+                      ClearTile(.FabricTileIndex) 'remove insert fabric tile
+                      cTile(.FabricTileIndex).Parent = Me
+                      .FabricTileIndex = -1
+                      DoMatch(intTileBottom, PanelLocations.Top, intTile, intTileTop)
+                    Else
+                      DoMatch(intTileBottom, PanelLocations.Top, intTile, intTileTop)
+                    End If
+                    ' A tile on a pass-thru ends up with the pass-thru marked as fabric on both
+                    ' sides.
+                    cTile(cTile(intTile).OnPassThruIndex).FabricSide = FabricTileSide.BothSide
+                  End With
+                End If
+              End If
+            End If
+          End If
+        End If
+      End With
+    Next
+  End Sub
+#End Region
+
+#End Region
+
+
+#End Region
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel0 As System.Windows.Forms.Panel
+    Friend WithEvents OutSideMark2 As System.Windows.Forms.Label
+    Friend WithEvents OutSideMark0 As System.Windows.Forms.Label
+    Friend WithEvents OutSideMark1 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Public WithEvents picHeightBox As System.Windows.Forms.Panel
+    Public WithEvents lblTotalHeight As System.Windows.Forms.Label
+    Public WithEvents lblBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelBaseHeight As System.Windows.Forms.Label
+    Friend WithEvents lblNumberOfAddOn As System.Windows.Forms.Label
+    Public WithEvents lblAddOnHeight As System.Windows.Forms.Label
+    Public WithEvents LabelTotalHeight As System.Windows.Forms.Label
+    Public WithEvents LabelStackHeight As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabG_12 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_Page13 As System.Windows.Forms.TabControl
+    Friend WithEvents tpgHingedDoor As System.Windows.Forms.TabPage
+    Friend WithEvents optionPage As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Door As System.Windows.Forms.PictureBox
+    Public WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents tpgSlidingDoor As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_Sliding80 As System.Windows.Forms.PictureBox
+    Public WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Sliding65 As System.Windows.Forms.PictureBox
+    Public WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Sliding50 As System.Windows.Forms.PictureBox
+    Public WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page5 As System.Windows.Forms.TabControl
+    Friend WithEvents tbBase As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_BaseFrame_P_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_1 As System.Windows.Forms.PictureBox
+    Public WithEvents _lblComm_21 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_20 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_17 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_3 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page4 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage24 As System.Windows.Forms.TabPage
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Special5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Special4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Special3 As System.Windows.Forms.PictureBox
+End Class

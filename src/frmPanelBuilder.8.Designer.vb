@@ -1,0 +1,50 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Special2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Special1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page1 As System.Windows.Forms.TabControl
+    Friend WithEvents PlainsTile As System.Windows.Forms.TabPage
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Plains2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Plains1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage18 As System.Windows.Forms.TabPage
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Markerboard2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Markerboard1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page11 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage19 As System.Windows.Forms.TabPage
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Ex_ClearGlass2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Ex_ClearGlass1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage20 As System.Windows.Forms.TabPage
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Ex_FrostedGlass2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Ex_FrostedGlass1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page7 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Ex_PassThru2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page6 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblStackingFrameNumber1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_StackingFrame_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Ex_StackingFrame_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStackingFrameNumber2 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page10 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents ex_Painted3 As System.Windows.Forms.PictureBox
+End Class

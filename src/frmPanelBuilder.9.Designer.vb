@@ -1,0 +1,56 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ex_SecureFit1 As System.Windows.Forms.PictureBox
+    Friend WithEvents tlbPanelType As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnOpenPanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPreviewPanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuDeleteType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSavePanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuRefreshType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuPassThruOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents insideBeam As System.Windows.Forms.Label
+    Friend WithEvents outSideBeam As System.Windows.Forms.Label
+    Friend WithEvents InSideMark5 As System.Windows.Forms.Label
+    Friend WithEvents InSideMark3 As System.Windows.Forms.Label
+    Friend WithEvents InSideMark4 As System.Windows.Forms.Label
+    Friend WithEvents OutsideMark3 As System.Windows.Forms.Label
+    Friend WithEvents OutSideMark4 As System.Windows.Forms.Label
+    Friend WithEvents OutSideMark5 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents mnuSIFTag4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tbOpen As System.Windows.Forms.TabPage
+    Public WithEvents Label76 As System.Windows.Forms.Label
+    Public WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_O_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_O_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_O_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_O_1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label65 As System.Windows.Forms.Label
+    Public WithEvents Label66 As System.Windows.Forms.Label
+    Public WithEvents Label74 As System.Windows.Forms.Label
+    Public WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents pnlTopTrim As System.Windows.Forms.Panel
+    Friend WithEvents picTopTrimOption As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTopTrim As System.Windows.Forms.Label
+    Friend WithEvents lblTopTrimText As System.Windows.Forms.Label
+    Friend WithEvents pnlSideLabel As System.Windows.Forms.Panel
+    Friend WithEvents ToptrimPropertyGrid As System.Windows.Forms.PropertyGrid
+    Public WithEvents Label78 As System.Windows.Forms.Label
+    Public WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Ex_PowerDataLow5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Ex_PowerDataLow4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Ex_PowerDataLow3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+End Class
