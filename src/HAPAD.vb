@@ -47,6 +47,7 @@ Partial Public Class HAPAD
         HardSurface
         Fab_Low_emitting    'v3.1
         Power_Data_Low_emitting
+        NotSet = -1
     End Enum
 
     ''' <summary>
@@ -265,7 +266,7 @@ Partial Public Class HAPAD
             ' level count comes from TileON_Level.
             For indexArray = 1 To cTile(Index).GTable_Counter 'v3.1 array list of Ons
                 For intLevel = 1 To cTile(Index).TileON_Level(indexArray)
-                    sToolTip &= OptionsOnToolTip(TileON_Counter, ONs(indexArray, intLevel), ODs(indexArray, intLevel))
+                    sToolTip &= OptionsOnToolTip(TileON_Counter, sifData.ONs(indexArray, intLevel), sifData.ODs(indexArray, intLevel))
                 Next
             Next
 

@@ -210,7 +210,6 @@ Partial Public Class frmPanelBuilder
         End If
 
         t.PartNumber = ""
-        MsgBox(t.picOption.Visible.ToString)
         t.ButtonColor = cTile(Index).ButtonColor
         SnapTileIntoPlace(newIndex, t.PanelLocation)
         ' Runs after the back piece has been snapped into place.
@@ -312,6 +311,274 @@ Partial Public Class frmPanelBuilder
             New Rectangle((cTile(index).Width - iWidth) / 2, _
                           (cTile(index).Height - iHeight) / 2, iWidth, iHeight), _
             SystemColors.ControlText, textFlags)
+    End Sub
+
+    ''' <summary>
+    ''' Tile pictures of the palette. The Tag of a picture is its place on the page, which is also
+    ''' its height: 1 to 5 are 15, 30, 37, 45 and 60 inches.
+    ''' </summary>
+    Private Sub ExTile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_Tackable1.MouseDown, Ex_Tackable2.MouseDown, Ex_Tackable3.MouseDown, Ex_Tackable4.MouseDown, Ex_Tackable5.MouseDown, _
+        Ex_TackableLow1.MouseDown, Ex_TackableLow2.MouseDown, Ex_TackableLow3.MouseDown, Ex_TackableLow4.MouseDown, Ex_TackableLow5.MouseDown, _
+        Ex_PowerData1.MouseDown, Ex_PowerData2.MouseDown, Ex_PowerData3.MouseDown, Ex_PowerData4.MouseDown, Ex_PowerData5.MouseDown, _
+        Ex_PowerDataLow1.MouseDown, Ex_PowerDataLow2.MouseDown, Ex_PowerDataLow3.MouseDown, Ex_PowerDataLow4.MouseDown, Ex_PowerDataLow5.MouseDown, _
+        Ex_Special1.MouseDown, Ex_Special2.MouseDown, Ex_Special3.MouseDown, Ex_Special4.MouseDown, Ex_Special5.MouseDown, _
+        Ex_Plains1.MouseDown, Ex_Plains2.MouseDown, Ex_Markerboard1.MouseDown, Ex_Markerboard2.MouseDown, _
+        Ex_ClearGlass1.MouseDown, Ex_ClearGlass2.MouseDown, Ex_FrostedGlass1.MouseDown, Ex_FrostedGlass2.MouseDown, _
+        Ex_PassThru2.MouseDown, Ex_Slotted1.MouseDown, Ex_SecureFit1.MouseDown, _
+        ex_Painted1.MouseDown, ex_Painted2.MouseDown, ex_Painted3.MouseDown, _
+        ex_hardSurface1.MouseDown, ex_hardSurface2.MouseDown, ex_hardSurface3.MouseDown, _
+        Ex_Custom1.MouseDown, Ex_Custom2.MouseDown, Ex_Custom3.MouseDown
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        If Not cPanel(0).Visible Then
+            Status_Text_Icon("Place a panel frame first.", Nothing)
+            Exit Sub
+        End If
+        Dim Index As Short = FindAvailableTileIndex()
+        If Index = 100 Then
+            Status_Text_Icon("All tiles are in use.", Nothing)
+            Exit Sub
+        End If
+        Dim pic As PictureBox = CType(sender, PictureBox)
+        IntcurrentTile = Index
+        With cTile(Index)
+            .Index = Index
+            .Type = TileTypeOfPicture(pic)
+            .TileHeight = TileHeightOfPicture(pic)
+            .Location = PointToClient(pic.PointToScreen(Point.Empty))
+            .Visible = True
+            .BringToFront()
+        End With
+        Me.Cursor = cCursors.customCursors(0)
+        TileMouseDown(Index, cTile(Index).Type, cTile(Index).TileHeight, e, False)
+    End Sub
+
+    Private Sub ExTile_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_Tackable1.MouseMove, Ex_Tackable2.MouseMove, Ex_Tackable3.MouseMove, Ex_Tackable4.MouseMove, Ex_Tackable5.MouseMove, _
+        Ex_TackableLow1.MouseMove, Ex_TackableLow2.MouseMove, Ex_TackableLow3.MouseMove, Ex_TackableLow4.MouseMove, Ex_TackableLow5.MouseMove, _
+        Ex_PowerData1.MouseMove, Ex_PowerData2.MouseMove, Ex_PowerData3.MouseMove, Ex_PowerData4.MouseMove, Ex_PowerData5.MouseMove, _
+        Ex_PowerDataLow1.MouseMove, Ex_PowerDataLow2.MouseMove, Ex_PowerDataLow3.MouseMove, Ex_PowerDataLow4.MouseMove, Ex_PowerDataLow5.MouseMove, _
+        Ex_Special1.MouseMove, Ex_Special2.MouseMove, Ex_Special3.MouseMove, Ex_Special4.MouseMove, Ex_Special5.MouseMove, _
+        Ex_Plains1.MouseMove, Ex_Plains2.MouseMove, Ex_Markerboard1.MouseMove, Ex_Markerboard2.MouseMove, _
+        Ex_ClearGlass1.MouseMove, Ex_ClearGlass2.MouseMove, Ex_FrostedGlass1.MouseMove, Ex_FrostedGlass2.MouseMove, _
+        Ex_PassThru2.MouseMove, Ex_Slotted1.MouseMove, Ex_SecureFit1.MouseMove, _
+        ex_Painted1.MouseMove, ex_Painted2.MouseMove, ex_Painted3.MouseMove, _
+        ex_hardSurface1.MouseMove, ex_hardSurface2.MouseMove, ex_hardSurface3.MouseMove, _
+        Ex_Custom1.MouseMove, Ex_Custom2.MouseMove, Ex_Custom3.MouseMove
+        If Dragging Then
+            TileMouseMove(IntcurrentTile)
+        Else
+            Dim pic As PictureBox = CType(sender, PictureBox)
+            Status_Text_Icon(ConvertTileType_TT_STR(TileTypeOfPicture(pic)) & " " & ConvertTileHeight_TH_STR(TileHeightOfPicture(pic)) & """H - drag it onto the panel.", Nothing)
+        End If
+    End Sub
+
+    Private Sub ExTile_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+        Ex_Tackable1.MouseUp, Ex_Tackable2.MouseUp, Ex_Tackable3.MouseUp, Ex_Tackable4.MouseUp, Ex_Tackable5.MouseUp, _
+        Ex_TackableLow1.MouseUp, Ex_TackableLow2.MouseUp, Ex_TackableLow3.MouseUp, Ex_TackableLow4.MouseUp, Ex_TackableLow5.MouseUp, _
+        Ex_PowerData1.MouseUp, Ex_PowerData2.MouseUp, Ex_PowerData3.MouseUp, Ex_PowerData4.MouseUp, Ex_PowerData5.MouseUp, _
+        Ex_PowerDataLow1.MouseUp, Ex_PowerDataLow2.MouseUp, Ex_PowerDataLow3.MouseUp, Ex_PowerDataLow4.MouseUp, Ex_PowerDataLow5.MouseUp, _
+        Ex_Special1.MouseUp, Ex_Special2.MouseUp, Ex_Special3.MouseUp, Ex_Special4.MouseUp, Ex_Special5.MouseUp, _
+        Ex_Plains1.MouseUp, Ex_Plains2.MouseUp, Ex_Markerboard1.MouseUp, Ex_Markerboard2.MouseUp, _
+        Ex_ClearGlass1.MouseUp, Ex_ClearGlass2.MouseUp, Ex_FrostedGlass1.MouseUp, Ex_FrostedGlass2.MouseUp, _
+        Ex_PassThru2.MouseUp, Ex_Slotted1.MouseUp, Ex_SecureFit1.MouseUp, _
+        ex_Painted1.MouseUp, ex_Painted2.MouseUp, ex_Painted3.MouseUp, _
+        ex_hardSurface1.MouseUp, ex_hardSurface2.MouseUp, ex_hardSurface3.MouseUp, _
+        Ex_Custom1.MouseUp, Ex_Custom2.MouseUp, Ex_Custom3.MouseUp
+        If Dragging Then
+            TileMouseUp(IntcurrentTile, False)
+            Dragging = False
+            Me.Cursor = Cursors.Default
+        End If
+    End Sub
+
+    Private Sub ExTile_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        Ex_Tackable1.MouseLeave, Ex_Tackable2.MouseLeave, Ex_Tackable3.MouseLeave, Ex_Tackable4.MouseLeave, Ex_Tackable5.MouseLeave, _
+        Ex_TackableLow1.MouseLeave, Ex_TackableLow2.MouseLeave, Ex_TackableLow3.MouseLeave, Ex_TackableLow4.MouseLeave, Ex_TackableLow5.MouseLeave, _
+        Ex_PowerData1.MouseLeave, Ex_PowerData2.MouseLeave, Ex_PowerData3.MouseLeave, Ex_PowerData4.MouseLeave, Ex_PowerData5.MouseLeave, _
+        Ex_PowerDataLow1.MouseLeave, Ex_PowerDataLow2.MouseLeave, Ex_PowerDataLow3.MouseLeave, Ex_PowerDataLow4.MouseLeave, Ex_PowerDataLow5.MouseLeave, _
+        Ex_Special1.MouseLeave, Ex_Special2.MouseLeave, Ex_Special3.MouseLeave, Ex_Special4.MouseLeave, Ex_Special5.MouseLeave, _
+        Ex_Plains1.MouseLeave, Ex_Plains2.MouseLeave, Ex_Markerboard1.MouseLeave, Ex_Markerboard2.MouseLeave, _
+        Ex_ClearGlass1.MouseLeave, Ex_ClearGlass2.MouseLeave, Ex_FrostedGlass1.MouseLeave, Ex_FrostedGlass2.MouseLeave, _
+        Ex_PassThru2.MouseLeave, Ex_Slotted1.MouseLeave, Ex_SecureFit1.MouseLeave, _
+        ex_Painted1.MouseLeave, ex_Painted2.MouseLeave, ex_Painted3.MouseLeave, _
+        ex_hardSurface1.MouseLeave, ex_hardSurface2.MouseLeave, ex_hardSurface3.MouseLeave, _
+        Ex_Custom1.MouseLeave, Ex_Custom2.MouseLeave, Ex_Custom3.MouseLeave
+        If Not Dragging Then Status_Text_Icon("", Nothing)
+    End Sub
+
+    Private Function TileTypeOfPicture(ByVal pic As PictureBox) As HAPAD.TileTypes
+        Dim n As String = pic.Name.ToLower
+        If n.StartsWith("ex_tackablelow") Then Return HAPAD.TileTypes.Fab_Low_emitting
+        If n.StartsWith("ex_tackable") Then Return HAPAD.TileTypes.Tackable
+        If n.StartsWith("ex_powerdatalow") Then Return HAPAD.TileTypes.Power_Data_Low_emitting
+        If n.StartsWith("ex_powerdata") Then Return HAPAD.TileTypes.Power_Data
+        If n.StartsWith("ex_special") Then Return HAPAD.TileTypes.Special
+        If n.StartsWith("ex_plains") Then Return HAPAD.TileTypes.Plains
+        If n.StartsWith("ex_markerboard") Then Return HAPAD.TileTypes.Markerboard
+        If n.StartsWith("ex_clearglass") Then Return HAPAD.TileTypes.Glass_Clear
+        If n.StartsWith("ex_frostedglass") Then Return HAPAD.TileTypes.Glass_Frosted
+        If n.StartsWith("ex_passthru") Then Return HAPAD.TileTypes.PassThru
+        If n.StartsWith("ex_slotted") Then Return HAPAD.TileTypes.Slotted_Tool
+        If n.StartsWith("ex_securefit") Then Return HAPAD.TileTypes.SecurenFit
+        If n.StartsWith("ex_painted") Then Return HAPAD.TileTypes.Painted
+        If n.StartsWith("ex_hardsurface") Then Return HAPAD.TileTypes.HardSurface
+        Return HAPAD.TileTypes.CustomKit
+    End Function
+
+    Private Function TileHeightOfPicture(ByVal pic As PictureBox) As HAPAD.TileHeights
+        Dim heights() As HAPAD.TileHeights = {HAPAD.TileHeights.TH_15, HAPAD.TileHeights.TH_15, HAPAD.TileHeights.TH_30, _
+            HAPAD.TileHeights.TH_37, HAPAD.TileHeights.TH_45, HAPAD.TileHeights.TH_60}
+        Return heights(cmm.ConvertStrToInt(pic.Tag.ToString))
+    End Function
+
+    ''' <summary>
+    ''' Starts dragging a tile; the grab point stays under the cursor.
+    ''' </summary>
+    Private Sub TileMouseDown(ByVal Index As Short, ByVal type As HAPAD.TileTypes, ByVal height As HAPAD.TileHeights, _
+                              ByVal e As System.Windows.Forms.MouseEventArgs, ByVal placed As Boolean)
+        Dragging = True
+        Captured_Index = Index
+        mouseX = -e.X
+        mouseY = -e.Y
+        cTile(Index).BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Ends a drag: a placeable tile snaps onto its level and side; otherwise a new tile is cleared
+    ''' and a placed one goes back where it was.
+    ''' </summary>
+    Private Sub TileMouseUp(ByVal Index As Short, ByVal placed As Boolean)
+        Dim t As HAPAD = cTile(Index)
+        If t.Placeable = PBDragButton.PlacementConstants.InPlace Then
+            Dim side As PBDragButton.PanelLocations = PBDragButton.PanelLocations.Panel
+            If t.Left + t.Width \ 2 >= Insidepanel(0).Left + panelLeft Then side = PBDragButton.PanelLocations.Tile
+            SnapTileIntoPlace(Index, side)
+            If Not placed Then
+                If boolCatalogView Then
+                    runcatalog = True
+                    CatalogReader(Index, t.PartNumber, IIf(t.WithOnDoor, "42", "36"), False, False, False)
+                    runcatalog = False
+                    If Not t.Placed Then Exit Sub
+                End If
+                If t.GTable_Counter = 0 Then IncompleteOptions(Index)
+            End If
+            If t.Type = HAPAD.TileTypes.Glass_Clear Or t.Type = HAPAD.TileTypes.Glass_Frosted Or t.Type = HAPAD.TileTypes.PassThru Then
+                PlaceGlazeOpenBack(Index)
+            End If
+            AssignTilePartnumber(Index)
+            UpdatePadProperty(Index)
+            typeChanged = True
+        Else
+            CanNotPlace(Index)
+            If placed Then
+                t.Location = New Point(t.PlacedLeft, t.PlacedTop)
+                t.Placeable = PBDragButton.PlacementConstants.NotPlaceable
+            Else
+                ClearTile(Index)
+            End If
+        End If
+    End Sub
+
+    Private Sub CanNotPlace(ByVal Index As Integer)
+        cTile(Index).Placeable = PBDragButton.PlacementConstants.NotPlaceable
+        Status_Text_Icon("The tile can not be placed here.", Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Where the bottom of a tile dropped at its current place comes to rest: the nearest of the 15"
+    ''' lines above the bottom of panel 0, the frame tops and the tops of the tiles on that side.
+    ''' </summary>
+    Private Function SnapTop(ByVal Index As Integer, ByVal location As PBDragButton.PanelLocations) As Integer
+        Dim bottom As Integer = Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop
+        Dim seats As New List(Of Integer)
+        For k As Integer = 0 To 7
+            seats.Add(bottom - 30 * k)
+        Next
+        For i As Integer = 0 To 3
+            If Outsidepanel(i).Visible Then seats.Add(Outsidepanel(i).Top + panelTop)
+        Next
+        For i As Integer = 0 To 16
+            If i <> Index And cTile(i).Placed And cTile(i).PanelLocation = location And cTile(i).Parent Is Me Then seats.Add(cTile(i).Top)
+        Next
+        Dim tileBottom As Integer = cTile(Index).Top + cTile(Index).Height
+        Dim best As Integer = seats(0)
+        For Each s As Integer In seats
+            If Math.Abs(s - tileBottom) < Math.Abs(best - tileBottom) Then best = s
+        Next
+        Return best - cTile(Index).Height
+    End Function
+
+    ''' <summary>
+    ''' A tile fits where it lies within the frames of its side without covering another tile; a
+    ''' door or sliding door takes no tiles of the user's, only its add-on frames do. Glass and
+    ''' pass-thru tiles need the same room on the other side for their back piece.
+    ''' </summary>
+    Private Function CheckIf_OK_ToPlaceTile(ByVal Index As Integer, ByVal location As PBDragButton.PanelLocations) As Boolean
+        Dim t As HAPAD = cTile(Index)
+        Dim top As Integer = SnapTop(Index, location)
+        Dim bottom As Integer = top + t.Height
+        If top < Outsidepanel(cPanel(0).StackOnCount).Top + panelTop Then Return False
+        If bottom > Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop Then Return False
+        If cPanel(0).Type = cHAPanel.PanelTypes.PT_Door Or cPanel(0).Type = cHAPanel.PanelTypes.PT_Sliding Then
+            If bottom > Outsidepanel(0).Top + panelTop Then Return False
+        End If
+        Dim backToo As Boolean = t.Type = HAPAD.TileTypes.Glass_Clear Or t.Type = HAPAD.TileTypes.Glass_Frosted Or t.Type = HAPAD.TileTypes.PassThru
+        For i As Integer = 0 To 16
+            If i <> Index And cTile(i).Placed And cTile(i).Parent Is Me Then
+                If cTile(i).PanelLocation = location Or backToo Then
+                    ' The tile's own back piece moves with it.
+                    If Not (t.Placed And cTile(i).Top = t.PlacedTop And cTile(i).PanelLocation <> t.PanelLocation) Then
+                        If top < cTile(i).Top + cTile(i).Height And cTile(i).Top < bottom Then Return False
+                    End If
+                End If
+            End If
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Puts the tile on its side and level and records where it was placed.
+    ''' </summary>
+    Private Sub SnapTileIntoPlace(ByVal Index As Short, ByVal location As PBDragButton.PanelLocations)
+        Dim t As HAPAD = cTile(Index)
+        Dim pnl As Panel = IIf(location = PBDragButton.PanelLocations.Tile, Insidepanel(0), Outsidepanel(0))
+        t.Left = pnl.Left + panelLeft + TILEDRIFTALLOWANCE
+        t.Top = SnapTop(Index, location)
+        t.Level = CheckTileLevel(t.Top)
+        t.PanelLocation = location
+        ' The frame the tile stands on: 0 is the base frame, 1 to 3 the add-ons.
+        t.StackOnLevel = 0
+        For i As Integer = 1 To cPanel(0).StackOnCount
+            If t.Top + t.Height <= Outsidepanel(i - 1).Top + panelTop Then t.StackOnLevel = i
+        Next
+        t.Placed = True
+        t.Placeable = PBDragButton.PlacementConstants.NotPlaceable
+        t.PlacedLeft = t.Left
+        t.PlacedTop = t.Top
+        t.PlacedLevel = t.Level
+        t.PlacedLocation = location
+        t.Place_Type = t.Type
+        t.PartNumber = FindPartNumber_Tile(Index, t.HeightSTR, "xx")
+        AssignTilePartnumber(Index)
+        t.BringToFront()
+    End Sub
+
+    Private Sub ClearAllTiles()
+        For i As Integer = 0 To 16
+            cTile(i).Parent = Me
+            ClearTile(i)
+        Next
+        ElementPropertyGrid.SelectedObject = Nothing
+        typeChanged = True
+    End Sub
+
+    Private Sub pnlGroup_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlGroup.MouseMove
+        If Dragging Then
+            TileMouseMove(IntcurrentTile)
+        Else
+            Status_Text_Icon("", Nothing)
+        End If
     End Sub
 #End Region
 

@@ -331,5 +331,25 @@ Partial Public Class frmPanelBuilder
         End If
         Return 0
     End Function
+    Private Function Load_PTY(ByVal ptyFilePath As String) As Boolean
+        Return False
+    End Function
+
+    Private Sub Save_SIF(ByVal sifDir As String)
+    End Sub
+
+    Private Sub Save_MSB(ByVal msbFilePath As String)
+    End Sub
+
+    Private Sub SavePanelBMP(ByVal pathWithoutExtension As String)
+    End Sub
+
+    Private Function SaveAs() As Boolean
+        Return False
+    End Function
+
+    Private Function FindSegmentBar() As Integer
+        Return 0
+    End Function
 'no code below this line
 End Class

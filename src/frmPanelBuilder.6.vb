@@ -53,6 +53,10 @@ Partial Public Class frmPanelBuilder
     Return PanelTypeLoc & "|" & PanelF
   End Function
 
+  Private Function ColorTextLabelTop() As String
+    Return ""
+  End Function
+
   Private Function FindTileColorLabel(ByVal TilesColor As Color, ByVal Index As Integer) As String
     Dim tileColorName As String
     Dim i As Short
@@ -271,13 +275,19 @@ Partial Public Class frmPanelBuilder
     Me.Visible = False
     ShowPrintPreview(SelectedListIndex)
   End Sub
+
+  Private Sub DoPrintPreview()
+  End Sub
+
+  Private Sub DoPrint()
+  End Sub
 #End Region
 
 #Region "** private event sub **"
 
 #Region "  Catalog view  "
   '----------------------------- Catalog popup
-  Private Sub mnuCatalogView_Tile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuCatalogView_Tile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCatalogView_Tile.Click
     GetTileCatalogView()
 
   End Sub
@@ -299,6 +309,52 @@ Partial Public Class frmPanelBuilder
     PropertyWindowUpdtated(False)
     newProperty = False
   End Sub
+  ''' <summary>
+  ''' Runs the catalog reader for a frame (panels 0 to 3) or for the top trim, and shows the result
+  ''' on its option marker.
+  ''' </summary>
+  Private Sub CatalogView_Panel(ByVal Index As Integer, ByVal isFrame As Boolean, ByVal editOption As Boolean, ByVal isTopTrim As Boolean)
+    If Not cPanel(Index).Visible Then Exit Sub
+    runcatalog = True
+    Cancel = False
+    If isTopTrim Then
+      CatalogReader(0, cPanel(0).TopTrimPartNumber, "36", isFrame, editOption, True)
+      picTopTrimOption.BackColor = IIf(cPanel(0).TopTrimOptionComplete, Color.Green, Color.Red)
+    Else
+      CatalogReader(Index, cPanel(Index).PartNumber, "36", isFrame, editOption, False)
+      AssignPanelPartnumber(Index)
+    End If
+    runcatalog = False
+    typeChanged = True
+  End Sub
+
+  Private Sub picTopTrimOption_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picTopTrimOption.MouseDown
+    selectedPanelIndex = 0
+    EditTopcap = True
+    If e.Button = MouseButtons.Left Then
+      CatalogView_Panel(0, True, True, True)
+      UpdateToptrimProperty()
+    End If
+  End Sub
+
+  Private Sub picTopTrimOption_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles picTopTrimOption.MouseHover
+    Dim a As String = cPanel(0).TopTrimOption.PD & vbCr & vbCr
+    For level As Integer = 1 To cPanel(0).TopTrim_Gtable_Counter
+      For i As Integer = 1 To cPanel(0).TopTrimON_Level(level)
+        a = a & OptionsOnToolTip(cPanel(0).TopTrimON_Counter, cPanel(0).TopTrimOption.ONs(level, i), cPanel(0).TopTrimOption.ODs(level, i))
+      Next
+    Next
+    SetToolTips(sender, a, cPanel(0).TopTrimPartNumber, ToolTipIcon.Info)
+  End Sub
+
+  Private Sub mnuPassThruOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPassThruOption.Click
+    Dim oldSide As HAPAD.FabricTileSide = cTile(IntcurrentTile).FabricSide
+    Dim frm As New frmTileOption
+    frm.ShowDialog()
+    If oldSide <> cTile(IntcurrentTile).FabricSide Or passthruTileChanged Then ChangePassThruFabricOption()
+    passthruTileChanged = False
+    UpdatePadProperty(IntcurrentTile)
+  End Sub
 #End Region
 
 #Region "  Panel Frame  "
@@ -315,6 +371,353 @@ Partial Public Class frmPanelBuilder
 
   Private Sub outSideBeam_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles outSideBeam.MouseDown
     selectedPanelIndex = 0
+  End Sub
+
+  ''' <summary>
+  ''' Frame pictures of the palette: door, sliding doors, base frames with raceway (P) and
+  ''' open-footed base frames (O), each in its height.
+  ''' </summary>
+  Private Sub ExFrame_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_Door.MouseDown, _
+    Ex_Sliding50.MouseDown, Ex_Sliding65.MouseDown, Ex_Sliding80.MouseDown, _
+    Ex_BaseFrame_P_0.MouseDown, Ex_BaseFrame_P_1.MouseDown, Ex_BaseFrame_P_2.MouseDown, Ex_BaseFrame_P_3.MouseDown, _
+    Ex_BaseFrame_O_0.MouseDown, Ex_BaseFrame_O_1.MouseDown, Ex_BaseFrame_O_2.MouseDown, Ex_BaseFrame_O_3.MouseDown
+    If e.Button <> MouseButtons.Left Then Exit Sub
+    Dim pt As cHAPanel.PanelTypes
+    Dim ph As cHAPanel.PanelHeights
+    FrameOfPicture(CType(sender, PictureBox), pt, ph)
+    PlaceFrame(pt, ph)
+  End Sub
+
+  Private Sub ExFrame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_Door.MouseMove, _
+    Ex_Sliding50.MouseMove, Ex_Sliding65.MouseMove, Ex_Sliding80.MouseMove, _
+    Ex_BaseFrame_P_0.MouseMove, Ex_BaseFrame_P_1.MouseMove, Ex_BaseFrame_P_2.MouseMove, Ex_BaseFrame_P_3.MouseMove, _
+    Ex_BaseFrame_O_0.MouseMove, Ex_BaseFrame_O_1.MouseMove, Ex_BaseFrame_O_2.MouseMove, Ex_BaseFrame_O_3.MouseMove, _
+    Ex_StackingFrame_1.MouseMove, Ex_StackingFrame_2.MouseMove
+    Dim pt As cHAPanel.PanelTypes
+    Dim ph As cHAPanel.PanelHeights
+    FrameOfPicture(CType(sender, PictureBox), pt, ph)
+    Status_Text_Icon(ConvertPanelTypes_PT_STR(pt) & " " & ConvertPanelHeight_PH_STR(ph) & """H - click to place it.", Nothing)
+  End Sub
+
+  Private Sub ExFrame_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_Door.MouseLeave, _
+    Ex_Sliding50.MouseLeave, Ex_Sliding65.MouseLeave, Ex_Sliding80.MouseLeave, _
+    Ex_BaseFrame_P_0.MouseLeave, Ex_BaseFrame_P_1.MouseLeave, Ex_BaseFrame_P_2.MouseLeave, Ex_BaseFrame_P_3.MouseLeave, _
+    Ex_BaseFrame_O_0.MouseLeave, Ex_BaseFrame_O_1.MouseLeave, Ex_BaseFrame_O_2.MouseLeave, Ex_BaseFrame_O_3.MouseLeave, _
+    Ex_StackingFrame_1.MouseLeave, Ex_StackingFrame_2.MouseLeave
+    Status_Text_Icon("", Nothing)
+  End Sub
+
+  ''' <summary>
+  ''' The frame type and height a palette picture stands for. The base frame pictures 0 to 3 are
+  ''' 35, 42, 50 and 65 inches high.
+  ''' </summary>
+  Private Sub FrameOfPicture(ByVal pic As PictureBox, ByRef pt As cHAPanel.PanelTypes, ByRef ph As cHAPanel.PanelHeights)
+    Dim baseHeights() As cHAPanel.PanelHeights = {cHAPanel.PanelHeights.PH_35, cHAPanel.PanelHeights.PH_42, cHAPanel.PanelHeights.PH_50, cHAPanel.PanelHeights.PH_65}
+    If pic Is Ex_Door Then
+      pt = cHAPanel.PanelTypes.PT_Door
+      ph = cHAPanel.PanelHeights.PH_95
+    ElseIf pic Is Ex_Sliding50 Or pic Is Ex_Sliding65 Or pic Is Ex_Sliding80 Then
+      pt = cHAPanel.PanelTypes.PT_Sliding
+      ph = cmm.ConvertStrToInt(pic.Name.Substring(10))
+    ElseIf Array.IndexOf(Ex_AddFrame, pic) >= 0 Then
+      pt = cHAPanel.PanelTypes.PT_Stack
+      ph = IIf(pic Is Ex_StackingFrame_1, cHAPanel.PanelHeights.PH_15, cHAPanel.PanelHeights.PH_30)
+    Else
+      pt = IIf(Array.IndexOf(Ex_PBaseFrame, pic) >= 0, cHAPanel.PanelTypes.PT_Base, cHAPanel.PanelTypes.PT_OpenBase)
+      ph = baseHeights(cmm.ConvertStrToInt(pic.Tag.ToString))
+    End If
+  End Sub
+
+  ''' <summary>
+  ''' Places a new base frame inside and outside: the work area is cleared first, the frame gets its
+  ''' part number and options, and the Panel Options dialog follows.
+  ''' </summary>
+  Private Sub PlaceFrame(ByVal pt As cHAPanel.PanelTypes, ByVal ph As cHAPanel.PanelHeights)
+    ClearFrame()
+    With cPanel(0)
+      .Type = pt
+      .pHeight = ph
+      .Visible = True
+      If pt <> cHAPanel.PanelTypes.PT_Sliding Then .TopTrim = cHAPanel.TopTrims.S
+      .PartNumber = FindPartNumber_Panel(pt, ConvertPanelHeight_PH_STR(ph), "xx")
+    End With
+    ' Tile space is 5" less than the frame; 2 pixels an inch, on a fixed bottom line.
+    Dim h As Integer = (ph - 5) * 2
+    For Each pnl As Panel In New Panel() {Outsidepanel(0), Insidepanel(0)}
+      pnl.Top = pnl.Top + pnl.Height - h
+      pnl.Height = h
+      pnl.Visible = True
+    Next
+    OutsidePanel_raceway.Visible = (pt = cHAPanel.PanelTypes.PT_Base Or pt = cHAPanel.PanelTypes.PT_OpenBase)
+    InsidePanel_raceway.Visible = OutsidePanel_raceway.Visible
+    pnlLabel(0).Top = Outsidepanel(0).Top + (h - pnlLabel(0).Height) \ 2
+    pnlLabel(0).Visible = True
+    pnlType.Visible = True
+    lblDoorSwing.Visible = (pt = cHAPanel.PanelTypes.PT_Door Or pt = cHAPanel.PanelTypes.PT_Sliding)
+    FrameOptions(0)
+    ShowPanelOptions(True, pt)
+    If pt = cHAPanel.PanelTypes.PT_Door Then PlaceDoorTiles()
+    If pt = cHAPanel.PanelTypes.PT_Door Or pt = cHAPanel.PanelTypes.PT_Sliding Then SetDoorOptionLabel()
+    SetExFrameImage(0)
+    ShowPanelHeights()
+    AssignPanelPartnumber(0)
+    UpdateFrameProperty(0)
+    typeChanged = True
+  End Sub
+
+  ''' <summary>
+  ''' Options of a newly placed frame: from the catalog when Catalog View is on, else incomplete.
+  ''' </summary>
+  Private Sub FrameOptions(ByVal index As Integer)
+    If boolCatalogView Then CatalogView_Panel(index, True, False, False)
+    If cPanel(index).GTable_Counter = 0 Then IncompleteOptions(index, True)
+  End Sub
+
+  ''' <summary>
+  ''' A door carries two 45" tiles of the door tile type on each side; they go with the door.
+  ''' </summary>
+  Private Sub PlaceDoorTiles()
+    Dim bottom As Integer = Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop
+    For Each side As PanelLocations In New PanelLocations() {PanelLocations.Panel, PanelLocations.Tile}
+      For k As Integer = 1 To 2
+        Dim i As Short = FindAvailableTileIndex()
+        With cTile(i)
+          .Type = doorTile
+          .TileHeight = HAPAD.TileHeights.TH_45
+          .Top = bottom - k * .Height
+          SnapTileIntoPlace(i, side)
+          IncompleteOptions(i)
+          AssignTilePartnumber(i)
+          .Visible = True
+        End With
+      Next
+    Next
+  End Sub
+
+  Private Sub ExStackingFrame_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_StackingFrame_1.MouseDown, Ex_StackingFrame_2.MouseDown
+    If e.Button <> MouseButtons.Left Then Exit Sub
+    Dim pt As cHAPanel.PanelTypes
+    Dim ph As cHAPanel.PanelHeights
+    FrameOfPicture(CType(sender, PictureBox), pt, ph)
+    AddOn_Add(ph)
+  End Sub
+
+  ''' <summary>
+  ''' Stacks an add-on frame on the next of panels 1 to 3. The whole stack stays within 110".
+  ''' </summary>
+  Private Sub AddOn_Add(ByVal ph As cHAPanel.PanelHeights)
+    If Not cPanel(0).Visible Then
+      Status_Text_Icon("Place a panel frame first.", Nothing)
+      Exit Sub
+    End If
+    Dim n As Integer = cPanel(0).StackOnCount + 1
+    Stack_Ok = n <= 3 And CInt(cPanel(0).pHeightTotalSTR) + ph <= cHAPanel.PanelHeights.PH_110
+    If Not Stack_Ok Then
+      Status_Text_Icon("No more add-on frames fit on this panel.", Nothing)
+      Exit Sub
+    End If
+    With cPanel(n)
+      .Type = cHAPanel.PanelTypes.PT_Stack
+      .pHeight = ph
+      .Visible = True
+      .PartNumber = FindPartNumber_Panel(.Type, ConvertPanelHeight_PH_STR(ph), "xx")
+    End With
+    For Each pnl As Panel() In New Panel()() {Outsidepanel, Insidepanel}
+      pnl(n).Height = ph * 2
+      pnl(n).Top = pnl(n - 1).Top - pnl(n).Height
+      pnl(n).Visible = True
+    Next
+    pnlLabel(n).Top = Outsidepanel(n).Top + (Outsidepanel(n).Height - pnlLabel(n).Height) \ 2
+    pnlLabel(n).Visible = True
+    FrameOptions(n)
+    AssignPanelPartnumber(n)
+    SetTopCap(False)
+    ShowPanelHeights()
+    typeChanged = True
+  End Sub
+
+  ''' <summary>
+  ''' Takes add-on frame n off together with the tiles that sit on it.
+  ''' </summary>
+  Private Sub AddOn_Remove(ByVal n As Integer)
+    If n < 1 Then Exit Sub
+    For i As Integer = 0 To 16
+      If cTile(i).Placed And cTile(i).StackOnLevel >= n And cTile(i).Parent Is Me Then
+        If cTile(i).FabricTileIndex >= 0 Then ClearTile(cTile(i).FabricTileIndex)
+        ClearTile(i)
+      End If
+    Next
+    CheckForStrays()
+    cPanel(n) = New cHAPanel
+    Outsidepanel(n).Visible = False
+    Insidepanel(n).Visible = False
+    pnlLabel(n).Visible = False
+    SetTopCap(False)
+    ShowPanelHeights()
+    typeChanged = True
+  End Sub
+
+  Private Sub RemoveAllAddOns()
+    For n As Integer = cPanel(0).StackOnCount To 1 Step -1
+      AddOn_Remove(n)
+    Next
+  End Sub
+
+  ''' <summary>
+  ''' Empties the work area for a new panel type.
+  ''' </summary>
+  Private Sub ClearFrame()
+    ClearAllTiles()
+    For i As Integer = 0 To 3
+      cPanel(i) = New cHAPanel
+      If i > 0 Then
+        Outsidepanel(i).Visible = False
+        Insidepanel(i).Visible = False
+        pnlLabel(i).Visible = False
+      End If
+    Next
+    pnlType.Visible = False
+    pnlTopTrim.Visible = False
+    OutSideTopcap.Visible = False
+    InsideTopcap.Visible = False
+    lblDoorSwing.Text = ""
+    ShowPanelHeights()
+    strsifTag3 = ""
+    Array.Clear(Text_Note, 0, Text_Note.Length)
+    cboTypes.Text = ""
+    txtPanelTypeDescription.Text = ""
+    FileOpened = ""
+    PanelPropertyGrid.SelectedObject = Nothing
+    ElementPropertyGrid.SelectedObject = Nothing
+    ToptrimPropertyGrid.SelectedObject = Nothing
+    typeChanged = False
+  End Sub
+
+  ''' <summary>
+  ''' Base, add-on and total heights and the number of add-ons of the current stack.
+  ''' </summary>
+  Private Sub ShowPanelHeights()
+    lblBaseHeight.Text = cPanel(0).pHeightSTR
+    lblAddOnHeight.Text = cPanel(0).Find_TotalHeight_StackOnsSTR
+    lblTotalHeight.Text = cPanel(0).pHeightTotalSTR
+    lblNumberOfAddOn.Text = "(" & cPanel(0).StackOnCount & ")"
+    lblStackingFrameNumber1.Text = "0"
+    lblStackingFrameNumber2.Text = "0"
+    For i As Integer = 1 To cPanel(0).StackOnCount
+      Dim lbl As Label = lblAddOnNumber(IIf(cPanel(i).pHeight = cHAPanel.PanelHeights.PH_15, 0, 1))
+      lbl.Text = CStr(CInt(lbl.Text) + 1)
+    Next
+  End Sub
+
+  ''' <summary>
+  ''' Draws the top cap above the top frame when the top trim is standard, or takes it away. A new
+  ''' top cap gets its options (incomplete until the catalog fills them).
+  ''' </summary>
+  Private Sub SetTopCap(ByVal isNewType As Boolean)
+    Dim top As Integer = Outsidepanel(cPanel(0).StackOnCount).Top
+    Dim hasCap As Boolean = cPanel(0).Visible And cPanel(0).TopTrim = cHAPanel.TopTrims.S
+    OutSideTopcap.Top = top - OutSideTopcap.Height
+    InsideTopcap.Top = top - InsideTopcap.Height
+    OutSideTopcap.Visible = hasCap
+    InsideTopcap.Visible = hasCap
+    pnlTopTrim.Top = top - OutSideTopcap.Height - pnlTopTrim.Height
+    pnlTopTrim.Visible = cPanel(0).Visible
+    lblTopTrim.Text = ConvertToptrim_Str(cPanel(0).TopTrim)
+    picTopTrimOption.Visible = hasCap
+    If hasCap Then
+      If isNewType Or cPanel(0).TopTrim_Gtable_Counter = 0 Then
+        If boolCatalogView Then CatalogView_Panel(0, True, False, True)
+        If cPanel(0).TopTrim_Gtable_Counter = 0 Then IncompleteOptions(0, True, True)
+      End If
+      picTopTrimOption.BackColor = IIf(cPanel(0).TopTrimOptionComplete, Color.Green, Color.Red)
+    Else
+      cPanel(0).TopTrimON_Counter = 0
+      cPanel(0).TopTrim_Gtable_Counter = 0
+      cPanel(0).TopTrimOptions = ""
+      cPanel(0).TopTrimOptionComplete = False
+    End If
+  End Sub
+
+  ''' <summary>
+  ''' Door swing and hardware (R/L, K/V), or the sliding side, on the label under the door.
+  ''' </summary>
+  Private Sub SetDoorOptionLabel()
+    With cPanel(0)
+      If .Type = cHAPanel.PanelTypes.PT_Door Then
+        lblDoorSwing.Text = IIf(.DoorSwingRight, "R", "L")
+        ToolTip.SetToolTip(lblDoorSwing, IIf(.DoorSwingRight, "Right swing, ", "Left swing, ") & IIf(.DoorKnob, "knob", "lever"))
+      ElseIf .Type = cHAPanel.PanelTypes.PT_Sliding Then
+        lblDoorSwing.Text = IIf(.pDoorSlidingSide = cHAPanel.SlidingDoorSlidingSide.Left, "L", "R")
+        ToolTip.SetToolTip(lblDoorSwing, IIf(.pDoorSlidingSide = cHAPanel.SlidingDoorSlidingSide.Left, "Left sliding, ", "Right sliding, ") & ConvertPanelWidth_PW_STR(.MountingKitWidth) & """W panel")
+      Else
+        lblDoorSwing.Text = ""
+      End If
+    End With
+  End Sub
+
+  ''' <summary>
+  ''' The frame picture of panel i: open-footed frames show the open base, the others the frame.
+  ''' </summary>
+  Private Sub SetExFrameImage(ByVal i As Integer)
+    Dim img As Image = IIf(cPanel(i).Type = cHAPanel.PanelTypes.PT_OpenBase, My.Resources.openbase, My.Resources.PanelFrame)
+    Outsidepanel(i).BackgroundImage = img
+    Insidepanel(i).BackgroundImage = img
+    If i = 0 Then SetDoorOptionLabel()
+  End Sub
+
+  Private Sub lblDoorSwing_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblDoorSwing.MouseHover
+    Status_Text_Icon(ToolTip.GetToolTip(lblDoorSwing), Nothing)
+  End Sub
+
+  Private Sub lblDoorSwing_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblDoorSwing.MouseLeave
+    Status_Text_Icon("", Nothing)
+  End Sub
+
+  ''' <summary>
+  ''' Clicks on the frame area or the top cap select panel 0, or the top cap, for the popup menu and
+  ''' the property page.
+  ''' </summary>
+  Private Sub pnlDesign_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlDesign.MouseDown, optionPage.MouseDown
+    selectedPanelIndex = 0
+    EditTopcap = False
+  End Sub
+
+  Private Sub pnlTopTrim_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlTopTrim.MouseDown, lblTopTrim.MouseDown, lblTopTrimText.MouseDown
+    selectedPanelIndex = 0
+    EditTopcap = cPanel(0).TopTrim = cHAPanel.TopTrims.S
+    If EditTopcap And e.Button = MouseButtons.Left Then UpdateToptrimProperty()
+  End Sub
+
+  Private Sub lblTopTrim_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblTopTrim.MouseLeave
+    Status_Text_Icon("", Nothing)
+  End Sub
+
+  Private Sub optionPage_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles optionPage.MouseHover
+    Status_Text_Icon("Click a frame to place it.", Nothing)
+  End Sub
+
+  Private Sub pnlDesign_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlDesign.Paint
+    If Not cPanel(0).Visible Then
+      TextRenderer.DrawText(e.Graphics, "Choose a panel frame from the palette.", Me.Font, New Point(10, 10), SystemColors.GrayText)
+    End If
+  End Sub
+
+  Private Sub mnuCPanel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCPanel.Click, mnuPanelOptions.Click
+    If Not cPanel(0).Visible Then Exit Sub
+    ShowPanelOptions(False, cPanel(0).Type)
+    If Cancel Then Exit Sub
+    If cPanel(0).Type = cHAPanel.PanelTypes.PT_Door And doorTileChanged Then
+      For i As Integer = 0 To 16
+        If cTile(i).Placed And cTile(i).WithOnDoor Then
+          cTile(i).Type = doorTile
+          cTile(i).PartNumber = FindPartNumber_Tile(i, cTile(i).HeightSTR, "xx")
+          AssignTilePartnumber(i)
+        End If
+      Next
+    End If
+    SetExFrameImage(0)
+    UpdateFrameProperty(0)
+    typeChanged = True
   End Sub
 #End Region
 
@@ -420,19 +823,19 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
 #End Region
 
 #Region " Menu option "
-  Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClose.Click
     Me.Close()
   End Sub
 
-  Private Sub mnuNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNew.Click
     Menu_Click("New")
   End Sub
 
-  Private Sub mnuGraphic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuGraphic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGraphic.Click
     Menu_Click("Graph")
   End Sub
 
-  Private Sub mnuPN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuPN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPN.Click
     Menu_Click("PN")
   End Sub
 
@@ -499,32 +902,32 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
 
   End Sub
 
-  Private Sub mnuPath_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub mnuPath_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPath.Click
     cmm.ShowProjectPath(strTheProjectPath)
   End Sub
 
-  Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click
     Menu_Click("OnTop")
   End Sub
 
-  Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
     Menu_Click("Help")
   End Sub
 
-  Private Sub mnuStatusbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuStatusbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStatusbar.Click
     Menu_Click("StatusBar")
   End Sub
 
-  Private Sub mnuShowTip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuShowTip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowTip.Click
     boolViewTips = Not boolViewTips
     ShowTips()
   End Sub
 
-  Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag5SideLevel.Click
     sifOption_Color(False)
   End Sub
 
-  Private Sub mnuSIFTag1Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuSIFTag1Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag5Color.Click
     sifOption_Color(True)
   End Sub
 
@@ -536,7 +939,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
     My.Settings.Save()
   End Sub
 
-  Private Sub mnuSIFTAG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuSIFTAG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTAG3.Click
     ' TopMost is dropped so the input box is not hidden behind the form, then restored from the
     ' user's setting.
     Me.TopMost = False
@@ -552,15 +955,15 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
   End Sub
 
   '----------------------context menu item--------------------------
-  Private Sub mnuRemoveTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveTop.Click
+  Private Sub mnuRemoveTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveTop.Click, mnuRemoveTop.Click
     AddOn_Remove(cPanel(0).StackOnCount) 'remove topcap
   End Sub
 
-  Private Sub mnuRemoveAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveAll.Click
+  Private Sub mnuRemoveAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCRemoveAll.Click, mnuRemoveAll.Click
     RemoveAllAddOns()
   End Sub
 
-  Private Sub mnuClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClearAll.Click
     If CheckIfTilesPlaced() Then
       ClearAllTiles()
     End If
@@ -573,7 +976,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
   End Sub
 
   '-----------
-  Private Sub mnuProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCProperties.Click
+  Private Sub mnuProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCProperties.Click, mnuProperties.Click
     If EditTopcap Then
       UpdateToptrimProperty()
     Else
@@ -581,7 +984,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
     End If
   End Sub
 
-  Private Sub mnuDeleteTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuDeleteTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteTile.Click
     ' The insert fabric tile goes with its host tile; it is reparented to the form before it is
     ' cleared.
     If cTile(IntcurrentTile).FabricTileIndex >= 0 Then
@@ -596,7 +999,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
     UpdatePadProperty(IntcurrentTile)
   End Sub
 
-  Private Sub mnuInputSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuInputSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInput.Click
     UseSpecialName = True
     Dim frm As New frmInput
     frm.ShowDialog()
@@ -606,7 +1009,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
 
 #Region " Matching option - Matching in panel TabG_5 "
 
-  Private Sub mnuMatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub mnuMatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMatch.Click
     MatchInside2Outside()
   End Sub
 

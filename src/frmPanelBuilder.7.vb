@@ -68,7 +68,59 @@ Partial Public Class frmPanelBuilder
 
     End Sub
 
-    Private Sub mnuTileToDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' A tile shows its part number or its type name, as the Part Number view says, and its option
+    ''' marker is green when its options are complete and red when not.
+    ''' </summary>
+    Private Sub AssignTilePartnumber(ByVal Index As Integer)
+        With cTile(Index)
+            If boolViewPartNumber And .PartNumber <> "" Then
+                .Caption = .PartNumber
+            Else
+                .Caption = .TypeSTR
+            End If
+            .picOption.BackColor = IIf(.Complete, Color.Green, Color.Red)
+            .Invalidate()
+        End With
+    End Sub
+
+    Private Sub AssignPanelPartnumber(ByVal Index As Integer)
+        With cPanel(Index)
+            If boolViewPartNumber Then
+                lblpanelout(Index).Text = .PartNumber
+            Else
+                lblpanelout(Index).Text = ConvertPanelTypes_PT_STR(.Type)
+            End If
+            outsidePic(Index).BackColor = IIf(.Complete, Color.Green, Color.Red)
+        End With
+    End Sub
+
+    Private Sub AssignAllPartNumber()
+        For i As Integer = 0 To 16
+            If cTile(i).Placed Then AssignTilePartnumber(i)
+        Next
+        For i As Integer = 0 To 3
+            If cPanel(i).Visible Then AssignPanelPartnumber(i)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Placed tiles show the surface picture when the Graphic view is on; back pieces never do.
+    ''' </summary>
+    Private Sub AssignAllTileImage()
+        For i As Integer = 0 To 16
+            With cTile(i)
+                If .Placed And boolViewImgOnTile And .Type <> HAPAD.TileTypes.Glass_Clear_Bk _
+                   And .Type <> HAPAD.TileTypes.Glass_Frosted_Bk And .Type <> HAPAD.TileTypes.passThru_Bk Then
+                    .Picture = My.Resources.Surface
+                Else
+                    .Picture = Nothing
+                End If
+            End With
+        Next
+    End Sub
+
+    Private Sub mnuTileToDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuTileToDefault.Click
         ' Copies the default fabric colour onto the current tile, together with its matching ACAD
         ' colour, and marks the panel type as changed.
         cTile(IntcurrentTile).ButtonColor = picStatusBarColor.BackColor
@@ -76,7 +128,7 @@ Partial Public Class frmPanelBuilder
         typeChanged = True
     End Sub
 
-    Private Sub mnuDefaultToTile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuDefaultToTile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuDefaultToTile.Click
         ' Copies the current tile colour back to the default colour and stores it in the settings.
         picStatusBarColor.BackColor = cTile(IntcurrentTile).ButtonColor
         My.Settings.FabricColor = picStatusBarColor.BackColor
@@ -149,7 +201,7 @@ Partial Public Class frmPanelBuilder
         TopMost = boolAlwaysOnTop
     End Sub
 
-    Private Sub mnuPopupTile_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub mnuPopupTile_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mnuPopupTile.Opening
         'Allows the option popup to be display only when the tile is an option tile.
         'The local IntcurrentTile is needed becasue the OptionTile will pass a new current tile without having 
         'extra code to handle the change of mouse coordinations.
@@ -180,24 +232,24 @@ Partial Public Class frmPanelBuilder
         End If
     End Sub
 
-    Private Sub mnuEditColor_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuEditColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEditColor.Click
         EditTileColor(cTile(IntcurrentTile).ButtonColor, True)
     End Sub
 
-    Private Sub picStatusBarColor_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picStatusBarColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picStatusBarColor.Click
         EditTileColor(picStatusBarColor.BackColor, False)
         ' The setting is saved even when the picker was cancelled. In that case it stores the
         ' unchanged colour.
         My.Settings.FabricColor = picStatusBarColor.BackColor
         My.Settings.Save()
     End Sub
-    Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
         SaveFiles()
     End Sub
-    Private Sub mnuSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveAs.Click
         SaveAs()
     End Sub
-    Private Sub mnuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpen.Click
         Menu_Click("Open")
     End Sub
 #End Region
@@ -214,6 +266,16 @@ Partial Public Class frmPanelBuilder
     Private Sub lstTypesList_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstTypesList.DoubleClick
         OpenPanelTypeSelected()
     End Sub
+    Private Sub OpenPanelTypeSelected()
+    End Sub
+
+    Private Function IsFileOpened(ByVal fileName As String) As Boolean
+        Return False
+    End Function
+
+    Private Sub PicturePanelType()
+    End Sub
+
     ''' <summary>
     ''' Returns how many items are selected, not an index. SelectedTypes is sized to the whole list
     ''' and keeps each selected name at its list position, leaving other slots empty. An empty list
@@ -231,11 +293,11 @@ Partial Public Class frmPanelBuilder
         Next
         Return LastSelectedIndex
     End Function
-    Private Sub mnuPrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuPrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPrintPreview.Click
         'Show Preview Window
         DoPrintPreview()
     End Sub
-    Private Sub mnuPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPrint.Click
         DoPrint()
     End Sub
 
@@ -471,6 +533,9 @@ Partial Public Class frmPanelBuilder
         PropertyWindowUpdtated(True)
         typeChanged = True
     End Sub
+    Private Sub ChangePassThruFabricOption()
+    End Sub
+
     Private Sub GetTileCatalogView()
         ' The catalog height is "36" unless the tile sits on a door, where "42" is used. A tile
         ' with a positive TileON_Counter asks the catalog reader for its stacked view.
