@@ -306,7 +306,7 @@ Partial Public Class frmPanelBuilder
         iWidth = CInt(sizeText.Width)
         iHeight = CInt(sizeText.Height)
 
-        Dim textFlags As TextFormatFlags = TextFormatFlags.Default
+        Dim textFlags As TextFormatFlags = TextFormatFlags.SingleLine Or TextFormatFlags.NoClipping
         TextRenderer.DrawText(e.Graphics, cTile(index).Caption, Me.Font, _
             New Rectangle((cTile(index).Width - iWidth) / 2, _
                           (cTile(index).Height - iHeight) / 2, iWidth, iHeight), _
@@ -512,7 +512,7 @@ Partial Public Class frmPanelBuilder
     ''' <summary>
     ''' A tile fits where it lies within the frames of its side without covering another tile; a
     ''' door or sliding door takes no tiles of the user's, only its add-on frames do. Glass and
-    ''' pass-thru tiles need the same room on the other side for their back piece.
+    ''' pass-thru tiles go outside and need the same room inside for their back piece.
     ''' </summary>
     Private Function CheckIf_OK_ToPlaceTile(ByVal Index As Integer, ByVal location As PBDragButton.PanelLocations) As Boolean
         Dim t As HAPAD = cTile(Index)
@@ -524,6 +524,8 @@ Partial Public Class frmPanelBuilder
             If bottom > Outsidepanel(0).Top + panelTop Then Return False
         End If
         Dim backToo As Boolean = t.Type = HAPAD.TileTypes.Glass_Clear Or t.Type = HAPAD.TileTypes.Glass_Frosted Or t.Type = HAPAD.TileTypes.PassThru
+        ' Their back piece always goes inside, so they go outside.
+        If backToo And location = PBDragButton.PanelLocations.Tile Then Return False
         For i As Integer = 0 To 16
             If i <> Index And cTile(i).Placed And cTile(i).Parent Is Me Then
                 If cTile(i).PanelLocation = location Or backToo Then
@@ -544,7 +546,12 @@ Partial Public Class frmPanelBuilder
         Dim t As HAPAD = cTile(Index)
         Dim pnl As Panel = IIf(location = PBDragButton.PanelLocations.Tile, Insidepanel(0), Outsidepanel(0))
         t.Left = pnl.Left + panelLeft + TILEDRIFTALLOWANCE
-        t.Top = SnapTop(Index, location)
+        If t.Type = HAPAD.TileTypes.Glass_Clear_Bk Or t.Type = HAPAD.TileTypes.Glass_Frosted_Bk Or t.Type = HAPAD.TileTypes.passThru_Bk Then
+            ' A back piece stands behind its front tile, on the level copied from it.
+            t.Top = Tile_Level1 - 30 * (t.Level - 1)
+        Else
+            t.Top = SnapTop(Index, location)
+        End If
         t.Level = CheckTileLevel(t.Top)
         t.PanelLocation = location
         ' The frame the tile stands on: 0 is the base frame, 1 to 3 the add-ons.

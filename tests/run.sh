@@ -2,7 +2,7 @@
 # Builds the solution and runs the xunit tests under Mono and Xvfb; ends with "N passed, N failed".
 set -u
 cd "$(dirname "$0")/.."
-dotnet build OBNOVO.slnx -v q -nologo || exit 1
+dotnet build OBNOVO.slnx -v q -nologo -clp:ErrorsOnly || exit 1
 out=tests/OBNOVO.Tests/bin/Debug/net48
 run=$(mktemp -d)
 export XDG_DATA_HOME="$run/data" MONO_IOMAP=all

@@ -1,0 +1,124 @@
+Imports OBNOVO
+Imports DragButton.PBDragButton
+
+Public Class TileTests
+
+    Private Function NewFormWithFrame(ByVal pic As Func(Of frmPanelBuilder, PictureBox)) As frmPanelBuilder
+        Dim f = NewMainForm()
+        WithDialogs(Sub() Invoke(f, "ExFrame_MouseDown", pic(f), Left()), Sub(d) Click(d, "OK"))
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Drags a tile picture of the palette so that the tile's top left comes to (x, y) of the form,
+    ''' and drops it there. Returns the tile's index.
+    ''' </summary>
+    Private Function DragTile(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal x As Integer, ByVal y As Integer) As Integer
+        Invoke(f, "ExTile_MouseDown", pic, Left())
+        Dim i As Integer = IntcurrentTile
+        Cursor.Position = f.PointToScreen(New Point(x + 3, y + 3))
+        ' Each move judges the place the tile had before it; a drag is many moves.
+        For k As Integer = 1 To 3
+            Invoke(f, "ExTile_MouseMove", pic, Left())
+        Next
+        Invoke(f, "ExTile_MouseUp", pic, Left())
+        Return i
+    End Function
+
+    <Fact>
+    Public Sub J4_TilesSnapToTheirLevelWithPartNumbersAndGlassGetsItsBack()
+        Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
+        Try
+            Dim a = DragTile(f, f.Ex_Tackable1, outsidePanelLeft + 2, Tile_Level1 + 2)
+            Assert.True(cTile(a).Placed)
+            Assert.Equal(1, cTile(a).Level)
+            Assert.Equal(PanelLocations.Panel, cTile(a).PanelLocation)
+            Assert.Equal("HRVT15xxT", cTile(a).PartNumber)
+            Assert.Equal("HRVT15xxT", cTile(a).Caption)
+            Dim g = DragTile(f, f.Ex_ClearGlass2, outsidePanelLeft - 1, Tile_Level3 - 3)
+            Assert.True(cTile(g).Placed)
+            Assert.Equal(3, cTile(g).Level)
+            Assert.Equal(PanelLocations.Panel, cTile(g).PanelLocation)
+            Assert.Equal("HRVT30xxG", cTile(g).PartNumber)
+            Dim back = cTile.Single(Function(t) t.Placed And t.Type = HAPAD.TileTypes.Glass_Clear_Bk)
+            Assert.Equal(PanelLocations.Tile, back.PanelLocation)
+            Assert.Equal(cTile(g).Top, back.Top)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J4_TilesOffThePanelsOrOnATakenPlaceAreRefused()
+        Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_0)
+        Try
+            Dim a = DragTile(f, f.Ex_Plains2, outsidePanelLeft, Tile_Level2)
+            Assert.True(cTile(a).Placed)
+            Dim b = DragTile(f, f.Ex_Plains1, outsidePanelLeft, Tile_Level1)
+            Assert.False(cTile(b).Placed)
+            Dim c = DragTile(f, f.Ex_Plains1, outsidePanelLeft, Tile_Level3)
+            Assert.False(cTile(c).Placed)
+            Dim d = DragTile(f, f.Ex_Plains1, 5, 5)
+            Assert.False(cTile(d).Placed)
+            Dim g = DragTile(f, f.Ex_ClearGlass1, insidePanelLeft, Tile_Level2)
+            Assert.False(cTile(g).Placed)
+            Assert.Equal(1, cTile.Count(Function(t) t.Placed))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J4_DeleteAndClearAllTakeTilesOff()
+        Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
+        Try
+            Dim a = DragTile(f, f.Ex_FrostedGlass1, outsidePanelLeft, Tile_Level1)
+            DragTile(f, f.Ex_Markerboard1, insidePanelLeft, Tile_Level4)
+            Assert.Equal(3, cTile.Count(Function(t) t.Placed))
+            IntcurrentTile = a
+            f.mnuDeleteTile.PerformClick()
+            Assert.Equal(1, cTile.Count(Function(t) t.Placed))
+            f.mnuClearAll.PerformClick()
+            Assert.Equal(0, cTile.Count(Function(t) t.Placed))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J5_MatchCopiesTheOutsideTilesInside()
+        Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
+        Try
+            DragTile(f, f.Ex_Tackable2, outsidePanelLeft, Tile_Level2)
+            DragTile(f, f.Ex_Markerboard1, outsidePanelLeft, Tile_Level3)
+            DragTile(f, f.Ex_Plains1, insidePanelLeft, Tile_Level1)
+            f.mnuMatch.PerformClick()
+            Dim inside = cTile.Where(Function(t) t.Placed And t.PanelLocation = PanelLocations.Tile).OrderBy(Function(t) t.Level).ToList()
+            Assert.Equal(2, inside.Count)
+            Assert.Equal(HAPAD.TileTypes.Tackable, inside(0).Type)
+            Assert.Equal(2, inside(0).Level)
+            Assert.Equal(HAPAD.TileTypes.Markerboard, inside(1).Type)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J9_SpecialTileTakesItsNumberThroughTheInputDialog()
+        Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
+        Try
+            Dim s = DragTile(f, f.Ex_Special1, outsidePanelLeft, Tile_Level1)
+            IntcurrentTile = s
+            WithDialogs(Sub() f.mnuInput.PerformClick(),
+                        Sub(d)
+                            CType(d, frmInput).txtInput.Text = "ab12"
+                            Click(d, "OK")
+                        End Sub)
+            Assert.Equal("AB12", cTile(s).SpecialPartNumber)
+            Assert.Equal("HRVT15xxAB12", cTile(s).PartNumber)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+End Class
