@@ -439,6 +439,7 @@ Partial Public Class frmPanelBuilder
                               ByVal e As System.Windows.Forms.MouseEventArgs, ByVal placed As Boolean)
         Dragging = True
         Captured_Index = Index
+        If placed Then cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
         mouseX = -e.X
         mouseY = -e.Y
         cTile(Index).BringToFront()
@@ -464,7 +465,14 @@ Partial Public Class frmPanelBuilder
                 If t.GTable_Counter = 0 Then IncompleteOptions(Index)
             End If
             If t.Type = HAPAD.TileTypes.Glass_Clear Or t.Type = HAPAD.TileTypes.Glass_Frosted Or t.Type = HAPAD.TileTypes.PassThru Then
-                PlaceGlazeOpenBack(Index)
+                ' A moved tile leaves its old back piece behind as a stray; one that stayed keeps it.
+                CheckForStrays()
+                Dim hasBack As Boolean = False
+                For i As Integer = 0 To 16
+                    If cTile(i).Placed And cTile(i).Top = t.Top And (cTile(i).Type = HAPAD.TileTypes.Glass_Clear_Bk Or _
+                        cTile(i).Type = HAPAD.TileTypes.Glass_Frosted_Bk Or cTile(i).Type = HAPAD.TileTypes.passThru_Bk) Then hasBack = True
+                Next
+                If Not hasBack Then PlaceGlazeOpenBack(Index)
             End If
             AssignTilePartnumber(Index)
             UpdatePadProperty(Index)

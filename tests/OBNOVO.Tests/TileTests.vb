@@ -86,6 +86,30 @@ Public Class TileTests
     End Sub
 
     <Fact>
+    Public Sub J4_APlacedTileDraggedAgainMovesWithItsBackPiece()
+        Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
+        Try
+            Dim g = DragTile(f, f.Ex_FrostedGlass2, outsidePanelLeft, Tile_Level2)
+            Dim e As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+            Invoke(f, "cTile_MouseDown", cTile(g), e)
+            Cursor.Position = f.PointToScreen(New Point(outsidePanelLeft + 3, Tile_Level4 + 3))
+            For k As Integer = 1 To 3
+                Invoke(f, "cTile_MouseMove", cTile(g), e)
+            Next
+            Invoke(f, "cTile_MouseUp", cTile(g), e)
+            Assert.Equal(4, cTile(g).Level)
+            Dim backs = cTile.Where(Function(t) t.Placed And t.Type = HAPAD.TileTypes.Glass_Frosted_Bk).ToList()
+            Assert.Equal(1, backs.Count)
+            Assert.Equal(cTile(g).Top, backs(0).Top)
+            Invoke(f, "cTile_MouseDown", cTile(g), e)
+            Invoke(f, "cTile_MouseUp", cTile(g), e)
+            Assert.Equal(2, cTile.Count(Function(t) t.Placed))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J5_MatchCopiesTheOutsideTilesInside()
         Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
         Try
