@@ -39,6 +39,12 @@ Partial Public Class frmPanelBuilder
         Ex_PBaseFrame = New PictureBox() {Ex_BaseFrame_P_0, Ex_BaseFrame_P_1, Ex_BaseFrame_P_2, Ex_BaseFrame_P_3}
         Ex_AddFrame = New PictureBox() {Ex_StackingFrame_1, Ex_StackingFrame_2}
         lblAddOnNumber = New Label() {lblStackingFrameNumber1, lblStackingFrameNumber2}
+        For Each pic As PictureBox In TilePictures()
+            AddHandler pic.MouseDown, AddressOf ExTile_MouseDown
+            AddHandler pic.MouseMove, AddressOf ExTile_MouseMove
+            AddHandler pic.MouseUp, AddressOf ExTile_MouseUp
+            AddHandler pic.MouseLeave, AddressOf ExTile_MouseLeave
+        Next
         ReDim Text_Note(2)
         ReDim intTileInside(8), intTileOutside(8), boolFoundInside(8), boolFoundOutside(8)
         ReDim SegmentIndex(3)

@@ -314,21 +314,22 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Tile pictures of the palette. The Tag of a picture is its place on the page, which is also
-    ''' its height: 1 to 5 are 15, 30, 37, 45 and 60 inches.
+    ''' Tile pictures of the palette; Load joins them to the ExTile_ handlers. The Tag of a picture is
+    ''' its place on the page, which is also its height: 1 to 5 are 15, 30, 37, 45 and 60 inches.
     ''' </summary>
-    Private Sub ExTile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-        Ex_Tackable1.MouseDown, Ex_Tackable2.MouseDown, Ex_Tackable3.MouseDown, Ex_Tackable4.MouseDown, Ex_Tackable5.MouseDown, _
-        Ex_TackableLow1.MouseDown, Ex_TackableLow2.MouseDown, Ex_TackableLow3.MouseDown, Ex_TackableLow4.MouseDown, Ex_TackableLow5.MouseDown, _
-        Ex_PowerData1.MouseDown, Ex_PowerData2.MouseDown, Ex_PowerData3.MouseDown, Ex_PowerData4.MouseDown, Ex_PowerData5.MouseDown, _
-        Ex_PowerDataLow1.MouseDown, Ex_PowerDataLow2.MouseDown, Ex_PowerDataLow3.MouseDown, Ex_PowerDataLow4.MouseDown, Ex_PowerDataLow5.MouseDown, _
-        Ex_Special1.MouseDown, Ex_Special2.MouseDown, Ex_Special3.MouseDown, Ex_Special4.MouseDown, Ex_Special5.MouseDown, _
-        Ex_Plains1.MouseDown, Ex_Plains2.MouseDown, Ex_Markerboard1.MouseDown, Ex_Markerboard2.MouseDown, _
-        Ex_ClearGlass1.MouseDown, Ex_ClearGlass2.MouseDown, Ex_FrostedGlass1.MouseDown, Ex_FrostedGlass2.MouseDown, _
-        Ex_PassThru2.MouseDown, Ex_Slotted1.MouseDown, Ex_SecureFit1.MouseDown, _
-        ex_Painted1.MouseDown, ex_Painted2.MouseDown, ex_Painted3.MouseDown, _
-        ex_hardSurface1.MouseDown, ex_hardSurface2.MouseDown, ex_hardSurface3.MouseDown, _
-        Ex_Custom1.MouseDown, Ex_Custom2.MouseDown, Ex_Custom3.MouseDown
+    Private Function TilePictures() As PictureBox()
+        Return New PictureBox() {Ex_Tackable1, Ex_Tackable2, Ex_Tackable3, Ex_Tackable4, Ex_Tackable5, _
+            Ex_TackableLow1, Ex_TackableLow2, Ex_TackableLow3, Ex_TackableLow4, Ex_TackableLow5, _
+            Ex_PowerData1, Ex_PowerData2, Ex_PowerData3, Ex_PowerData4, Ex_PowerData5, _
+            Ex_PowerDataLow1, Ex_PowerDataLow2, Ex_PowerDataLow3, Ex_PowerDataLow4, Ex_PowerDataLow5, _
+            Ex_Special1, Ex_Special2, Ex_Special3, Ex_Special4, Ex_Special5, _
+            Ex_Plains1, Ex_Plains2, Ex_Markerboard1, Ex_Markerboard2, _
+            Ex_ClearGlass1, Ex_ClearGlass2, Ex_FrostedGlass1, Ex_FrostedGlass2, _
+            Ex_PassThru2, Ex_Slotted1, Ex_SecureFit1, ex_Painted1, ex_Painted2, ex_Painted3, _
+            ex_hardSurface1, ex_hardSurface2, ex_hardSurface3, Ex_Custom1, Ex_Custom2, Ex_Custom3}
+    End Function
+
+    Private Sub ExTile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button <> MouseButtons.Left Then Exit Sub
         If Not cPanel(0).Visible Then
             Status_Text_Icon("Place a panel frame first.", Nothing)
@@ -353,18 +354,7 @@ Partial Public Class frmPanelBuilder
         TileMouseDown(Index, cTile(Index).Type, cTile(Index).TileHeight, e, False)
     End Sub
 
-    Private Sub ExTile_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-        Ex_Tackable1.MouseMove, Ex_Tackable2.MouseMove, Ex_Tackable3.MouseMove, Ex_Tackable4.MouseMove, Ex_Tackable5.MouseMove, _
-        Ex_TackableLow1.MouseMove, Ex_TackableLow2.MouseMove, Ex_TackableLow3.MouseMove, Ex_TackableLow4.MouseMove, Ex_TackableLow5.MouseMove, _
-        Ex_PowerData1.MouseMove, Ex_PowerData2.MouseMove, Ex_PowerData3.MouseMove, Ex_PowerData4.MouseMove, Ex_PowerData5.MouseMove, _
-        Ex_PowerDataLow1.MouseMove, Ex_PowerDataLow2.MouseMove, Ex_PowerDataLow3.MouseMove, Ex_PowerDataLow4.MouseMove, Ex_PowerDataLow5.MouseMove, _
-        Ex_Special1.MouseMove, Ex_Special2.MouseMove, Ex_Special3.MouseMove, Ex_Special4.MouseMove, Ex_Special5.MouseMove, _
-        Ex_Plains1.MouseMove, Ex_Plains2.MouseMove, Ex_Markerboard1.MouseMove, Ex_Markerboard2.MouseMove, _
-        Ex_ClearGlass1.MouseMove, Ex_ClearGlass2.MouseMove, Ex_FrostedGlass1.MouseMove, Ex_FrostedGlass2.MouseMove, _
-        Ex_PassThru2.MouseMove, Ex_Slotted1.MouseMove, Ex_SecureFit1.MouseMove, _
-        ex_Painted1.MouseMove, ex_Painted2.MouseMove, ex_Painted3.MouseMove, _
-        ex_hardSurface1.MouseMove, ex_hardSurface2.MouseMove, ex_hardSurface3.MouseMove, _
-        Ex_Custom1.MouseMove, Ex_Custom2.MouseMove, Ex_Custom3.MouseMove
+    Private Sub ExTile_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If Dragging Then
             TileMouseMove(IntcurrentTile)
         Else
@@ -373,18 +363,7 @@ Partial Public Class frmPanelBuilder
         End If
     End Sub
 
-    Private Sub ExTile_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-        Ex_Tackable1.MouseUp, Ex_Tackable2.MouseUp, Ex_Tackable3.MouseUp, Ex_Tackable4.MouseUp, Ex_Tackable5.MouseUp, _
-        Ex_TackableLow1.MouseUp, Ex_TackableLow2.MouseUp, Ex_TackableLow3.MouseUp, Ex_TackableLow4.MouseUp, Ex_TackableLow5.MouseUp, _
-        Ex_PowerData1.MouseUp, Ex_PowerData2.MouseUp, Ex_PowerData3.MouseUp, Ex_PowerData4.MouseUp, Ex_PowerData5.MouseUp, _
-        Ex_PowerDataLow1.MouseUp, Ex_PowerDataLow2.MouseUp, Ex_PowerDataLow3.MouseUp, Ex_PowerDataLow4.MouseUp, Ex_PowerDataLow5.MouseUp, _
-        Ex_Special1.MouseUp, Ex_Special2.MouseUp, Ex_Special3.MouseUp, Ex_Special4.MouseUp, Ex_Special5.MouseUp, _
-        Ex_Plains1.MouseUp, Ex_Plains2.MouseUp, Ex_Markerboard1.MouseUp, Ex_Markerboard2.MouseUp, _
-        Ex_ClearGlass1.MouseUp, Ex_ClearGlass2.MouseUp, Ex_FrostedGlass1.MouseUp, Ex_FrostedGlass2.MouseUp, _
-        Ex_PassThru2.MouseUp, Ex_Slotted1.MouseUp, Ex_SecureFit1.MouseUp, _
-        ex_Painted1.MouseUp, ex_Painted2.MouseUp, ex_Painted3.MouseUp, _
-        ex_hardSurface1.MouseUp, ex_hardSurface2.MouseUp, ex_hardSurface3.MouseUp, _
-        Ex_Custom1.MouseUp, Ex_Custom2.MouseUp, Ex_Custom3.MouseUp
+    Private Sub ExTile_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If Dragging Then
             TileMouseUp(IntcurrentTile, False)
             Dragging = False
@@ -392,18 +371,7 @@ Partial Public Class frmPanelBuilder
         End If
     End Sub
 
-    Private Sub ExTile_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
-        Ex_Tackable1.MouseLeave, Ex_Tackable2.MouseLeave, Ex_Tackable3.MouseLeave, Ex_Tackable4.MouseLeave, Ex_Tackable5.MouseLeave, _
-        Ex_TackableLow1.MouseLeave, Ex_TackableLow2.MouseLeave, Ex_TackableLow3.MouseLeave, Ex_TackableLow4.MouseLeave, Ex_TackableLow5.MouseLeave, _
-        Ex_PowerData1.MouseLeave, Ex_PowerData2.MouseLeave, Ex_PowerData3.MouseLeave, Ex_PowerData4.MouseLeave, Ex_PowerData5.MouseLeave, _
-        Ex_PowerDataLow1.MouseLeave, Ex_PowerDataLow2.MouseLeave, Ex_PowerDataLow3.MouseLeave, Ex_PowerDataLow4.MouseLeave, Ex_PowerDataLow5.MouseLeave, _
-        Ex_Special1.MouseLeave, Ex_Special2.MouseLeave, Ex_Special3.MouseLeave, Ex_Special4.MouseLeave, Ex_Special5.MouseLeave, _
-        Ex_Plains1.MouseLeave, Ex_Plains2.MouseLeave, Ex_Markerboard1.MouseLeave, Ex_Markerboard2.MouseLeave, _
-        Ex_ClearGlass1.MouseLeave, Ex_ClearGlass2.MouseLeave, Ex_FrostedGlass1.MouseLeave, Ex_FrostedGlass2.MouseLeave, _
-        Ex_PassThru2.MouseLeave, Ex_Slotted1.MouseLeave, Ex_SecureFit1.MouseLeave, _
-        ex_Painted1.MouseLeave, ex_Painted2.MouseLeave, ex_Painted3.MouseLeave, _
-        ex_hardSurface1.MouseLeave, ex_hardSurface2.MouseLeave, ex_hardSurface3.MouseLeave, _
-        Ex_Custom1.MouseLeave, Ex_Custom2.MouseLeave, Ex_Custom3.MouseLeave
+    Private Sub ExTile_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
         If Not Dragging Then Status_Text_Icon("", Nothing)
     End Sub
 
