@@ -198,7 +198,7 @@ Public Class cPanelTypePreview
     ''' <summary>Option rows 0 to ItemCount of type t; rows without a part number are left out.</summary>
     Private Sub DrawOptionTable(ByVal g As Graphics, ByVal t As Integer, ByVal f As Font, ByVal fBold As Font, ByVal area As RectangleF)
         Dim heads() As String = {"Part number", "Side", "Level", "Option codes", "Descriptions", "List"}
-        Dim widths() As Single = {0.19F, 0.1F, 0.07F, 0.2F, 0.32F, 0.12F}
+        Dim widths() As Single = {0.19F, 0.08F, 0.09F, 0.2F, 0.32F, 0.12F}
         Dim rows As New List(Of String())
         rows.Add(heads)
         If mOptions IsNot Nothing AndAlso t >= 0 AndAlso t <= mOptions.GetUpperBound(0) Then
