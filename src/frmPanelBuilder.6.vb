@@ -53,8 +53,13 @@ Partial Public Class frmPanelBuilder
     Return PanelTypeLoc & "|" & PanelF
   End Function
 
+  ''' <summary>
+  ''' The same labels seen from the other side: top labels first, then bottom; e.g.
+  ''' "MARKBD|Plains,Tool" for the type whose ColorTextLabel is "Plains,Tool|MARKBD".
+  ''' </summary>
   Private Function ColorTextLabelTop() As String
-    Return ""
+    Dim sides() As String = ColorTextLabel().Split("|"c)
+    Return sides(1) & "|" & sides(0)
   End Function
 
   Private Function FindTileColorLabel(ByVal TilesColor As Color, ByVal Index As Integer) As String
@@ -273,17 +278,44 @@ Partial Public Class frmPanelBuilder
     cmm.INI_Write("Print", "MeVisible", "False", strPathINI)
     cmm.INI_Write("Print", "PrintClosed", "False", strPathINI)
     Me.Visible = False
+    Timer.Start()
     ShowPrintPreview(SelectedListIndex)
   End Sub
 
+  ''' <summary>
+  ''' Previews the current type as the panel-types Preview does for one selected type. A changed
+  ''' type, or one not yet in the list, is saved first, since the preview loads it from its file.
+  ''' </summary>
   Private Sub DoPrintPreview()
+    If typeChanged Or lstTypesList.FindStringExact(strPanelTypeName & ".pty") < 0 Then
+      If Not SaveFiles() Then Exit Sub
+    End If
+    SelectedListIndex = 1
+    ReDim SelectedTypes(0)
+    SelectedTypes(0) = strPanelTypeName & ".pty"
+    SetPrintVariables(0, SelectedTypes)
   End Sub
 
+  ''' <summary>
+  ''' Like DoPrintPreview, but the preview prints at once. PrintNow is cleared afterwards in case
+  ''' the preview never opened.
+  ''' </summary>
   Private Sub DoPrint()
+    cmm.INI_Write("Print", "PrintNow", "True", strPathINI)
+    DoPrintPreview()
+    cmm.INI_Write("Print", "PrintNow", "False", strPathINI)
   End Sub
 #End Region
 
 #Region "** private event sub **"
+  ''' <summary>
+  ''' Runs while the preview is open (SetPrintVariables starts it): the preview writes MeVisible and
+  ''' PrintClosed when it closes, and the hidden main window comes back.
+  ''' </summary>
+  Private Sub Timer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer.Tick
+    If cmm.INI_Read("Print", "MeVisible", "False", strPathINI) = "True" Then Me.Visible = True
+    If cmm.INI_Read("Print", "PrintClosed", "False", strPathINI) = "True" Then Timer.Stop()
+  End Sub
 
 #Region "  Catalog view  "
   '----------------------------- Catalog popup
