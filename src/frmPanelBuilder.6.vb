@@ -441,6 +441,22 @@ Partial Public Class frmPanelBuilder
       If pt <> cHAPanel.PanelTypes.PT_Sliding Then .TopTrim = cHAPanel.TopTrims.S
       .PartNumber = FindPartNumber_Panel(pt, ConvertPanelHeight_PH_STR(ph), "xx")
     End With
+    LayoutFrame(pt, ph)
+    FrameOptions(0)
+    ShowPanelOptions(True, pt)
+    If pt = cHAPanel.PanelTypes.PT_Door Then PlaceDoorTiles()
+    If pt = cHAPanel.PanelTypes.PT_Door Or pt = cHAPanel.PanelTypes.PT_Sliding Then SetDoorOptionLabel()
+    SetExFrameImage(0)
+    ShowPanelHeights()
+    AssignPanelPartnumber(0)
+    UpdateFrameProperty(0)
+    typeChanged = True
+  End Sub
+
+  ''' <summary>
+  ''' Lays out base frame 0 inside and outside for its type and height (PlaceFrame, Load_PTY).
+  ''' </summary>
+  Private Sub LayoutFrame(ByVal pt As cHAPanel.PanelTypes, ByVal ph As cHAPanel.PanelHeights)
     ' Tile space is 5" less than the frame; 2 pixels an inch, on a fixed bottom line.
     Dim h As Integer = (ph - 5) * 2
     For Each pnl As Panel In New Panel() {Outsidepanel(0), Insidepanel(0)}
@@ -454,15 +470,6 @@ Partial Public Class frmPanelBuilder
     pnlLabel(0).Visible = True
     pnlType.Visible = True
     lblDoorSwing.Visible = (pt = cHAPanel.PanelTypes.PT_Door Or pt = cHAPanel.PanelTypes.PT_Sliding)
-    FrameOptions(0)
-    ShowPanelOptions(True, pt)
-    If pt = cHAPanel.PanelTypes.PT_Door Then PlaceDoorTiles()
-    If pt = cHAPanel.PanelTypes.PT_Door Or pt = cHAPanel.PanelTypes.PT_Sliding Then SetDoorOptionLabel()
-    SetExFrameImage(0)
-    ShowPanelHeights()
-    AssignPanelPartnumber(0)
-    UpdateFrameProperty(0)
-    typeChanged = True
   End Sub
 
   ''' <summary>
@@ -522,6 +529,18 @@ Partial Public Class frmPanelBuilder
       .Visible = True
       .PartNumber = FindPartNumber_Panel(.Type, ConvertPanelHeight_PH_STR(ph), "xx")
     End With
+    LayoutAddOn(n, ph)
+    FrameOptions(n)
+    AssignPanelPartnumber(n)
+    SetTopCap(False)
+    ShowPanelHeights()
+    typeChanged = True
+  End Sub
+
+  ''' <summary>
+  ''' Lays out add-on frame n inside and outside on top of frame n - 1 (AddOn_Add, Load_PTY).
+  ''' </summary>
+  Private Sub LayoutAddOn(ByVal n As Integer, ByVal ph As cHAPanel.PanelHeights)
     For Each pnl As Panel() In New Panel()() {Outsidepanel, Insidepanel}
       pnl(n).Height = ph * 2
       pnl(n).Top = pnl(n - 1).Top - pnl(n).Height
@@ -529,11 +548,6 @@ Partial Public Class frmPanelBuilder
     Next
     pnlLabel(n).Top = Outsidepanel(n).Top + (Outsidepanel(n).Height - pnlLabel(n).Height) \ 2
     pnlLabel(n).Visible = True
-    FrameOptions(n)
-    AssignPanelPartnumber(n)
-    SetTopCap(False)
-    ShowPanelHeights()
-    typeChanged = True
   End Sub
 
   ''' <summary>
