@@ -257,7 +257,8 @@ Partial Public Class frmPanelBuilder
     Private Sub lstTypesList_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstTypesList.KeyDown
         Select Case e.KeyCode
             Case Keys.Delete
-                cmm.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir, ".pty")
+                ' As the toolbar's Delete, which also clears the work area when the open type goes.
+                tlbPanelType_ItemClicked(tlbPanelType, New ToolStripItemClickedEventArgs(mnuDeleteType))
             Case Keys.Enter
                 'Is not activated from the dock open icon
                 If SelectedListIndex >= 0 Then OpenPanelTypeSelected()
@@ -266,14 +267,54 @@ Partial Public Class frmPanelBuilder
     Private Sub lstTypesList_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstTypesList.DoubleClick
         OpenPanelTypeSelected()
     End Sub
+    Private Sub lstTypesList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstTypesList.SelectedIndexChanged
+        ' Enter in the list and the toolbar's Open read the selection from here.
+        SelectedListIndex = lstTypesList.SelectedIndex
+    End Sub
+    ''' <summary>
+    ''' Opens the (first) panel type selected in the list.
+    ''' </summary>
     Private Sub OpenPanelTypeSelected()
+        If lstTypesList.SelectedIndex < 0 Then Exit Sub
+        Dim fileName As String = strTheProjectPath & "\" & lstTypesList.SelectedItem.ToString
+        If IsFileOpened(fileName) Then Exit Sub
+        If Load_PTY(fileName) Then
+            ' The name comes from the file's name, as File > Open takes it.
+            strPanelTypeName = IO.Path.GetFileNameWithoutExtension(lstTypesList.SelectedItem.ToString)
+            PicturePanelType()
+        End If
     End Sub
 
+    ''' <summary>
+    ''' True when fileName is the panel type already in the work area, or when it can't be opened
+    ''' (with a message); the caller then doesn't load it.
+    ''' </summary>
     Private Function IsFileOpened(ByVal fileName As String) As Boolean
+        If FileOpened <> "" AndAlso StrComp(FileOpened.Replace("/", "\"), fileName.Replace("/", "\"), CompareMethod.Text) = 0 Then
+            Status_Text_Icon("This panel type is already open.", Nothing)
+            Return True
+        End If
+        Dim fileNum As Integer = FreeFile()
+        Try
+            FileOpen(fileNum, fileName, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
+        Catch ex As Exception
+            MsgBox("The file " & fileName & " can not be opened." & vbCr & ex.Message, MsgBoxStyle.Exclamation, "  Open File Error")
+            Return True
+        Finally
+            FileClose(fileNum)
+        End Try
         Return False
     End Function
 
+    ''' <summary>
+    ''' Shows the panel type just loaded (Load_PTY has drawn its frames and tiles with their part
+    ''' numbers and pictures): its name, and its frame on the property page.
+    ''' </summary>
     Private Sub PicturePanelType()
+        cboTypes.Text = strPanelTypeName
+        UpdateFrameProperty(0)
+        typeChanged = False
+        Status_Text_Icon("Panel type " & strPanelTypeName & " opened.", Nothing)
     End Sub
 
     ''' <summary>
