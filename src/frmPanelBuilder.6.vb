@@ -334,6 +334,8 @@ Partial Public Class frmPanelBuilder
     If e.Button = MouseButtons.Left Then
       CatalogView_Panel(0, True, True, True)
       UpdateToptrimProperty()
+      ' Only the popup of a right click uses the flag; left, it would hold for the next frame.
+      EditTopcap = False
     End If
   End Sub
 

@@ -533,7 +533,101 @@ Partial Public Class frmPanelBuilder
         PropertyWindowUpdtated(True)
         typeChanged = True
     End Sub
+    ''' <summary>
+    ''' Puts, moves or takes away the fabric tiles of the current pass-thru tile as its FabricSide
+    ''' says. The pass-thru and its back piece (the back piece in the same row) each carry a 7.5"
+    ''' fabric tile of type passthruTile when the bit of their side is in FabricSide (Outside 1, Inside
+    ''' 2, BothSide 3). A fabric tile sits in its piece at 0,0, linked both ways as DoMatch links them
+    ''' (piece.FabricTileIndex, fabric.OnPassThruIndex). A fabric tile whose side is given up moves
+    ''' to the other piece when that one needs one, keeping its options and colour.
+    ''' </summary>
     Private Sub ChangePassThruFabricOption()
+        Dim side As HAPAD.FabricTileSide = cTile(IntcurrentTile).FabricSide
+        Dim host() As Short = {IntcurrentTile, -1}
+        Dim wants(1) As Boolean
+        Dim spare As New List(Of Short)
+        Dim f As Short
+        For j As Short = 0 To 16
+            If cTile(j).Placed And cTile(j).Type = HAPAD.TileTypes.passThru_Bk Then
+                If Math.Abs(cTile(j).Top - cTile(IntcurrentTile).Top) < 2 Then host(1) = j
+            End If
+        Next
+        ' Fabric tiles of sides that no longer carry one are unlinked first.
+        For k As Integer = 0 To 1
+            If host(k) >= 0 Then
+                With cTile(host(k))
+                    wants(k) = (side And .PanelLocation) <> 0
+                    If Not wants(k) And .FabricTileIndex >= 0 Then
+                        spare.Add(.FabricTileIndex)
+                        .FabricTileIndex = -1
+                    End If
+                End With
+            End If
+        Next
+        For k As Integer = 0 To 1
+            If wants(k) Then
+                f = cTile(host(k)).FabricTileIndex
+                If f < 0 Then
+                    If spare.Count > 0 Then
+                        f = spare(0)
+                        spare.RemoveAt(0)
+                    Else
+                        f = FindAvailableTileIndex()
+                        If f = 100 Then
+                            Status_Text_Icon("All tiles are in use.", Nothing)
+                            Exit For
+                        End If
+                        With cTile(f)
+                            .Index = f
+                            .Type = passthruTile
+                            .TileHeight = HAPAD.TileHeights.TH_7
+                            .Enabled = True
+                            .Placed = True
+                            .Placeable = DragButton.PBDragButton.PlacementConstants.NotPlaceable
+                            .Place_Type = .Type
+                            .PartNumber = FindPartNumber_Tile(f, .HeightSTR, "xx")
+                        End With
+                    End If
+                    With cTile(f)
+                        .Parent = cTile(host(k))
+                        .Left = 0
+                        .Top = 0
+                        .PlacedLeft = 0
+                        .PlacedTop = 0
+                        .OnPassThruIndex = host(k)
+                        .PanelLocation = cTile(host(k)).PanelLocation
+                        .PlacedLocation = .PanelLocation
+                        .Level = cTile(host(k)).Level
+                        .PlacedLevel = .Level
+                        .StackOnLevel = cTile(host(k)).StackOnLevel
+                        .Visible = True
+                        .BringToFront()
+                    End With
+                    cTile(host(k)).FabricTileIndex = f
+                    ' A new fabric tile gets its options as a placed tile does; being linked, it
+                    ' stays when the catalog is cancelled.
+                    If cTile(f).GTable_Counter = 0 Then
+                        If boolCatalogView Then
+                            runcatalog = True
+                            CatalogReader(f, cTile(f).PartNumber, IIf(cTile(f).WithOnDoor, "42", "36"), False, False, False)
+                            runcatalog = False
+                        End If
+                        If cTile(f).GTable_Counter = 0 Then IncompleteOptions(f)
+                    End If
+                End If
+                If cTile(f).Type <> passthruTile Then
+                    cTile(f).Type = passthruTile
+                    cTile(f).Place_Type = passthruTile
+                    cTile(f).PartNumber = FindPartNumber_Tile(f, cTile(f).HeightSTR, "xx")
+                End If
+                AssignTilePartnumber(f)
+            End If
+        Next
+        For Each f In spare
+            cTile(f).Parent = Me
+            ClearTile(f)
+        Next
+        typeChanged = True
     End Sub
 
     Private Sub GetTileCatalogView()
@@ -548,6 +642,8 @@ Partial Public Class frmPanelBuilder
                 CatalogReader(IntcurrentTile, .PartNumber, tileHeight, False, False, False)
             End If
         End With
+        AssignTilePartnumber(IntcurrentTile)
+        typeChanged = True
         UpdatePadProperty(IntcurrentTile)
         newProperty = True
         ShowPropertyWindow(True)
@@ -614,6 +710,9 @@ Partial Public Class frmPanelBuilder
             ToptrimPropertyGrid.SelectedObject = New cTopTrimProperty(.TopTrimOptions, .TopTrimPartNumber, strTop)
         End With
         ToptrimPropertyGrid.Refresh()
+        ToptrimPropertyGrid.BringToFront()
+        lblProperties.Text = "Top Trim Properties"
+        C1DockingTab.SelectedTab = c1dtpProperties
     End Sub
     ''' <summary>
     ''' Only placed tiles get a grid object. Tiles tagged "Fabric" are checked before the

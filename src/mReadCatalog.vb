@@ -264,11 +264,11 @@ Module mReadCatalog
                         .TopTrimON_Level(IT) = onLevel(IT)
                         For OT = 1 To .TopTrimON_Level(IT)
                             .TopTrimOption.ONs(IT, OT) = optionName(IT, OT)
-                            ' Overwritten for every option, so the flag left is set by the last
-                            ' option of the last group. With no options it keeps its old value.
+                            ' The first option sets the flag and any "??" or "?" clears it. With
+                            ' no options it keeps its old value.
                             If .TopTrimOption.ONs(IT, OT) = "??" Or .TopTrimOption.ONs(IT, OT) = "?" Then
                                 .TopTrimOptionComplete = False
-                            Else
+                            ElseIf IT = 1 And OT = 1 Then
                                 .TopTrimOptionComplete = True
                             End If
                             .TopTrimOption.ODs(IT, OT) = optionDesc(IT, OT)
@@ -312,7 +312,7 @@ Module mReadCatalog
                                 .sifData.ONs(IT, OT) = optionName(IT, OT)
                                 If .sifData.ONs(IT, OT) = "??" Or .sifData.ONs(IT, OT) = "?" Then
                                     .Complete = False
-                                Else
+                                ElseIf IT = 1 And OT = 1 Then
                                     .Complete = True
                                 End If
                                 .sifData.ODs(IT, OT) = optionDesc(IT, OT)
@@ -353,7 +353,7 @@ Module mReadCatalog
                         .sifData.ONs(IT, OT) = optionName(IT, OT)
                         If .sifData.ONs(IT, OT) = "??" Or .sifData.ONs(IT, OT) = "?" Then
                             .Complete = False
-                        Else
+                        ElseIf IT = 1 And OT = 1 Then
                             .Complete = True
                         End If
                         .sifData.ODs(IT, OT) = optionDesc(IT, OT)

@@ -103,7 +103,7 @@ Public Class cColorACAD
     End Function
 
     ''' <summary>The ACI colour of index 1..255 (7 is shown as white).</summary>
-    Public Shared Function ACAD_ColorOf(ByVal index As Integer) As Color
+    Private Shared Function ACAD_ColorOf(ByVal index As Integer) As Color
         If aciTable Is Nothing Then aciTable = BuildAciTable()
         If index < 1 Or index > 255 Then Return Color.Empty
         Return aciTable(index)
