@@ -456,6 +456,8 @@ Partial Public Class frmPanelBuilder
             SnapTileIntoPlace(Index, side)
             If Not placed Then
                 If boolCatalogView Then
+                    ' The drag ends before the dialog, or a mouse move meanwhile takes the tile away.
+                    Dragging = False
                     runcatalog = True
                     CatalogReader(Index, t.PartNumber, IIf(t.WithOnDoor, "42", "36"), False, False, False)
                     runcatalog = False

@@ -82,6 +82,7 @@ Public Class CatalogPropertyColorTests
             Dim i = DropTile(f, f.Ex_Tackable1, 0, Pick(Nothing, "G1BL", "SLV"))
             With cTile(i)
                 Assert.True(.Placed)
+                Assert.Equal(New Point(.PlacedLeft, .PlacedTop), .Location)
                 Assert.Equal("Tackable fabric tile 15""H x 36""W", .sifData.PD)
                 Assert.Equal("G1BL SLV ", .TileOptions)
                 Assert.True(.Complete)
