@@ -40,8 +40,7 @@ Public Class PrintTests
         Loop
     End Sub
 
-    ' Needs Load_PTY (issue of its own): SetPrintVariables loads each selected type from its file.
-    <Fact(Skip:="needs Load_PTY; run after merging it")>
+    <Fact>
     Public Sub J13_PreviewOfTwoSavedTypesThenPrint()
         Dim f = NewMainForm()
         Dim cmm As New cComm

@@ -69,7 +69,7 @@ Public Class RuleTests
                 Assert.Equal("Fabric", .sifData.OGs(2, 1))
                 Assert.Equal("GRA ?? X2 ", .TileOptions)
                 Assert.Equal("Tile", .sifData.PD)
-                Assert.True(.Complete)
+                Assert.False(.Complete)
             End With
             IO.File.WriteAllText(x, "")
             cTile(4).Placed = True

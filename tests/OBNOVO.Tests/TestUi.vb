@@ -11,6 +11,9 @@ Module TestUi
     ''' The main window, loaded and shown, working on an empty project folder of its own.
     ''' </summary>
     Public Function NewMainForm() As frmPanelBuilder
+        ' Module state outlives a window; a program run starts with it empty.
+        strPanelTypeName = ""
+        strsifTag3 = ""
         Dim f As New frmPanelBuilder
         f.Show()
         Application.DoEvents()
