@@ -732,8 +732,9 @@ Partial Public Class frmPanelBuilder
 
   Private Sub pnlTopTrim_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlTopTrim.MouseDown, lblTopTrim.MouseDown, lblTopTrimText.MouseDown
     selectedPanelIndex = 0
-    EditTopcap = cPanel(0).TopTrim = cHAPanel.TopTrims.S
-    If EditTopcap And e.Button = MouseButtons.Left Then UpdateToptrimProperty()
+    ' The flag is for the popup of a right click; a left click shows the top trim's properties.
+    EditTopcap = cPanel(0).TopTrim = cHAPanel.TopTrims.S And e.Button = MouseButtons.Right
+    If cPanel(0).TopTrim = cHAPanel.TopTrims.S And e.Button = MouseButtons.Left Then UpdateToptrimProperty()
   End Sub
 
   Private Sub lblTopTrim_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblTopTrim.MouseLeave
