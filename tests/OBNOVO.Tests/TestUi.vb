@@ -79,4 +79,30 @@ Module TestUi
     Public Function Left() As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
     End Function
+    ''' <summary>
+    ''' The main window with a frame picked from the palette (Panel Options answered with OK) and
+    ''' the type name typed in.
+    ''' </summary>
+    Public Function NewFormWithFrame(ByVal pic As Func(Of frmPanelBuilder, PictureBox), Optional ByVal name As String = "") As frmPanelBuilder
+        Dim f = NewMainForm()
+        WithDialogs(Sub() Invoke(f, "ExFrame_MouseDown", pic(f), Left()), Sub(d) Click(d, "OK"))
+        f.cboTypes.Text = name
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Drags a tile picture of the palette so that the tile's top left comes to (x, y) of the form,
+    ''' and drops it there. Returns the tile's index.
+    ''' </summary>
+    Public Function DragTile(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal x As Integer, ByVal y As Integer) As Integer
+        Invoke(f, "ExTile_MouseDown", pic, Left())
+        Dim i As Integer = IntcurrentTile
+        Cursor.Position = f.PointToScreen(New Point(x + 3, y + 3))
+        ' Each move judges the place the tile had before it; a drag is many moves.
+        For k As Integer = 1 To 3
+            Invoke(f, "ExTile_MouseMove", pic, Left())
+        Next
+        Invoke(f, "ExTile_MouseUp", pic, Left())
+        Return i
+    End Function
 End Module

@@ -3,28 +3,6 @@ Imports DragButton.PBDragButton
 
 Public Class TileTests
 
-    Private Function NewFormWithFrame(ByVal pic As Func(Of frmPanelBuilder, PictureBox)) As frmPanelBuilder
-        Dim f = NewMainForm()
-        WithDialogs(Sub() Invoke(f, "ExFrame_MouseDown", pic(f), Left()), Sub(d) Click(d, "OK"))
-        Return f
-    End Function
-
-    ''' <summary>
-    ''' Drags a tile picture of the palette so that the tile's top left comes to (x, y) of the form,
-    ''' and drops it there. Returns the tile's index.
-    ''' </summary>
-    Private Function DragTile(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal x As Integer, ByVal y As Integer) As Integer
-        Invoke(f, "ExTile_MouseDown", pic, Left())
-        Dim i As Integer = IntcurrentTile
-        Cursor.Position = f.PointToScreen(New Point(x + 3, y + 3))
-        ' Each move judges the place the tile had before it; a drag is many moves.
-        For k As Integer = 1 To 3
-            Invoke(f, "ExTile_MouseMove", pic, Left())
-        Next
-        Invoke(f, "ExTile_MouseUp", pic, Left())
-        Return i
-    End Function
-
     <Fact>
     Public Sub J4_TilesSnapToTheirLevelWithPartNumbersAndGlassGetsItsBack()
         Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
