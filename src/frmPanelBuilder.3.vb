@@ -468,14 +468,7 @@ Partial Public Class frmPanelBuilder
     ''' lines above the bottom of panel 0, the frame tops and the tops of the tiles on that side.
     ''' </summary>
     Private Function SnapTop(ByVal Index As Integer, ByVal location As PBDragButton.PanelLocations) As Integer
-        Dim bottom As Integer = Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop
-        Dim seats As New List(Of Integer)
-        For k As Integer = 0 To 7
-            seats.Add(bottom - 30 * k)
-        Next
-        For i As Integer = 0 To 3
-            If Outsidepanel(i).Visible Then seats.Add(Outsidepanel(i).Top + panelTop)
-        Next
+        Dim seats As List(Of Integer) = FrameSeats()
         For i As Integer = 0 To 16
             If i <> Index And cTile(i).Placed And cTile(i).PanelLocation = location And cTile(i).Parent Is Me Then seats.Add(cTile(i).Top)
         Next
@@ -485,6 +478,22 @@ Partial Public Class frmPanelBuilder
             If Math.Abs(s - tileBottom) < Math.Abs(best - tileBottom) Then best = s
         Next
         Return best - cTile(Index).Height
+    End Function
+
+    ''' <summary>
+    ''' The lines a tile can rest on whatever tiles are placed: the 15" lines above the bottom of
+    ''' panel 0 and the tops of the visible frames.
+    ''' </summary>
+    Private Function FrameSeats() As List(Of Integer)
+        Dim bottom As Integer = Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop
+        Dim seats As New List(Of Integer)
+        For k As Integer = 0 To 7
+            seats.Add(bottom - 30 * k)
+        Next
+        For i As Integer = 0 To 3
+            If Outsidepanel(i).Visible Then seats.Add(Outsidepanel(i).Top + panelTop)
+        Next
+        Return seats
     End Function
 
     ''' <summary>

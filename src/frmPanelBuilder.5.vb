@@ -552,14 +552,13 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Where a loaded tile stands, as the .pty keeps its level but not its place: a back piece
-    ''' stands behind its glass or pass-thru tile; any other tile takes the lowest seat (SnapTop's
+    ''' stands behind its glass or pass-thru tile; any other tile takes the lowest seat (FrameSeats'
     ''' 15" lines and frame tops, or floor, the top of the tile below it) at or above floor that
     ''' puts its top on its level.
     ''' </summary>
     Private Function LoadedTileTop(ByVal Index As Integer, ByVal floor As Integer) As Integer
         Dim t As HAPAD = cTile(Index)
-        Dim bottom As Integer = Outsidepanel(0).Top + Outsidepanel(0).Height + panelTop
-        Dim seats As New List(Of Integer)
+        Dim seats As List(Of Integer)
         Dim i As Integer
 
         If t.Type = HAPAD.TileTypes.Glass_Clear_Bk Or t.Type = HAPAD.TileTypes.Glass_Frosted_Bk Or t.Type = HAPAD.TileTypes.passThru_Bk Then
@@ -569,13 +568,8 @@ Partial Public Class frmPanelBuilder
                 End If
             Next
         End If
+        seats = FrameSeats()
         seats.Add(floor)
-        For i = 0 To 7
-            seats.Add(bottom - 30 * i)
-        Next
-        For i = 0 To 3
-            If cPanel(i).Visible Then seats.Add(Outsidepanel(i).Top + panelTop)
-        Next
         seats.Sort()
         seats.Reverse()
         For Each s As Integer In seats
