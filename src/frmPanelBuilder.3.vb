@@ -558,8 +558,12 @@ Partial Public Class frmPanelBuilder
         t.BringToFront()
     End Sub
 
+    ''' <summary>
+    ''' Takes off every tile but a door's own tiles, which go with the door (ClearFrame).
+    ''' </summary>
     Private Sub ClearAllTiles()
         For i As Integer = 0 To 16
+            If cTile(i).Placed And cTile(i).WithOnDoor Then Continue For
             cTile(i).Parent = Me
             ClearTile(i)
         Next

@@ -554,7 +554,8 @@ Partial Public Class frmPanelBuilder
     ''' Where a loaded tile stands, as the .pty keeps its level but not its place: a back piece
     ''' stands behind its glass or pass-thru tile; any other tile takes the lowest seat (FrameSeats'
     ''' 15" lines and frame tops, or floor, the top of the tile below it) at or above floor that
-    ''' puts its top on its level.
+    ''' puts its top on its level, and on a tile of an add-on (StackOnLevel) at or above the top of
+    ''' the frame below that add-on.
     ''' </summary>
     Private Function LoadedTileTop(ByVal Index As Integer, ByVal floor As Integer) As Integer
         Dim t As HAPAD = cTile(Index)
@@ -573,7 +574,8 @@ Partial Public Class frmPanelBuilder
         seats.Sort()
         seats.Reverse()
         For Each s As Integer In seats
-            If s <= floor And CheckTileLevel(s - t.Height) = t.Level Then Return s - t.Height
+            If s <= floor And CheckTileLevel(s - t.Height) = t.Level And _
+                (t.StackOnLevel <= 0 OrElse s <= Outsidepanel(t.StackOnLevel - 1).Top + panelTop) Then Return s - t.Height
         Next
         Return floor - t.Height
     End Function

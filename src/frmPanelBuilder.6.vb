@@ -615,7 +615,6 @@ Partial Public Class frmPanelBuilder
   ''' Empties the work area for a new panel type.
   ''' </summary>
   Private Sub ClearFrame()
-    ClearAllTiles()
     For i As Integer = 0 To 3
       cPanel(i) = New cHAPanel
       If i > 0 Then
@@ -624,6 +623,8 @@ Partial Public Class frmPanelBuilder
         pnlLabel(i).Visible = False
       End If
     Next
+    ' Without a door no tile is a door tile, so all go.
+    ClearAllTiles()
     pnlType.Visible = False
     pnlTopTrim.Visible = False
     OutSideTopcap.Visible = False

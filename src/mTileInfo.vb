@@ -304,6 +304,7 @@ Module mTileInfo
             .TileON_Level = Nothing
             .TileOptionDescriptions = ""
             .TileOptions = ""
+            .sifData = Nothing
             .SpecialPartNumber = Nothing
             .Complete = False
             ' -1 means no link. The checks OnPassThruIndex < 0 and FabricTileIndex >= 0 rely on

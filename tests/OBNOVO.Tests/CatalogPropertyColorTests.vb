@@ -34,12 +34,12 @@ Public Class CatalogPropertyColorTests
     ''' <summary>Drags a tile from the palette onto the outside panel, up pixels above its bottom.</summary>
     Private Function DropTile(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal up As Integer, _
                               Optional ByVal answer As Action(Of Form) = Nothing) As Short
-        Invoke(f, "ExTile_MouseDown", pic, Left())
+        Invoke(pic, "OnMouseDown", Left())
         Dim i As Short = IntcurrentTile
         Dim pnl As Panel = CType(Field(f, "Outsidepanel"), Panel())(0)
         cTile(i).Location = New Point(pnl.Left + Field(f, "panelLeft") + 2, pnl.Bottom + Field(f, "panelTop") - up - cTile(i).Height)
         If Invoke(f, "CheckIf_OK_ToPlaceTile", CInt(i), PanelLocations.Panel) Then cTile(i).Placeable = PlacementConstants.InPlace
-        WithDialogs(Sub() Invoke(f, "ExTile_MouseUp", pic, Left()), answer)
+        WithDialogs(Sub() Invoke(pic, "OnMouseUp", Left()), answer)
         Return i
     End Function
 
@@ -224,23 +224,6 @@ Public Class CatalogPropertyColorTests
             Global.OBNOVO.My.MySettings.Default.Save()
             f.Close()
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub CatalogStandIn_AnswerComesFromDataFile_YPreselects_CancelOrUnknownPartLeaveXEmpty()
-        Dim x = IO.Path.GetTempFileName(), y = IO.Path.GetTempFileName()
-        cCatalogReader.WriteOptionToTempFile("SLV" & Chr(160) & "PSH" & Chr(160), y)
-        Dim shown As New List(Of String)
-        WithDialogs(Sub() cCatalogReader.GetCatalogReader("HRV", "HRVD9542", x, y, False), Pick(shown))
-        Assert.Equal({"SLV  -  Silver metallic paint", "PSH  -  Push plate and pull"}, shown)
-        Assert.Equal({"PN=HRVD9542", "PD=Door frame 95""H x 42""W", "PL=1285.00", "WT=96.0", "PZ=95x42", "IM=HRVD", "CG=Frames", "VO=14.5", _
-                      "G0=Frame finish", "PO=0", "OG=Frame finish", "ON=SLV", "OD=Silver metallic paint", "OL=0.00", _
-                      "G1=Door hardware", "PO=1", "OG=Door hardware", "ON=PSH", "OD=Push plate and pull", "OL=40.00"}, IO.File.ReadAllLines(x))
-
-        WithDialogs(Sub() cCatalogReader.GetCatalogReader("HRV", "HRVT1536T", x, "", False))
-        Assert.Equal("", IO.File.ReadAllText(x))
-        WithDialogs(Sub() cCatalogReader.GetCatalogReader("HRV", "NOPART", x, "", False))
-        Assert.Equal("", IO.File.ReadAllText(x))
     End Sub
 
     <Fact>

@@ -6,8 +6,7 @@ Public Class FrameTests
     ''' Clicks a frame picture of the palette and answers the Panel Options dialog with OK.
     ''' </summary>
     Private Sub ClickFrame(ByVal f As frmPanelBuilder, ByVal pic As PictureBox)
-        WithDialogs(Sub() Invoke(f, If(pic.Name.StartsWith("Ex_Stacking"), "ExStackingFrame_MouseDown", "ExFrame_MouseDown"), pic, Left()),
-                    Sub(d) Click(d, "OK"))
+        WithDialogs(Sub() Invoke(pic, "OnMouseDown", Left()), Sub(d) Click(d, "OK"))
     End Sub
 
     <Fact>

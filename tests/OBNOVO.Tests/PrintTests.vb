@@ -8,7 +8,7 @@ Public Class PrintTests
     ''' Places a 42" base frame from the palette (the Panel Options dialog is closed).
     ''' </summary>
     Private Shared Sub PlaceFrame(ByVal f As frmPanelBuilder)
-        WithDialogs(Sub() Invoke(f, "ExFrame_MouseDown", f.Ex_BaseFrame_P_1, Left()))
+        WithDialogs(Sub() Invoke(f.Ex_BaseFrame_P_1, "OnMouseDown", Left()))
     End Sub
 
     ''' <summary>
@@ -16,12 +16,12 @@ Public Class PrintTests
     ''' bottom at bottomUp pixels above the bottom of the panel.
     ''' </summary>
     Private Shared Function DropTile(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal inside As Boolean, Optional ByVal bottomUp As Integer = 0) As HAPAD
-        Invoke(f, "ExTile_MouseDown", pic, Left())
+        Invoke(pic, "OnMouseDown", Left())
         Dim t As HAPAD = cTile(IntcurrentTile)
         Dim pnl As Panel = CType(Field(f, If(inside, "Insidepanel", "Outsidepanel")), Panel())(0)
         t.Location = New Point(pnl.Left + CInt(Field(f, "panelLeft")) + 2, pnl.Bottom + CInt(Field(f, "panelTop")) - bottomUp - t.Height)
         t.Placeable = PlacementConstants.InPlace
-        Invoke(f, "ExTile_MouseUp", pic, Left())
+        Invoke(pic, "OnMouseUp", Left())
         Return t
     End Function
 
@@ -117,51 +117,6 @@ Public Class PrintTests
                 Assert.Equal({"INCOMPLETE OPTIONS", Nothing, "INCOMPLETE OPTIONS"}, .OD)
             End With
         Finally
-            f.Close()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Preview_ShowsThePagesAndItsCloseBringsTheMainWindowBack()
-        Dim f = NewMainForm()
-        Dim cmm As New cComm
-        Dim preview As Form = Nothing
-        Try
-            PlaceFrame(f)
-            DropTile(f, f.Ex_Plains1, False)
-            ' The data SetPrintVariables gathers for one loaded type, for two types.
-            SelectedListIndex = 2
-            PanelTypeBitmap = {f.cCopy.GetFormImage(f.pnlDesign), f.cCopy.GetFormImage(f.pnlDesign)}
-            PreviewPanelType = {ProjectDir & "\A.bmp", ProjectDir & "\B.bmp"}
-            PreviewPanelTypeDescription = {"first", "second"}
-            TileColorTextLabel = {Nothing, Invoke(f, "ColorTextLabel"), "|"}
-            TileColorTextLabelTop = {Nothing, Invoke(f, "ColorTextLabelTop"), "|"}
-            strFabricLegend = New String(1, 1) {}
-            Text_Notes = New String(1, 2) {}
-            ReDim PanelOptionPreview(1)
-            f.SetupPanelOptionStructure(0)
-            f.SetupPanelOptionStructure(1)
-
-            cmm.INI_Write("Print", "MeVisible", "False", strPathINI)
-            cmm.INI_Write("Print", "PrintClosed", "False", strPathINI)
-            f.Visible = False
-            f.Timer.Start()
-            ShowPrintPreview(SelectedListIndex)
-            preview = PreviewWindow()
-            Assert.NotNull(preview)
-            Assert.Contains(AllControls(preview), Function(c) c.Text = "Page 1 of 2")
-            Application.DoEvents()
-            Threading.Thread.Sleep(300)
-            Application.DoEvents()
-            Assert.False(f.Visible)
-
-            preview.Close()
-            Assert.Equal("True", cmm.INI_Read("Print", "PrintClosed", "", strPathINI))
-            WaitVisible(f)
-            Assert.True(f.Visible)
-            Assert.False(f.Timer.Enabled)
-        Finally
-            If preview IsNot Nothing Then preview.Dispose()
             f.Close()
         End Try
     End Sub

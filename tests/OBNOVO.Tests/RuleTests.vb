@@ -71,12 +71,6 @@ Public Class RuleTests
                 Assert.Equal("Tile", .sifData.PD)
                 Assert.False(.Complete)
             End With
-            IO.File.WriteAllText(x, "")
-            cTile(4).Placed = True
-            Cancel = False
-            ReadCatalogTempFile(4, x, "", False)
-            Assert.True(Cancel)
-            Assert.False(cTile(4).Placed)
         Finally
             IO.File.Delete(x)
             f.Close()

@@ -4,10 +4,13 @@ Public Class StartTests
 
     <Fact>
     Public Sub J1_MainWindowStartsWithPaletteTypesAndIniSettings()
+        ' ProjectPath=Projects in OBNOVO.ini: the folder beside the program.
+        Dim pty As String = IO.Path.Combine(AppPath(), "Projects", "J1.pty")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(pty))
+        IO.File.WriteAllText(pty, "")
         Dim f = NewMainForm()
         Try
-            Assert.Equal(17, cTile.Length)
-            Assert.True(cTile.All(Function(t) Not t.Placed))
+            Assert.Contains("J1.pty", f.lstTypesList.Items.Cast(Of String)())
             Assert.Equal("HRV", CatalogCode)
             Assert.Equal("Gray", ColorText(1))
             Assert.True(f.Tab_Page5.Visible)
@@ -15,6 +18,7 @@ Public Class StartTests
             Assert.True(f.Tab_Page9.Visible)
             Assert.False(f.Tab_Page5.Visible)
         Finally
+            IO.File.Delete(pty)
             f.Close()
         End Try
     End Sub

@@ -65,7 +65,8 @@ Module TestUi
     End Function
 
     ''' <summary>
-    ''' A member of the form by name (handlers and helpers are private to the form).
+    ''' A member of the form by name (handlers and helpers are private to the form), or a control's
+    ''' protected OnMouseDown etc., which raise the event as the mouse does.
     ''' </summary>
     Public Function Invoke(ByVal f As Object, ByVal name As String, ParamArray args() As Object) As Object
         Dim m As MethodInfo = f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
@@ -79,13 +80,20 @@ Module TestUi
     Public Function Left() As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
     End Function
+
+    ''' <summary>
+    ''' Top of frame n (0 the base frame, 1 to 3 the add-ons) in form coordinates, as tiles have it.
+    ''' </summary>
+    Public Function FrameTop(ByVal f As frmPanelBuilder, ByVal n As Integer) As Integer
+        Return CType(Field(f, "Outsidepanel"), Panel())(n).Top + CInt(Field(f, "panelTop"))
+    End Function
     ''' <summary>
     ''' The main window with a frame picked from the palette (Panel Options answered with OK) and
     ''' the type name typed in.
     ''' </summary>
     Public Function NewFormWithFrame(ByVal pic As Func(Of frmPanelBuilder, PictureBox), Optional ByVal name As String = "") As frmPanelBuilder
         Dim f = NewMainForm()
-        WithDialogs(Sub() Invoke(f, "ExFrame_MouseDown", pic(f), Left()), Sub(d) Click(d, "OK"))
+        WithDialogs(Sub() Invoke(pic(f), "OnMouseDown", Left()), Sub(d) Click(d, "OK"))
         f.cboTypes.Text = name
         Return f
     End Function
@@ -95,14 +103,14 @@ Module TestUi
     ''' and drops it there. Returns the tile's index.
     ''' </summary>
     Public Function DragTile(ByVal f As frmPanelBuilder, ByVal pic As PictureBox, ByVal x As Integer, ByVal y As Integer) As Integer
-        Invoke(f, "ExTile_MouseDown", pic, Left())
+        Invoke(pic, "OnMouseDown", Left())
         Dim i As Integer = IntcurrentTile
         Cursor.Position = f.PointToScreen(New Point(x + 3, y + 3))
         ' Each move judges the place the tile had before it; a drag is many moves.
         For k As Integer = 1 To 3
-            Invoke(f, "ExTile_MouseMove", pic, Left())
+            Invoke(pic, "OnMouseMove", Left())
         Next
-        Invoke(f, "ExTile_MouseUp", pic, Left())
+        Invoke(pic, "OnMouseUp", Left())
         Return i
     End Function
 End Module

@@ -47,16 +47,22 @@ Public Class TileTests
     End Sub
 
     <Fact>
-    Public Sub J4_DeleteAndClearAllTakeTilesOff()
-        Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
+    Public Sub J4_DeleteAndClearAllTakeTilesOff_ADoorKeepsItsOwnUntilNew()
+        Dim f = NewFormWithFrame(Function(x) x.Ex_Door)
         Try
-            Dim a = DragTile(f, f.Ex_FrostedGlass1, outsidePanelLeft, Tile_Level1)
-            DragTile(f, f.Ex_Markerboard1, insidePanelLeft, Tile_Level4)
-            Assert.Equal(3, cTile.Count(Function(t) t.Placed))
+            Invoke(f.Ex_StackingFrame_1, "OnMouseDown", Left())
+            Assert.Equal(4, cTile.Count(Function(t) t.Placed And t.WithOnDoor))
+            Dim a = DragTile(f, f.Ex_FrostedGlass1, outsidePanelLeft, FrameTop(f, 1))
+            Assert.Equal(6, cTile.Count(Function(t) t.Placed))
             IntcurrentTile = a
             f.mnuDeleteTile.PerformClick()
-            Assert.Equal(1, cTile.Count(Function(t) t.Placed))
+            Assert.Equal(4, cTile.Count(Function(t) t.Placed))
+            DragTile(f, f.Ex_Markerboard1, insidePanelLeft, FrameTop(f, 1))
+            Assert.Equal(5, cTile.Count(Function(t) t.Placed))
             f.mnuClearAll.PerformClick()
+            Assert.Equal(4, cTile.Count(Function(t) t.Placed And t.WithOnDoor))
+            Assert.Equal(4, cTile.Count(Function(t) t.Placed))
+            f.mnuNew.PerformClick()
             Assert.Equal(0, cTile.Count(Function(t) t.Placed))
         Finally
             f.Close()
