@@ -254,6 +254,7 @@ Partial Public Class HAPAD
         ' With no options on, the tooltip is cleared to empty text.
         If TileON_Counter > 0 Then
             ToolTip.ToolTipTitle = PartNumber
+            ToolTip.ToolTipIcon = ToolTipIcon.Info
             sToolTip = Nothing
 
             'Add Options on/off
@@ -277,8 +278,7 @@ Partial Public Class HAPAD
 
     End Sub
     Private Sub picOption_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picOption.MouseLeave
-        ' Nothing converts to ToolTipIcon.None, so after the first leave the Info icon from the
-        ' designer is no longer shown.
+        ' Nothing converts to ToolTipIcon.None; the next hover sets the Info icon again.
         ToolTip.ToolTipTitle = Nothing
         ToolTip.ToolTipIcon = Nothing
     End Sub

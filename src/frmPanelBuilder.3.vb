@@ -307,7 +307,7 @@ Partial Public Class frmPanelBuilder
         iHeight = CInt(sizeText.Height)
 
         Dim textFlags As TextFormatFlags = TextFormatFlags.SingleLine Or TextFormatFlags.NoClipping
-        TextRenderer.DrawText(e.Graphics, cTile(index).Caption, Me.Font, _
+        TextRenderer.DrawText(e.Graphics, cTile(index).Caption, cTile(index).Font, _
             New Rectangle((cTile(index).Width - iWidth) / 2, _
                           (cTile(index).Height - iHeight) / 2, iWidth, iHeight), _
             SystemColors.ControlText, textFlags)

@@ -218,7 +218,8 @@ Partial Public Class frmPanelBuilder
     Next
 
     ' ItemCount holds the last slot index written, not the number of slots; with slots 0 to 3
-    ' filled it is 3.
+    ' filled it is 3. A type with no option tables still gets its slot m.
+    ReDim Preserve PanelOptionPreview(m)
     PanelOptionPreview(m).ItemCount = z
   End Sub
 
@@ -385,6 +386,7 @@ Partial Public Class frmPanelBuilder
     Dim oldSide As HAPAD.FabricTileSide = cTile(IntcurrentTile).FabricSide
     Dim frm As New frmTileOption
     frm.ShowDialog()
+    frm.Dispose()
     If oldSide <> cTile(IntcurrentTile).FabricSide Or passthruTileChanged Then ChangePassThruFabricOption()
     passthruTileChanged = False
     UpdatePadProperty(IntcurrentTile)
@@ -900,9 +902,9 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
           .Filter = "pty files (*.pty)|*.pty|All files (*.*)|*.*"
           .InitialDirectory = strTheProjectPath
           If .ShowDialog() = DialogResult.OK Then
-            ' The name must contain ".pty" with exactly that case; a file picked through the All
-            ' files filter without it is ignored silently.
-            Dim i As Integer = InStrRev(.FileName, ".pty", -1, CompareMethod.Binary)
+            ' The name must contain ".pty" in any case, as the filter matches; a file picked through
+            ' the All files filter without it is ignored silently.
+            Dim i As Integer = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
             If i <= 0 Then Exit Sub
             If IsFileOpened(.FileName) Then Exit Sub
 
@@ -1053,6 +1055,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
     UseSpecialName = True
     Dim frm As New frmInput
     frm.ShowDialog()
+    frm.Dispose()
     cTile(IntcurrentTile).PartNumber = FindPartNumber_Tile(IntcurrentTile, ConvertTileHeight_TH_STR(cTile(IntcurrentTile).TileHeight), "xx")
     AssignTilePartnumber(IntcurrentTile)
   End Sub

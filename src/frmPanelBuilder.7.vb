@@ -345,7 +345,7 @@ Partial Public Class frmPanelBuilder
 
     Private Sub MnuToolBar_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) _
     Handles MnuToolBar.ItemClicked
-        On Error Resume Next
+        On Error GoTo ToolBarError
         ' Each toolbar item's Tag must match one of these labels. A Tag that matches none does
         ' nothing.
         Select Case e.ClickedItem.Tag.ToString()
@@ -384,6 +384,10 @@ Partial Public Class frmPanelBuilder
                 My.Settings.Save()
 
         End Select
+        Exit Sub
+ToolBarError:
+        ' A failed save, open or print is reported, not skipped.
+        ErrMsg(e.ClickedItem.ToolTipText)
     End Sub
     Private Sub AllWaysOnTop()
         'Sets the current form to alwaystop and adjust all related settings
@@ -865,6 +869,7 @@ Partial Public Class frmPanelBuilder
             TopMost = False
             Dim frmpanelWindow As New frmPanelOptions(pt, newType)
             frmpanelWindow.ShowDialog()
+            frmpanelWindow.Dispose()
             TopMost = boolAlwaysOnTop
         End If
         ' When Cancel is set, neither the top cap nor the door label is updated.

@@ -10,8 +10,8 @@ Module mReadCatalog
                              Optional EditOption As Boolean = False, Optional isTopTrim As Boolean = False)
 
         ' GetTempFileName already creates an empty file and FileMode.Create truncates it. Both
-        ' streams are closed below so other code can open the files by name, and the files are not
-        ' deleted here.
+        ' streams are closed below so other code can open the files by name, and the files are
+        ' deleted once they are read.
         Dim sTempFileNameX As String = IO.Path.GetTempFileName
         Dim TmpFileStreamX As New IO.FileStream(sTempFileNameX, IO.FileMode.Create)
 
@@ -62,6 +62,8 @@ Module mReadCatalog
         Application.DoEvents()
 
         ReadCatalogTempFile(Index, sTempFileNameX, sTempFileNameY, isFrame, isTopTrim, EditOption)
+        IO.File.Delete(sTempFileNameX)
+        IO.File.Delete(sTempFileNameY)
 
     End Sub
     ''' <summary>
@@ -154,11 +156,13 @@ Module mReadCatalog
                     End If
                 End If
 
+                rdrX.Close()
                 Cancel = True
                 Exit Sub
             End If
         Else
             If totalOptions = 0 Then
+                rdrX.Close()
                 Exit Sub
             End If
         End If

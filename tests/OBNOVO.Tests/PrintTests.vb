@@ -116,6 +116,13 @@ Public Class PrintTests
                 Assert.Equal({"??", Nothing, "??"}, .OC)
                 Assert.Equal({"INCOMPLETE OPTIONS", Nothing, "INCOMPLETE OPTIONS"}, .OD)
             End With
+            ' A second type whose frames and tiles have no option tables gets an empty slot.
+            cPanel(0).GTable_Counter = 0
+            cPanel(1).GTable_Counter = 0
+            t.GTable_Counter = 0
+            f.SetupPanelOptionStructure(1)
+            Assert.Equal(2, PanelOptionPreview.Length)
+            Assert.Null(PanelOptionPreview(1).PN)
         Finally
             f.Close()
         End Try
