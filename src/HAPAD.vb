@@ -22,10 +22,6 @@ Partial Public Class HAPAD
         TH_60 = 120
     End Enum
 
-    ''' <summary>
-    ''' Values after None_PT are implicit (Tackable = 1 ... Power_Data_Low_emitting = 18). Inserting
-    ''' a member shifts every later value.
-    ''' </summary>
     Public Enum TileTypes
         None_PT = 0
         Tackable
@@ -104,7 +100,7 @@ Partial Public Class HAPAD
             ' Only cPanel(0) is checked. A StackOnLevel of 0 or less counts as on the door.
             If cPanel(0).Type = cHAPanel.PanelTypes.PT_Door Then ' w/ Door
                 If StackOnLevel <= 0 Then '0 or global
-                    Return (True)
+                    Return True
                 Else
                     Return False
                 End If
@@ -255,7 +251,6 @@ Partial Public Class HAPAD
         If TileON_Counter > 0 Then
             ToolTip.ToolTipTitle = PartNumber
             ToolTip.ToolTipIcon = ToolTipIcon.Info
-            sToolTip = Nothing
 
             'Add Options on/off
             OptNo = OptionsOnToolTip(1, "Option", "Description")
@@ -278,7 +273,7 @@ Partial Public Class HAPAD
 
     End Sub
     Private Sub picOption_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picOption.MouseLeave
-        ' Nothing converts to ToolTipIcon.None; the next hover sets the Info icon again.
+        ' The next hover sets the Info icon again.
         ToolTip.ToolTipTitle = Nothing
         ToolTip.ToolTipIcon = Nothing
     End Sub

@@ -942,7 +942,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
         End If
       Case "OnTop"
         boolAlwaysOnTop = Not boolAlwaysOnTop
-        AllWaysOnTop()
+        AlwaysOnTop()
       Case "StatusBar"
         boolViewStatusBar = Not boolViewStatusBar
         ViewStatusbar()

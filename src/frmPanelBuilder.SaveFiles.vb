@@ -10,15 +10,15 @@ Partial Public Class frmPanelBuilder
     'Format makes sure there is no stupid input....assume info put into comms is correct etc..
 
 
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub OptionCheckMarkerOff(ByVal markersVisible As Boolean)
         Dim c As Integer
 
         For c = 0 To 16
             If cTile(c).Placed Then
-                ' Clear glass, frosted glass and passThru tiles always have their marker hidden,
-                ' even when taking is True.
+                ' Back pieces (Glass_Clear_Bk, Glass_Frosted_Bk, passThru_Bk) always have their
+                ' marker hidden, even when markersVisible is True.
                 If (cTile(c).Type <> HAPAD.TileTypes.Glass_Clear_Bk) And (cTile(c).Type <> HAPAD.TileTypes.Glass_Frosted_Bk) And (cTile(c).Type <> HAPAD.TileTypes.passThru_Bk) Then
-                    cTile(c).picOption.Visible = taking
+                    cTile(c).picOption.Visible = markersVisible
                 Else
                     cTile(c).picOption.Visible = False
                 End If
@@ -27,10 +27,10 @@ Partial Public Class frmPanelBuilder
 
         For c = 0 To 3
             ' Hidden outside panels keep their marker state unchanged.
-            If Outsidepanel(c).Visible Then outsidePic(c).Visible = taking
+            If Outsidepanel(c).Visible Then outsidePic(c).Visible = markersVisible
         Next
 
-        picTopTrimOption.Visible = taking
+        picTopTrimOption.Visible = markersVisible
     End Sub
 
     Private Function CheckIfPanelComplete() As Boolean
@@ -97,21 +97,20 @@ skipCheck:
         Call SavePanelBMP(strTheSIFFiles_Dir & "\" & strPanelTypeName)
 
         'UPDATE LIST...list is updated all the time...
-        Dim tmpText As String
-        Dim i, index As Integer
+        Dim ptyFileName As String
+        Dim i As Integer
 
-        tmpText = strPanelTypeName & ".pty"
+        ptyFileName = strPanelTypeName & ".pty"
         With lstTypesList
             ' FindString matches by case-insensitive prefix, so the name is added only when no
             ' entry begins with it.
-            index = .FindString(tmpText)
-            If index < 0 Then .Items.Add(tmpText)
+            If .FindString(ptyFileName) < 0 Then .Items.Add(ptyFileName)
 
             For i = 0 To lstTypesList.Items.Count - 1 'Un select all...
                 If .SelectedIndex = i Then .SetSelected(i, False)
             Next
 
-            .SelectedIndex = .FindString(tmpText)
+            .SelectedIndex = .FindString(ptyFileName)
         End With
 
         newType = False

@@ -3,19 +3,8 @@ Partial Public Class frmPanelBuilder
 #Region "Form Properties"
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Protected rather than Friend, so a form derived from this one can reach the toolbar.
-    ''' Narrowing the access breaks any such derived form.
-    ''' </summary>
     Protected WithEvents MnuToolBar As System.Windows.Forms.ToolStrip
-    ''' <summary>
-    ''' Public, unlike the other toolbar buttons, so code outside this assembly can reach the help
-    ''' button.
-    ''' </summary>
     Public WithEvents btHelp As System.Windows.Forms.ToolStripButton
-    ''' <summary>
-    ''' Protected like the toolbar, so derived forms can reach the panel context menu.
-    ''' </summary>
     Protected WithEvents mnuPopupPanel As System.Windows.Forms.ContextMenuStrip
 
     Private Sub frmPanelBuilder_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -27,7 +16,7 @@ Partial Public Class frmPanelBuilder
         cCopy = New PBComm.cCaptureScreen
 
         'Control arrays, paired by suffix
-        Pages = New RadioButton() {Nothing, TabG_1, TabG_2, TabG_3, TabG_4, TabG_5, TabG_6, TabG_7, TabG_8, TabG_9, TabG_10, TabG_11, TabG_12, TabG_13}
+        PageButtons = New RadioButton() {Nothing, TabG_1, TabG_2, TabG_3, TabG_4, TabG_5, TabG_6, TabG_7, TabG_8, TabG_9, TabG_10, TabG_11, TabG_12, TabG_13}
         Tab_Page = New TabControl() {Nothing, Tab_Page1, Tab_Page2, Tab_Page3, Tab_Page4, Tab_Page5, Tab_Page6, Tab_Page7, Tab_Page8, Tab_Page9, Tab_Page10, Tab_Page11, Tab_Page12, Tab_Page13}
         Outsidepanel = New Panel() {OutsidePanel0, OutsidePanel1, OutsidePanel2, OutsidePanel3}
         Insidepanel = New Panel() {InsidePanel0, InsidePanel1, InsidePanel2, InsidePanel3}
@@ -101,7 +90,7 @@ Partial Public Class frmPanelBuilder
         boolViewStatusBar = My.Settings.ViewStatusBar
         ViewStatusbar()
         boolAlwaysOnTop = My.Settings.AlwaysOnTop
-        AllWaysOnTop()
+        AlwaysOnTop()
         boolViewPartNumber = My.Settings.ViewPartNumber
         ViewPN()
         boolViewImgOnTile = My.Settings.ViewImgOnTile
@@ -154,8 +143,8 @@ Partial Public Class frmPanelBuilder
         TabG_11.CheckedChanged, TabG_12.CheckedChanged, TabG_13.CheckedChanged
         If Tab_Page Is Nothing Then Exit Sub
         For i As Integer = 1 To 13
-            Tab_Page(i).Visible = Pages(i).Checked
-            If Pages(i).Checked Then Tab_Page(i).BringToFront()
+            Tab_Page(i).Visible = PageButtons(i).Checked
+            If PageButtons(i).Checked Then Tab_Page(i).BringToFront()
         Next
     End Sub
 

@@ -14,8 +14,8 @@ Partial Public Class frmPanelBuilder
 
     Private Sub TileMouseMove(ByVal Index As Integer)
         If Dragging Then
-            ' 100 is the value FindTile_OppositeSide_Idx returns when no tile matches, so a move
-            ' for that index is ignored.
+            ' 100 is the "no tile" index (FindAvailableTileIndex, FindTile_OppositeSide_Idx), so a
+            ' move for it is ignored.
             If Index = 100 Then Exit Sub
             Dim intButtonEdge As Integer
             Dim intButtonBottom As Integer '                                                            Used when checking allowed placement areas
@@ -23,8 +23,7 @@ Partial Public Class frmPanelBuilder
             Dim intPanelBottom As Integer '                                                             Used when checking allowed placement areas
             Dim intPanelInRight As Integer '                                                            Used when checking allowed placement areas
             Dim intPanelInBottom As Integer '                                                           Used when checking allowed placement areas
-            Dim ptnew As New Point
-            ptnew = PointToClient(MousePosition)
+            Dim ptnew As Point = PointToClient(MousePosition)
             ' The new location is the cursor in form coordinates shifted by mouseX and mouseY plus
             ' 2. A cursor at (200,150) with mouseX -10 and mouseY -5 gives (192,147).
             ptnew.Offset(mouseX + 2, mouseY + 2)
@@ -42,36 +41,36 @@ Partial Public Class frmPanelBuilder
             '****************************************************
             'Check for Panelation
             '****************************************************
-            If intButtonEdge < intPanelRight + 3 And intButtonBottom <= intPanelBottom + 3 And _
-                cTile(Index).Left > Outsidepanel(0).Left - 3 + panelLeft And _
-                cTile(Index).Top > Outsidepanel(0).Top - 3 + panelTop And _
+            If intButtonEdge < intPanelRight + TILEDRIFTALLOWANCE And intButtonBottom <= intPanelBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Outsidepanel(0).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Outsidepanel(0).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Outsidepanel(0).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Panel) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
                 Else
                     CanNotPlace(Index)
                 End If
-            ElseIf intButtonEdge < intPanelRight + 3 And intButtonBottom < intPanelBottom + 3 And _
-                cTile(Index).Left > Outsidepanel(1).Left - 3 + panelLeft And _
-                cTile(Index).Top > Outsidepanel(1).Top - 3 + panelTop And _
+            ElseIf intButtonEdge < intPanelRight + TILEDRIFTALLOWANCE And intButtonBottom < intPanelBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Outsidepanel(1).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Outsidepanel(1).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Outsidepanel(1).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Panel) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
                 Else
                     CanNotPlace(Index)
                 End If
-            ElseIf intButtonEdge < intPanelRight + 3 And intButtonBottom < intPanelBottom + 3 And _
-                cTile(Index).Left > Outsidepanel(2).Left - 3 + panelLeft And _
-                cTile(Index).Top > Outsidepanel(2).Top - 3 + panelTop And _
+            ElseIf intButtonEdge < intPanelRight + TILEDRIFTALLOWANCE And intButtonBottom < intPanelBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Outsidepanel(2).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Outsidepanel(2).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Outsidepanel(2).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Panel) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
                 Else
                     CanNotPlace(Index)
                 End If
-            ElseIf intButtonEdge < intPanelRight + 3 And intButtonBottom < intPanelBottom + 3 And _
-                cTile(Index).Left > Outsidepanel(3).Left - 3 + panelLeft And _
-                cTile(Index).Top > Outsidepanel(3).Top - 3 + panelTop And _
+            ElseIf intButtonEdge < intPanelRight + TILEDRIFTALLOWANCE And intButtonBottom < intPanelBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Outsidepanel(3).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Outsidepanel(3).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Outsidepanel(3).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Panel) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
@@ -81,36 +80,36 @@ Partial Public Class frmPanelBuilder
                 '****************************************************
                 'Check for InsertPanelation
                 '****************************************************
-            ElseIf intButtonEdge < intPanelInRight + 3 And intButtonBottom < intPanelInBottom + 3 And _
-                cTile(Index).Left > Insidepanel(0).Left - 3 + panelLeft And _
-                cTile(Index).Top > Insidepanel(0).Top - 3 + panelTop And _
+            ElseIf intButtonEdge < intPanelInRight + TILEDRIFTALLOWANCE And intButtonBottom < intPanelInBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Insidepanel(0).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Insidepanel(0).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Insidepanel(0).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Tile) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
                 Else
                     CanNotPlace(Index)
                 End If
-            ElseIf intButtonEdge < intPanelInRight + 3 And intButtonBottom < intPanelInBottom + 3 And _
-                cTile(Index).Left > Insidepanel(1).Left - 3 + panelLeft And _
-                cTile(Index).Top > Insidepanel(1).Top - 3 + panelTop And _
+            ElseIf intButtonEdge < intPanelInRight + TILEDRIFTALLOWANCE And intButtonBottom < intPanelInBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Insidepanel(1).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Insidepanel(1).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Insidepanel(1).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Tile) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
                 Else
                     CanNotPlace(Index)
                 End If
-            ElseIf intButtonEdge < intPanelInRight + 3 And intButtonBottom < intPanelInBottom + 3 And _
-                cTile(Index).Left > Insidepanel(2).Left - 3 + panelLeft And _
-                cTile(Index).Top > Insidepanel(2).Top - 3 + panelTop And _
+            ElseIf intButtonEdge < intPanelInRight + TILEDRIFTALLOWANCE And intButtonBottom < intPanelInBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Insidepanel(2).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Insidepanel(2).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Insidepanel(2).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Tile) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
                 Else
                     CanNotPlace(Index)
                 End If
-            ElseIf intButtonEdge < intPanelInRight + 3 And intButtonBottom < intPanelInBottom + 3 And _
-                cTile(Index).Left > Insidepanel(3).Left - 3 + panelLeft And _
-                cTile(Index).Top > Insidepanel(3).Top - 3 + panelTop And _
+            ElseIf intButtonEdge < intPanelInRight + TILEDRIFTALLOWANCE And intButtonBottom < intPanelInBottom + TILEDRIFTALLOWANCE And _
+                cTile(Index).Left > Insidepanel(3).Left - TILEDRIFTALLOWANCE + panelLeft And _
+                cTile(Index).Top > Insidepanel(3).Top - TILEDRIFTALLOWANCE + panelTop And _
                 Insidepanel(3).Visible = True Then
                 If CheckIf_OK_ToPlaceTile(Index, PBDragButton.PanelLocations.Tile) = True Then
                     cTile(Index).Placeable = PBDragButton.PlacementConstants.InPlace
@@ -214,7 +213,6 @@ Partial Public Class frmPanelBuilder
         SnapTileIntoPlace(newIndex, t.PanelLocation)
         ' Runs after the back piece has been snapped into place.
         mTileInfo.CheckForStrays()
-        t = Nothing
     End Sub
 
     Private Sub cTile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -289,20 +287,18 @@ Partial Public Class frmPanelBuilder
         Dim Index As Short
         Index = CType(sender, HAPAD).Index
         ' Tiles whose type is NotSet get no caption.
-        If Not CType(cTile(Index).Type, HAPAD.TileTypes) = HAPAD.TileTypes.NotSet Then
+        If Not cTile(Index).Type = HAPAD.TileTypes.NotSet Then
             RenderText(e, Index)
         End If
     End Sub
 
     ''' <summary>
     ''' Centres the caption in the tile. For an 80 x 40 tile and a 50 x 14 caption, the box starts
-    ''' at (15,13). The halves are Doubles converted to Integer, so 15.5 becomes 16 and 16.5 also
-    ''' becomes 16.
+    ''' at (15,13).
     ''' </summary>
     Private Sub RenderText(ByVal e As System.Windows.Forms.PaintEventArgs, ByVal index As Integer)
         Dim iWidth As Integer, iHeight As Integer
-        Dim sizeText As New SizeF
-        sizeText = e.Graphics.MeasureString(cTile(index).Caption, cTile(index).Font)
+        Dim sizeText As SizeF = e.Graphics.MeasureString(cTile(index).Caption, cTile(index).Font)
         iWidth = CInt(sizeText.Width)
         iHeight = CInt(sizeText.Height)
 

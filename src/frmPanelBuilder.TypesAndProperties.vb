@@ -389,7 +389,7 @@ ToolBarError:
         ' A failed save, open or print is reported, not skipped.
         ErrMsg(e.ClickedItem.ToolTipText)
     End Sub
-    Private Sub AllWaysOnTop()
+    Private Sub AlwaysOnTop()
         'Sets the current form to alwaystop and adjust all related settings
 
         TopMost = boolAlwaysOnTop

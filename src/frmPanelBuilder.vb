@@ -54,10 +54,6 @@ Partial Public Class frmPanelBuilder
     Friend WithEvents ToolStripStatusLabel7 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel8 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents picStatusBarColor As System.Windows.Forms.ToolStripStatusLabel
-    ''' <summary>
-    ''' System.Windows.Forms.Timer raises Tick on the UI thread, so Tick handlers can update
-    ''' controls directly. A long Tick handler blocks painting and input until it returns.
-    ''' </summary>
     Friend WithEvents Timer As System.Windows.Forms.Timer
     Friend WithEvents mnuTileColor As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTileToDefault As System.Windows.Forms.ToolStripMenuItem
@@ -104,10 +100,6 @@ Partial Public Class frmPanelBuilder
     Friend WithEvents cboTypes As System.Windows.Forms.ComboBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents txtPanelTypeDescription As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' C1DockingTab and C1DockingTabPage come from ComponentOne C1Command, which is why
-    ''' C1.Win.C1Command is imported.
-    ''' </summary>
     Friend WithEvents C1DockingTab As C1.Win.C1Command.C1DockingTab
     Friend WithEvents c1dtpPanelTypes As C1.Win.C1Command.C1DockingTabPage
     Friend WithEvents lstTypesList As System.Windows.Forms.ListBox
@@ -198,24 +190,12 @@ Partial Public Class frmPanelBuilder
     Dim runcatalog As Boolean
     Dim boolCatalogView As Boolean
     Dim Dragging As Boolean
-    ''' <summary>
-    ''' In VB.NET, one As clause types every name in the list, so all four of these are Integer, not
-    ''' just DragY.
-    ''' </summary>
     Dim mouseX, mouseY, DragX, DragY As Integer
     Dim m_Drag As Boolean   'Flag-indicates if control is being dragged.
 
     'Property Type ComboBox vars
     Dim newType As Boolean
-    ''' <summary>
-    ''' Starts as Nothing, not an empty string. Calling a String member on it before assignment
-    ''' throws NullReferenceException. VB's = operator, by contrast, treats Nothing as equal to "".
-    ''' </summary>
     Dim CurrentSelectedType As String
-    ''' <summary>
-    ''' Integer fields start at 0, which is also the first valid list index. Until this is assigned,
-    ''' "nothing selected" cannot be told apart from the first entry.
-    ''' </summary>
     Dim selectedPanelIndex As Integer
 
     'Declaration for capturing screen
@@ -226,11 +206,6 @@ Partial Public Class frmPanelBuilder
     Dim panelLeft As Integer
     Dim HeightNoStatusbar As Integer
     Dim HeightStatusbar As Integer
-    ''' <summary>
-    ''' Class-level Booleans start False when the form is created. Each of these view options is
-    ''' therefore off until code sets it, and any option meant to start on must be assigned before
-    ''' first use.
-    ''' </summary>
     Dim boolViewStatusBar As Boolean
     Dim boolAlwaysOnTop As Boolean
     Dim boolViewPartNumber As Boolean
@@ -241,12 +216,7 @@ Partial Public Class frmPanelBuilder
     '*************************************************************
 
     'Array of TabControl
-    Dim Pages() As RadioButton
-    ''' <summary>
-    ''' An array field declared with empty parentheses is Nothing until it is assigned or ReDim'd.
-    ''' Indexing it or reading its Length before then throws NullReferenceException. The same holds
-    ''' for every array field in this class.
-    ''' </summary>
+    Dim PageButtons() As RadioButton
     Dim Tab_Page() As TabControl
     Dim Outsidepanel() As Panel
     Dim Insidepanel() As Panel
@@ -256,39 +226,17 @@ Partial Public Class frmPanelBuilder
 
     'This is image hold frame groups
     Dim Ex_PBaseFrame() As PictureBox
-    ''' <summary>
-    ''' Nothing until assigned, like the other PictureBox arrays. Its length is not tied to the
-    ''' number of Ex_BaseFrame or Ex_StackingFrame pictures declared above.
-    ''' </summary>
     Dim Ex_AddFrame() As PictureBox
     Dim lblAddOnNumber() As System.Windows.Forms.Label
 
     'Array of Insidemark
     Dim Text_Note() As String
-    ''' <summary>
-    ''' VB names are case-insensitive. These arrays, and Outsidepanel, Insidepanel, outsidePic,
-    ''' lblpanelout, pnlLabel and Tab_Page, take those names in every casing. A control added as
-    ''' OutsideMark or InsidePanel would clash with them. The numbered controls avoid this only
-    ''' through their suffixes.
-    ''' </summary>
     Dim OutsideMark() As Label
     Dim InsideMark() As Label
 
-    ''' <summary>
-    ''' Both flags start False. Both are declared independently, so setting one does not clear the
-    ''' other.
-    ''' </summary>
     Dim IconGreen As Boolean
     Dim IconRed As Boolean
-    ''' <summary>
-    ''' Stays Nothing until a file name is stored. Test it with String.IsNullOrEmpty before calling
-    ''' members on it.
-    ''' </summary>
     Dim FileOpened As String    'This var will set with open file name
-    ''' <summary>
-    ''' Starts False. It is a separate field from the mnuPrintPreview menu item and btPrintPreview
-    ''' button, so their states are not linked automatically.
-    ''' </summary>
     Dim PrintPreview As Boolean
 
     'Variable detection of the stacking and adding off
@@ -299,39 +247,18 @@ Partial Public Class frmPanelBuilder
     Dim Ctrl_Insert As Boolean
     Dim boolCTRL_OKPlace As Boolean
     Dim Captured_Index As Integer
-    ''' <summary>
-    ''' Short holds only -32768 to 32767. Because VB checks integer overflow by default, storing a
-    ''' larger Integer here with CShort or an implicit conversion raises OverflowException.
-    ''' </summary>
     Dim intTileInside() As Short
     Dim intTileOutside() As Short
-    ''' <summary>
-    ''' These found-flags are separate arrays from intTileInside and intTileOutside. Nothing in
-    ''' these declarations keeps their lengths equal, so code that walks them together must size
-    ''' them together.
-    ''' </summary>
     Dim boolFoundInside() As Boolean
     Dim boolFoundOutside() As Boolean
-    ''' <summary>
-    ''' This is a binary Double, so summed prices drift: 0.1 + 0.2 gives 0.30000000000000004, not
-    ''' 0.3. Round when displaying or comparing totals.
-    ''' </summary>
     Dim ListPriceTotal As Double
     Dim Segments As Integer
     Dim SegmentIndex() As Integer
     Dim lstTypeHeight As Integer
 
-    ''' <summary>
-    ''' Dim at class level is Private. These helper objects are reachable only inside
-    ''' frmPanelBuilder and are Nothing until created.
-    ''' </summary>
     Dim cmm As PBComm.cComm
     Dim cPrint As PBPrint.cPanelTypePreview
     Dim cCursors As PBComm.cCursor
-    ''' <summary>
-    ''' Unlike the Dim fields around it, this one is Public. Other code holding a reference to the
-    ''' form can read or replace it, so it may not be the instance this form created.
-    ''' </summary>
     Public cCopy As PBComm.cCaptureScreen
 
     ' newProperty is set to True to tell the
@@ -341,10 +268,6 @@ Partial Public Class frmPanelBuilder
     ' property values of the selected screen obect
     Dim newProperty As Boolean
 
-    ''' <summary>
-    ''' Short, like the tile arrays above, so a value outside -32768 to 32767 raises
-    ''' OverflowException on assignment.
-    ''' </summary>
     Dim BackTileIndex As Short
 
     ' ******  Stack30 ******

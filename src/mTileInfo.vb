@@ -120,7 +120,6 @@ Module mTileInfo
     ''' backing and unlisted types give "".
     ''' </summary>
     Public Function FindPartNumber_Tile(ByVal Index As Integer, ByVal TheHeight As String, ByVal TheWidth As String) As String
-        Dim prefix As String = ""
         Dim PartNumber1 As String = TheHeight & TheWidth
 
         Select Case cTile(Index).Type
@@ -175,14 +174,12 @@ Module mTileInfo
     ''' slot.
     ''' </summary>
     Public Function FindPartNumber_CustomMountingKit(ByVal theHeight As String, ByVal theWidth As String) As String
-        Dim PartNumber1 As String = theHeight & theWidth
-        Return PN_Prefix_T & PartNumber1 & "CK"
+        Return PN_Prefix_T & theHeight & theWidth & "CK"
     End Function
     ''' <summary>
     ''' Each level's band is bounded by midpoints of adjacent Tile_Level values, so the chain works
     ''' only when Tile_Level1 through Tile_Level7 descend. A top exactly on a midpoint takes the
-    ''' higher level because earlier branches are tested first. Midpoints use floating division, so
-    ''' levels 100 and 75 put the first boundary at 87.5.
+    ''' higher level because earlier branches are tested first.
     ''' </summary>
     Public Function CheckTileLevel(ByVal tileTop As Integer) As Short
 
@@ -222,7 +219,7 @@ Module mTileInfo
     ''' </summary>
     Public Sub CheckForStrays()
         Dim tileIndex As Integer
-        Dim tileTop As Integer
+        Dim otherIndex As Integer
 
         Dim ThereIsAnotherTileThere As Boolean 'a tile is either not present or an asscociated Frost or Clear is found
 
@@ -230,15 +227,15 @@ Module mTileInfo
             If cTile(tileIndex).Type = HAPAD.TileTypes.Glass_Frosted_Bk Or cTile(tileIndex).Type = HAPAD.TileTypes.Glass_Clear_Bk Or cTile(tileIndex).Type = HAPAD.TileTypes.passThru_Bk Then
 
                 If cTile(tileIndex).Placed Then
-                    For tileTop = 0 To 16
-                        If tileTop <> tileIndex Then
-                            If cTile(tileTop).Placed Then
+                    For otherIndex = 0 To 16
+                        If otherIndex <> tileIndex Then
+                            If cTile(otherIndex).Placed Then
                                 ' Tops strictly within 2 count as the same row. With whole-number
                                 ' tops, a backing tile at 100 matches tops 99 to 101.
-                                If cTile(tileTop).Top > cTile(tileIndex).Top - 2 And cTile(tileTop).Top < (cTile(tileIndex).Top + 2) Then
-                                    If cTile(tileTop).Type = HAPAD.TileTypes.Glass_Clear _
-                                    Or cTile(tileTop).Type = HAPAD.TileTypes.Glass_Frosted _
-                                    Or cTile(tileTop).Type = HAPAD.TileTypes.PassThru Then
+                                If cTile(otherIndex).Top > cTile(tileIndex).Top - 2 And cTile(otherIndex).Top < (cTile(tileIndex).Top + 2) Then
+                                    If cTile(otherIndex).Type = HAPAD.TileTypes.Glass_Clear _
+                                    Or cTile(otherIndex).Type = HAPAD.TileTypes.Glass_Frosted _
+                                    Or cTile(otherIndex).Type = HAPAD.TileTypes.PassThru Then
                                         ThereIsAnotherTileThere = True
                                         Exit For
                                     End If
@@ -286,16 +283,16 @@ Module mTileInfo
             '
             .Level = -1
             .OnPassThruFrame = False
-            .PanelLocation = 0
+            .PanelLocation = DragButton.PBDragButton.PanelLocations.PL_None
             .PartNumber = ""
             .Picture = Nothing
             '
             .PlacedLeft = 32000
             .PlacedTop = 32000
             .PlacedLevel = -1
-            .PlacedLocation = 0
+            .PlacedLocation = DragButton.PBDragButton.PanelLocations.PL_None
             .Place_Type = HAPAD.TileTypes.None_PT
-            .Placeable = 0
+            .Placeable = DragButton.PBDragButton.PlacementConstants.NotPlaceable
             '
             .GTable_Counter = 0
             .TileON_Counter = 0
