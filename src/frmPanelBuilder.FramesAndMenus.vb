@@ -339,7 +339,7 @@ Partial Public Class frmPanelBuilder
     ' newProperty is True only while the property window is shown and updated.
     newProperty = True
     ShowPropertyWindow(False)
-    PropertyWindowUpdtated(False)
+    PropertyWindowUpdated(False)
     newProperty = False
   End Sub
   ''' <summary>

@@ -11,16 +11,16 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Copies the outside tile at Outside_index onto the inside tile slot Inside_index, placing it
-    ''' at location s. A parentIndex of -1 or 100 means no parent. Any other value nests the copy
+    ''' at location. A parentIndex of -1 or 100 means no parent. Any other value nests the copy
     ''' inside that tile at 0,0 and links the two tiles both ways.
     ''' </summary>
-    Private Sub DoMatch(ByVal Inside_index As Short, ByVal s As DragButton.PBDragButton.PanelLocations,
+    Private Sub DoMatch(ByVal Inside_index As Short, ByVal location As DragButton.PBDragButton.PanelLocations,
                         ByVal Outside_index As Integer, Optional ByVal parentIndex As Short = -1)
         With cTile(Inside_index)
             .Index = Inside_index
             .Enabled = True
             .Placed = True
-            .Placeable = 0
+            .Placeable = DragButton.PBDragButton.PlacementConstants.NotPlaceable
             .Type = cTile(Outside_index).Type
             .Height = cTile(Outside_index).Height
             .TileHeight = cTile(Outside_index).TileHeight
@@ -29,7 +29,7 @@ Partial Public Class frmPanelBuilder
             .ACADColor = cTile(Outside_index).ACADColor
             .StackOnLevel = cTile(Outside_index).StackOnLevel
             .Level = cTile(Outside_index).Level
-            .PanelLocation = s
+            .PanelLocation = location
             .FabricTileIndex = cTile(Outside_index).FabricTileIndex
             .FabricSide = cTile(Outside_index).FabricSide
             If parentIndex >= 0 And parentIndex <> 100 Then
@@ -142,26 +142,26 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Sub EditTileColor(ByVal LoadColor As Color, ByVal EditTile As Boolean)
         Dim colorcount As Short
-        Dim colorpal_eq As String = ""
-        Dim colorlab_eq As String = ""
+        Dim paletteColors As String = ""
+        Dim paletteLabels As String = ""
         ' The form drops TopMost so the picker dialog is not hidden behind it. TopMost is restored
         ' at the end, also when the picker is cancelled.
         TopMost = False
         For colorcount = 1 To 10
-            If colorpal_eq = "" Then
-                colorpal_eq = ColorTranslator.ToOle(ColorColor(colorcount))
+            If paletteColors = "" Then
+                paletteColors = ColorTranslator.ToOle(ColorColor(colorcount))
             Else
-                colorpal_eq = colorpal_eq & " " & ColorTranslator.ToOle(ColorColor(colorcount))
+                paletteColors = paletteColors & " " & ColorTranslator.ToOle(ColorColor(colorcount))
             End If
         Next
         For colorcount = 1 To 10
             If colorcount = 1 Then
-                colorlab_eq = UCase(ColorText(colorcount))
+                paletteLabels = UCase(ColorText(colorcount))
             Else
-                colorlab_eq = colorlab_eq & " " & UCase(ColorText(colorcount))
+                paletteLabels = paletteLabels & " " & UCase(ColorText(colorcount))
             End If
         Next
-        cColor.LoadColorPicker(LoadColor, colorpal_eq, colorlab_eq)
+        cColor.LoadColorPicker(LoadColor, paletteColors, paletteLabels)
         If cColor.OkToChangeColor() Then
             If EditTile Then
                 Dim i As Short
@@ -195,7 +195,7 @@ Partial Public Class frmPanelBuilder
             ' newProperty stays True while the grid is rebuilt, so the SelectedGridItemChanged
             ' handlers exit early and selecting the Color row does not reopen the colour picker.
             ShowPropertyWindow(True)
-            PropertyWindowUpdtated(True)
+            PropertyWindowUpdated(True)
             newProperty = False
         End If
         TopMost = boolAlwaysOnTop
@@ -318,21 +318,21 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Returns how many items are selected, not an index. SelectedTypes is sized to the whole list
+    ''' Returns how many items are selected. SelectedTypes is sized to the whole list
     ''' and keeps each selected name at its list position, leaving other slots empty. An empty list
     ''' gives an empty array and a result of 0.
     ''' </summary>
-    Private Function MultiselectedIndex() As Integer
-        Dim cnt As Integer, LastSelectedIndex As Integer
+    Private Function CountSelectedTypes() As Integer
+        Dim cnt As Integer, selectedCount As Integer
         Dim maxindex As Integer = Me.lstTypesList.Items.Count - 1
         ReDim SelectedTypes(maxindex)
         For cnt = 0 To maxindex
             If Me.lstTypesList.GetSelected(cnt) Then
-                LastSelectedIndex += 1
+                selectedCount += 1
                 SelectedTypes(cnt) = Me.lstTypesList.Items(cnt)
             End If
         Next
-        Return LastSelectedIndex
+        Return selectedCount
     End Function
     Private Sub mnuPrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPrintPreview.Click
         'Show Preview Window
@@ -447,14 +447,14 @@ ToolBarError:
         My.Settings.Save()
     End Sub
 
-    Private Sub sifOption_Color(ByVal optionColor As Boolean)
+    Private Sub sifOption_Color(ByVal tag5IsColor As Boolean)
         'Turn sif option color option on 
-        My.Settings.Tag5IsColor = optionColor
+        My.Settings.Tag5IsColor = tag5IsColor
         My.Settings.Save()
-        bool_TAG5_IsColor = optionColor
-        mnuSIFTag5Color.Checked = optionColor
+        bool_TAG5_IsColor = tag5IsColor
+        mnuSIFTag5Color.Checked = tag5IsColor
         ' The two SIF tag 5 menu items are mutually exclusive, so exactly one of them is checked.
-        mnuSIFTag5SideLevel.Checked = Not optionColor
+        mnuSIFTag5SideLevel.Checked = Not tag5IsColor
     End Sub
     Private Sub cboTypes_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboTypes.MouseMove
         If cboTypes.Text.Length < 20 Then
@@ -464,8 +464,8 @@ ToolBarError:
     End Sub
     Private Sub cboTypes_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTypes.DropDown
         Dim cnt As Integer
-        Dim iName As String
-        iName = cboTypes.Text
+        Dim typedName As String
+        typedName = cboTypes.Text
         cboTypes.Items.Clear()
         If Outsidepanel(0).Visible Then
             For cnt = 65 To 90 'Use ASCII values. "A" to "Z"
@@ -476,13 +476,12 @@ ToolBarError:
         End If
         ' The typed name is saved before the list is cleared and restored afterwards, so it is
         ' kept.
-        cboTypes.Text = iName
+        cboTypes.Text = typedName
     End Sub
 
 
     Private Sub cboTypes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
         Handles cboTypes.KeyPress
-        ' Setting Handled to True drops the typed character.
         e.Handled = cValidation.InvalidKeyChar(e)
     End Sub
     Private Sub cboTypes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboTypes.KeyDown
@@ -495,7 +494,7 @@ ToolBarError:
         cPanel(0).TypeDescription = Me.txtPanelTypeDescription.Text
     End Sub
     Private Sub txtPanelTypeDescription_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPanelTypeDescription.MouseHover
-        SetToolTips(CType(sender, TextBox), Me.txtPanelTypeDescription.Text, "", ToolTipIcon.None)
+        SetToolTips(sender, Me.txtPanelTypeDescription.Text, "", ToolTipIcon.None)
     End Sub
     Private Sub cboTypes_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTypes.MouseLeave
         Status_Text_Icon("", Nothing)
@@ -524,7 +523,7 @@ ToolBarError:
             cPanel(0).PartNumber = FindPartNumber_Panel(cPanel(0).Type, ConvertPanelHeight_PH_STR(cPanel(0).pHeight), "xx")
         End If
         AssignPanelPartnumber(0)
-        PropertyWindowUpdtated(False)
+        PropertyWindowUpdated(False)
         typeChanged = True
     End Sub
     Private Sub PanelPropertyGrid_SelectedGridItemChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.SelectedGridItemChangedEventArgs) Handles PanelPropertyGrid.SelectedGridItemChanged
@@ -569,13 +568,12 @@ ToolBarError:
                 ' e.OldValue must be used because the property class has already written the new
                 ' side onto the tile. Only a real change of side triggers the pass-through fabric
                 ' update.
-                Dim oldSide As String = CStr(e.OldValue) 'e.ChangedItem.Value on this sub is new value, but within the cFabricTileProperyClass the value had aleady been changed.
-                If oldSide <> theTile.FabricSide.ToString() Then
+                If CStr(e.OldValue) <> theTile.FabricSide.ToString() Then
                     ChangePassThruFabricOption()
                 End If
         End Select
         theTile.Refresh()
-        PropertyWindowUpdtated(True)
+        PropertyWindowUpdated(True)
         typeChanged = True
     End Sub
     ''' <summary>
@@ -692,7 +690,7 @@ ToolBarError:
         UpdatePadProperty(IntcurrentTile)
         newProperty = True
         ShowPropertyWindow(True)
-        PropertyWindowUpdtated(True)
+        PropertyWindowUpdated(True)
         newProperty = False
     End Sub
     Private Sub ShowPropertyWindow(ByVal tile As Boolean)
@@ -709,7 +707,7 @@ ToolBarError:
         End If
         C1DockingTab.SelectedTab = c1dtpProperties
     End Sub
-    Private Sub PropertyWindowUpdtated(ByVal isTile As Boolean)
+    Private Sub PropertyWindowUpdated(ByVal isTile As Boolean)
         'Update the form.
         If Not isTile Then
             PanelPropertyGrid.Update()
@@ -751,8 +749,7 @@ ToolBarError:
     Private Sub UpdateToptrimProperty()
         ToptrimPropertyGrid.SelectedObject = Nothing
         With cPanel(0)
-            Dim strTop As String = ConvertToptrim_Str(.TopTrim)
-            ToptrimPropertyGrid.SelectedObject = New cTopTrimProperty(.TopTrimOptions, .TopTrimPartNumber, strTop)
+            ToptrimPropertyGrid.SelectedObject = New cTopTrimProperty(.TopTrimOptions, .TopTrimPartNumber, ConvertToptrim_Str(.TopTrim))
         End With
         ToptrimPropertyGrid.Refresh()
         ToptrimPropertyGrid.BringToFront()
@@ -791,9 +788,7 @@ ToolBarError:
         'C1 controls crash on the computers that running on Windows 98 when reloads the form after the form is moved.
 
         C1DockingTab.SelectedTab = c1dtpPanelTypes
-        Dim itemTag As String
-        itemTag = e.ClickedItem.Tag.ToString
-        Select Case itemTag
+        Select Case e.ClickedItem.Tag.ToString
             ' saves the types file only, not the project file.
             Case "Save"
                 SaveFiles()
@@ -804,9 +799,8 @@ ToolBarError:
                 End If
                 OpenPanelTypeSelected()
             Case "Preview"
-                SelectedListIndex = MultiselectedIndex()
-                ' MultiselectedIndex returns a count, so any value above 0 means at least one type
-                ' is selected.
+                SelectedListIndex = CountSelectedTypes()
+                ' Any count above 0 means at least one type is selected.
                 If SelectedListIndex > 0 Then
                     SetPrintVariables(Me.lstTypesList.Items.Count - 1, SelectedTypes)
                 Else
@@ -814,20 +808,20 @@ ToolBarError:
                     Exit Sub
                 End If
             Case "Delete"
-                ' tempType is only set when the panel type that is currently open is among the
+                ' selectedOpenType is only set when the panel type that is currently open is among the
                 ' selected types. After a successful delete, the work area is then cleared so it
                 ' does not show a type whose file is gone.
-                Dim tempType As String = Nothing
-                SelectedListIndex = MultiselectedIndex()
+                Dim selectedOpenType As String = Nothing
+                SelectedListIndex = CountSelectedTypes()
                 If SelectedListIndex > 0 Then
                     For i As Integer = 0 To Me.lstTypesList.Items.Count - 1
-                        If SelectedTypes(i) = strPanelTypeName & ".pty" Then tempType = SelectedTypes(i)
+                        If SelectedTypes(i) = strPanelTypeName & ".pty" Then selectedOpenType = SelectedTypes(i)
                     Next
                 End If
                 If cmm.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, _
                                               strThe3DSym_Dir, strTheSIFFiles_Dir, ".pty") Then
 
-                    If tempType = strPanelTypeName & ".pty" Then
+                    If selectedOpenType = strPanelTypeName & ".pty" Then
                         ClearAllTiles()
                         ClearFrame()
                     End If

@@ -32,7 +32,7 @@ Partial Class frmPanelOptions
     Me.optLever = New System.Windows.Forms.RadioButton()
     Me._imgHandle_0 = New System.Windows.Forms.PictureBox()
     Me._imgHandle_1 = New System.Windows.Forms.PictureBox()
-    Me.pnlHandgedDoor = New System.Windows.Forms.Panel()
+    Me.pnlHingedDoor = New System.Windows.Forms.Panel()
     Me.GroupBox3 = New System.Windows.Forms.GroupBox()
     Me.optLowEmittingFabTile = New System.Windows.Forms.RadioButton()
     Me.optStandardFabTile = New System.Windows.Forms.RadioButton()
@@ -58,7 +58,7 @@ Partial Class frmPanelOptions
     Me.fraDoorHardware.SuspendLayout()
     CType(Me._imgHandle_0, System.ComponentModel.ISupportInitialize).BeginInit()
     CType(Me._imgHandle_1, System.ComponentModel.ISupportInitialize).BeginInit()
-    Me.pnlHandgedDoor.SuspendLayout()
+    Me.pnlHingedDoor.SuspendLayout()
     Me.GroupBox3.SuspendLayout()
     Me.pnlSlidingDoor.SuspendLayout()
     Me.GroupBox2.SuspendLayout()
@@ -276,15 +276,15 @@ Partial Class frmPanelOptions
     Me._imgHandle_1.TabIndex = 19
     Me._imgHandle_1.TabStop = False
     '
-    'pnlHandgedDoor
+    'pnlHingedDoor
     '
-    Me.pnlHandgedDoor.Controls.Add(Me.GroupBox3)
-    Me.pnlHandgedDoor.Controls.Add(Me.fraDoorSwing)
-    Me.pnlHandgedDoor.Controls.Add(Me.fraDoorHardware)
-    Me.pnlHandgedDoor.Location = New System.Drawing.Point(3, 58)
-    Me.pnlHandgedDoor.Name = "pnlHandgedDoor"
-    Me.pnlHandgedDoor.Size = New System.Drawing.Size(357, 218)
-    Me.pnlHandgedDoor.TabIndex = 42
+    Me.pnlHingedDoor.Controls.Add(Me.GroupBox3)
+    Me.pnlHingedDoor.Controls.Add(Me.fraDoorSwing)
+    Me.pnlHingedDoor.Controls.Add(Me.fraDoorHardware)
+    Me.pnlHingedDoor.Location = New System.Drawing.Point(3, 58)
+    Me.pnlHingedDoor.Name = "pnlHingedDoor"
+    Me.pnlHingedDoor.Size = New System.Drawing.Size(357, 218)
+    Me.pnlHingedDoor.TabIndex = 42
     '
     'GroupBox3
     '
@@ -541,7 +541,7 @@ Partial Class frmPanelOptions
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
     Me.ClientSize = New System.Drawing.Size(366, 322)
-    Me.Controls.Add(Me.pnlHandgedDoor)
+    Me.Controls.Add(Me.pnlHingedDoor)
     Me.Controls.Add(Me.grpTopTrims)
     Me.Controls.Add(Me.chkDisplayWindow)
     Me.Controls.Add(Me.cmdOK)
@@ -564,7 +564,7 @@ Partial Class frmPanelOptions
     Me.fraDoorHardware.ResumeLayout(False)
     CType(Me._imgHandle_0, System.ComponentModel.ISupportInitialize).EndInit()
     CType(Me._imgHandle_1, System.ComponentModel.ISupportInitialize).EndInit()
-    Me.pnlHandgedDoor.ResumeLayout(False)
+    Me.pnlHingedDoor.ResumeLayout(False)
     Me.GroupBox3.ResumeLayout(False)
     Me.pnlSlidingDoor.ResumeLayout(False)
     Me.GroupBox2.ResumeLayout(False)
@@ -593,7 +593,7 @@ Partial Class frmPanelOptions
   Public WithEvents optLever As System.Windows.Forms.RadioButton
   Public WithEvents _imgHandle_0 As System.Windows.Forms.PictureBox
   Public WithEvents _imgHandle_1 As System.Windows.Forms.PictureBox
-  Friend WithEvents pnlHandgedDoor As System.Windows.Forms.Panel
+  Friend WithEvents pnlHingedDoor As System.Windows.Forms.Panel
   Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
   Public WithEvents opt36W As System.Windows.Forms.RadioButton
   Public WithEvents opt30W As System.Windows.Forms.RadioButton

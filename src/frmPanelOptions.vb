@@ -92,7 +92,7 @@ Partial Public Class frmPanelOptions
       Me.Text = "Door Panel Frame"
       Me.Height = 360
       Me.grpTopTrims.Visible = True
-      Me.pnlHandgedDoor.Visible = True
+      Me.pnlHingedDoor.Visible = True
       Me.pnlSlidingDoor.Visible = False
       If cPanel(0).DoorKnob And cPanel(0).DoorSwingRight Then
         optRightSwing.Checked = True
@@ -129,7 +129,7 @@ Partial Public Class frmPanelOptions
       Me.Height = 260
       Me.pnlSlidingDoor.Visible = True
       Me.grpTopTrims.Visible = False
-      Me.pnlHandgedDoor.Visible = False
+      Me.pnlHingedDoor.Visible = False
       cPanel(0).TopTrim = cHAPanel.TopTrims.N
       ' A width outside these four leaves the designer's default choice.
       Select Case cPanel(0).MountingKitWidth
@@ -153,7 +153,7 @@ Partial Public Class frmPanelOptions
       Me.Height = 140
       Me.grpTopTrims.Visible = True
       Me.pnlSlidingDoor.Visible = False
-      Me.pnlHandgedDoor.Visible = False
+      Me.pnlHingedDoor.Visible = False
     End If
 
     If cPanel(0).TopTrim = cHAPanel.TopTrims.S Then
