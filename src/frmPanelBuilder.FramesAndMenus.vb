@@ -15,8 +15,8 @@ Partial Public Class frmPanelBuilder
 
 #Region "** Private function and sub **"
   Private Function ColorTextLabel() As String
-    Dim PanelTypeLoc As String = ""
-    Dim PanelF As String = ""
+    Dim bottomLabels As String = ""
+    Dim topLabels As String = ""
     Dim Pc(16) As String
     Dim Pf(16) As String
     Dim z1, z2 As Integer
@@ -28,20 +28,20 @@ Partial Public Class frmPanelBuilder
           Pf(z2) = FindTileColorLabel(cTile(i).ButtonColor, i)
           ' While the string is still empty, an empty label is replaced by the next one, so
           ' leading empty labels vanish and later ones leave an empty field between commas.
-          If PanelF = "" Then 'string is empty
-            PanelF = Pf(z2)
+          If topLabels = "" Then 'string is empty
+            topLabels = Pf(z2)
           Else
-            PanelF = PanelF & "," & Pf(z2)
+            topLabels = topLabels & "," & Pf(z2)
           End If
           z2 = z2 + 1
         End If
         If cTile(i).PanelLocation = PanelLocations.Bottom Then
           Pc(z1) = FindTileColorLabel(cTile(i).ButtonColor, i)
 
-          If PanelTypeLoc = "" Then 'string is empty
-            PanelTypeLoc = Pc(z1)
+          If bottomLabels = "" Then 'string is empty
+            bottomLabels = Pc(z1)
           Else
-            PanelTypeLoc = PanelTypeLoc & "," & Pc(z1)
+            bottomLabels = bottomLabels & "," & Pc(z1)
           End If
           z1 = z1 + 1
         End If
@@ -50,7 +50,7 @@ Partial Public Class frmPanelBuilder
     Loop
     ' Bottom labels come first, then top; e.g. bottom Plains and Tool with a top Markerboard give
     ' "Plains,Tool|MARKBD".
-    Return PanelTypeLoc & "|" & PanelF
+    Return bottomLabels & "|" & topLabels
   End Function
 
   ''' <summary>
@@ -122,13 +122,11 @@ Partial Public Class frmPanelBuilder
 
   Public Sub SetupPanelOptionStructure(ByVal m As Integer)
     Dim z As Integer
-    Dim ctr As Integer
     Dim j, i As Integer
 
     For u As Integer = 0 To 3
       If Outsidepanel(u).Visible Then
-        i = cPanel(u).GTable_Counter
-        If i > 0 Then
+        If cPanel(u).GTable_Counter > 0 Then
           ' Slot 0 belongs to panel 0; any later panel increments z before writing, so slot 0
           ' stays empty when panel 0 adds nothing.
           If u > 0 Then
@@ -142,10 +140,8 @@ Partial Public Class frmPanelBuilder
             .Side(z) = " "
             ' Panel rows carry level u + 8 (8 to 11), while tile rows carry the tile's own level.
             .IndexLevel(z) = u + 8
-            ctr = cPanel(u).GTable_Counter
-            For j = 1 To ctr
-              Dim k As Integer = cPanel(u).FrameON_Level(j)
-              For i = 1 To k
+            For j = 1 To cPanel(u).GTable_Counter
+              For i = 1 To cPanel(u).FrameON_Level(j)
                 ' Panel options with an empty option number are skipped, and so are their
                 ' description and list entries.
                 If cPanel(u).sifData.ONs(j, i) <> "" Then
@@ -177,8 +173,7 @@ Partial Public Class frmPanelBuilder
     For i = 0 To 16
       With cTile(i)
         If .Placed Then
-          Dim k As Integer = .GTable_Counter
-          If k > 0 Then
+          If .GTable_Counter > 0 Then
             ' Tiles always take the next slot after the panels, so tile rows start at z + 1.
             z = z + 1
             ReDim Preserve PanelOptionPreview(m)
@@ -187,11 +182,9 @@ Partial Public Class frmPanelBuilder
             PanelOptionPreview(m).Side(z) = mTileInfo.ConvertTileLocation_Str(.PanelLocation)
             PanelOptionPreview(m).IndexLevel(z) = .Level
 
-            ctr = .GTable_Counter
-            For j = 1 To ctr
-              Dim l As Integer = .TileON_Level(j)
+            For j = 1 To .GTable_Counter
               ' Unlike the panel loop, every tile option entry is appended, empty ones included.
-              For p As Integer = 1 To l
+              For p As Integer = 1 To .TileON_Level(j)
                 If PanelOptionPreview(m).OC(z) = "" Then
                   PanelOptionPreview(m).OC(z) = .sifData.ONs(j, p)
                 Else
@@ -373,13 +366,13 @@ Partial Public Class frmPanelBuilder
   End Sub
 
   Private Sub picTopTrimOption_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles picTopTrimOption.MouseHover
-    Dim a As String = cPanel(0).TopTrimOption.PD & vbCr & vbCr
+    Dim tipText As String = cPanel(0).TopTrimOption.PD & vbCr & vbCr
     For level As Integer = 1 To cPanel(0).TopTrim_Gtable_Counter
       For i As Integer = 1 To cPanel(0).TopTrimON_Level(level)
-        a = a & OptionsOnToolTip(cPanel(0).TopTrimON_Counter, cPanel(0).TopTrimOption.ONs(level, i), cPanel(0).TopTrimOption.ODs(level, i))
+        tipText = tipText & OptionsOnToolTip(cPanel(0).TopTrimON_Counter, cPanel(0).TopTrimOption.ONs(level, i), cPanel(0).TopTrimOption.ODs(level, i))
       Next
     Next
-    SetToolTips(sender, a, cPanel(0).TopTrimPartNumber, ToolTipIcon.Info)
+    SetToolTips(sender, tipText, cPanel(0).TopTrimPartNumber, ToolTipIcon.Info)
   End Sub
 
   Private Sub mnuPassThruOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPassThruOption.Click
@@ -825,32 +818,30 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
   End Sub
 
   Public Function ShowPanelColorOption(ByVal index As Integer, ByVal sender As Object, Optional ByVal Title As String = "") As String
-    Dim x As String = OptionsOnToolTip(1, "Option", "Description") 'heading
-    x = x & "-----------------------------------------------------"
-    Dim a As String
+    Dim heading As String = OptionsOnToolTip(1, "Option", "Description")
+    heading = heading & "-----------------------------------------------------"
+    Dim tipText As String
     With cPanel(index)
-      a = .sifData.PD & vbCr & vbCr
-      a = a & x & vbCr
+      tipText = .sifData.PD & vbCr & vbCr
+      tipText = tipText & heading & vbCr
 
       ' With no option table the tip is just the description and heading; with a table but no
       ' frame options it is empty.
       If .GTable_Counter > 0 Then
         If cPanel(index).FrameON_Counter > 0 Then
-          Dim z As Integer = .GTable_Counter
-          For level As Integer = 1 To z
-            Dim j As Integer = .FrameON_Level(level)
-            For i As Integer = 1 To j
-              a = a & OptionsOnToolTip(cPanel(index).FrameON_Counter, cPanel(index).sifData.ONs(level, i), cPanel(index).sifData.ODs(level, i))
+          For level As Integer = 1 To .GTable_Counter
+            For i As Integer = 1 To .FrameON_Level(level)
+              tipText = tipText & OptionsOnToolTip(cPanel(index).FrameON_Counter, cPanel(index).sifData.ONs(level, i), cPanel(index).sifData.ODs(level, i))
             Next
           Next
         Else
-          a = ""
+          tipText = ""
         End If
       End If
     End With
-    SetToolTips(sender, a, Title, ToolTipIcon.Info)
+    SetToolTips(sender, tipText, Title, ToolTipIcon.Info)
     Status_Text_Icon("Right click for Options", Nothing)
-    Return a
+    Return tipText
   End Function
 
   Private Sub SetToolTips(ByVal sender As Object, ByVal text As String, Optional ByVal title As String = "", _
@@ -947,9 +938,9 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
         boolViewStatusBar = Not boolViewStatusBar
         ViewStatusbar()
       Case "Help"
-        Dim Version As String = My.Application.Info.Copyright
+        Dim copyright As String = My.Application.Info.Copyright
         Dim obj As New cPBHA
-        cmm.ShowSplash(True, obj.PanelBuilderBitmap, "Version: " & strVersion, Version)
+        cmm.ShowSplash(True, obj.PanelBuilderBitmap, "Version: " & strVersion, copyright)
     End Select
 
   End Sub
@@ -975,11 +966,11 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
     ShowTips()
   End Sub
 
-  Private Sub mnuSIFTag1SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag5SideLevel.Click
+  Private Sub mnuSIFTag5SideLevel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag5SideLevel.Click
     sifOption_Color(False)
   End Sub
 
-  Private Sub mnuSIFTag1Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag5Color.Click
+  Private Sub mnuSIFTag5Color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTag5Color.Click
     sifOption_Color(True)
   End Sub
 
@@ -991,16 +982,15 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
     My.Settings.Save()
   End Sub
 
-  Private Sub mnuSIFTAG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTAG3.Click
+  Private Sub mnuSIFTAG3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTAG3.Click
     ' TopMost is dropped so the input box is not hidden behind the form, then restored from the
     ' user's setting.
     Me.TopMost = False
-    Dim str1 As String = strsifTag3
-    Dim str2 As String
-    str2 = InputBox("Enter the new SIF Tag 3 value below:", "SIF Tag 3 Value", str1)
+    Dim newTag3 As String
+    newTag3 = InputBox("Enter the new SIF Tag 3 value below:", "SIF Tag 3 Value", strsifTag3)
     ' An empty reply, which is also what Cancel returns, keeps the old tag value.
-    If str2 <> "" Then
-      strsifTag3 = str2
+    If newTag3 <> "" Then
+      strsifTag3 = newTag3
       UpdateFrameProperty(0)
     End If
     Me.TopMost = boolAlwaysOnTop
@@ -1086,7 +1076,7 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
       End If
     Next
 
-    Dim intTileBottom, intTileTop As Short  'OuterTile ~ outside panel tile
+    Dim intNewTile, intTileTop As Short
     For intTile As Short = 0 To 16
       With cTile(intTile)
         If .Placed And .PanelLocation = PanelLocations.Bottom Then
@@ -1096,11 +1086,11 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
           Or .Type = TileTypes.Glass_Frosted _
           Or .Type = TileTypes.PassThru Then
           Else
-            intTileBottom = FindAvailableTileIndex()
+            intNewTile = FindAvailableTileIndex()
             ' 100 means no free tile index was found, so the tile is not copied.
-            If intTileBottom <> 100 Then
+            If intNewTile <> 100 Then
               If .OnPassThruIndex < 0 Then
-                DoMatch(intTileBottom, PanelLocations.Top, intTile, -1)
+                DoMatch(intNewTile, PanelLocations.Top, intTile, -1)
               Else
 
                 intTileTop = FindTile_OppositeSide_Idx(.OnPassThruIndex)
@@ -1112,9 +1102,9 @@ outsidePic_2.MouseMove, outsidePic_3.MouseMove
                       ClearTile(.FabricTileIndex) 'remove insert fabric tile
                       cTile(.FabricTileIndex).Parent = Me
                       .FabricTileIndex = -1
-                      DoMatch(intTileBottom, PanelLocations.Top, intTile, intTileTop)
+                      DoMatch(intNewTile, PanelLocations.Top, intTile, intTileTop)
                     Else
-                      DoMatch(intTileBottom, PanelLocations.Top, intTile, intTileTop)
+                      DoMatch(intNewTile, PanelLocations.Top, intTile, intTileTop)
                     End If
                     ' A tile on a pass-thru ends up with the pass-thru marked as fabric on both
                     ' sides.

@@ -9,9 +9,8 @@ Module mReadCatalog
     Public Sub CatalogReader(Index As Integer, sP As String, sW As String, Optional isFrame As Boolean = False, _
                              Optional EditOption As Boolean = False, Optional isTopTrim As Boolean = False)
 
-        ' GetTempFileName already creates an empty file and FileMode.Create truncates it. Both
-        ' streams are closed below so other code can open the files by name, and the files are
-        ' deleted once they are read.
+        ' Both streams are closed below so other code can open the files by name, and the files
+        ' are deleted once they are read.
         Dim sTempFileNameX As String = IO.Path.GetTempFileName
         Dim TmpFileStreamX As New IO.FileStream(sTempFileNameX, IO.FileMode.Create)
 
@@ -20,7 +19,7 @@ Module mReadCatalog
 
 
         Dim pn As String = FindPartNumber_Full(sP, sW)
-        Dim seliectOptionDescriptions As String = ""
+        Dim selectedOptions As String = ""
 
 
         TmpFileStreamX.Close()
@@ -33,32 +32,31 @@ Module mReadCatalog
                     ' Earlier selections are reused only when a previous read stored options, so a
                     ' first edit sends an empty Y file.
                     If cPanel(0).TopTrimON_Counter > 0 And cPanel(0).TopTrimOptions <> "" Then
-                        seliectOptionDescriptions = cPanel(0).TopTrimOptions
+                        selectedOptions = cPanel(0).TopTrimOptions
                     End If
                 Else
                     If cPanel(Index).FrameON_Counter > 0 And cPanel(Index).FrameOptions <> "" Then
-                        seliectOptionDescriptions = cPanel(Index).FrameOptions
+                        selectedOptions = cPanel(Index).FrameOptions
                     End If
                 End If
             Else
                 If cTile(Index).TileON_Counter > 0 And cTile(Index).TileOptions <> "" Then
-                    seliectOptionDescriptions = cTile(Index).TileOptions
+                    selectedOptions = cTile(Index).TileOptions
                 End If
             End If
-            If seliectOptionDescriptions <> "" Then
+            If selectedOptions <> "" Then
                 ' Stored option lists are names joined by ordinary spaces, so after this every
                 ' separator, including the trailing one, is character 160.
-                seliectOptionDescriptions = seliectOptionDescriptions.Replace(" ", Convert.ToChar(160))
+                selectedOptions = selectedOptions.Replace(" ", Convert.ToChar(160))
                 ' A failed write is ignored and the catalog reader runs with no prior selections.
                 Try
-                    cCatalogReader.WriteOptionToTempFile(seliectOptionDescriptions, sTempFileNameY)
+                    cCatalogReader.WriteOptionToTempFile(selectedOptions, sTempFileNameY)
                 Catch
                 End Try
             End If
         End If
         cCatalogReader.GetCatalogReader(CatalogCode, pn, sTempFileNameX, sTempFileNameY, runInsideProjectSpec)
 
-        ' Lets pending window messages run before X is parsed.
         Application.DoEvents()
 
         ReadCatalogTempFile(Index, sTempFileNameX, sTempFileNameY, isFrame, isTopTrim, EditOption)
@@ -169,8 +167,7 @@ Module mReadCatalog
         '-------------
 
         Dim optionName(totalGTables, totalOptions) As String
-        ' Upper bounds are inclusive and index 0 is left unused, so groups run 1..totalGTables and
-        ' options 1..totalOptions. Example: 2 headers and 5 options give 3 x 6 arrays.
+        ' Index 0 is left unused, so groups run 1..totalGTables and options 1..totalOptions. Example: 2 headers and 5 options give 3 x 6 arrays.
         Dim optionDesc(totalGTables, totalOptions) As String
         Dim optionGroup(totalGTables, totalOptions) As String
         Dim optionList(totalGTables, totalOptions) As String
