@@ -29,8 +29,6 @@ Partial Public Class frmPanelBuilder
             If cmm.ReplaceExistingFile Then
                 cmm.DeleteFiles(strPanelTypeName, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
             Else
-                ' Dir returns "" when nothing matches, so the overwrite prompt appears only when
-                ' the target file already exists.
                 If Dir(ptyFilePath) <> "" Then
                     If cmm.ConfirmFileOverwrite(strPanelTypeName, "ProjectPanel for Abound") Then
                         If cmm.ReplaceExistingFile Then
@@ -38,11 +36,7 @@ Partial Public Class frmPanelBuilder
                         Else
                             ' The result of SaveAs is returned as is, and nothing is written to
                             ' ptyFilePath on this path.
-                            If SaveAs() Then
-                                Return True
-                            Else
-                                Return False
-                            End If
+                            Return SaveAs()
                         End If
                     Else
                         ' When the overwrite is declined, typeChanged is cleared and False is
@@ -149,7 +143,7 @@ Partial Public Class frmPanelBuilder
                                     ' Entries of panel 0 grouped as "Panel Type" get the current
                                     ' panel type name. This also changes the in-memory sifData,
                                     ' not just the written line.
-                                    If (j = 0) Then 'panel 0 is the top trim
+                                    If (j = 0) Then 'panel 0 is the base frame
                                         If .sifData.OGs(heightSection, k) = "Panel Type" Then .sifData.ONs(heightSection, k) = strPanelTypeName
                                     End If
                                     PrintLine(1, j & "_" & heightSection & "_" & k & "_" & "pON" & "=" & .sifData.ONs(heightSection, k))
@@ -175,8 +169,6 @@ Partial Public Class frmPanelBuilder
                         PrintLine(1, "Tile_" & j & "_" & "tEnabled" & "=" & cTile(j).Enabled)
                         PrintLine(1, "Tile_" & j & "_" & "tSpecialPN" & "=" & cTile(j).SpecialPartNumber)
                         PrintLine(1, "Tile_" & j & "_" & "tStackOnLevel" & "=" & .StackOnLevel)
-                        ' ToOle writes the colour as an OLE integer, which ColorTranslator.FromOle
-                        ' turns back into a Color.
                         PrintLine(1, "Tile_" & j & "_" & "tColor" & "=" & ColorTranslator.ToOle(.ButtonColor))
                         PrintLine(1, "Tile_" & j & "_" & "tColor_ACAD" & "=" & .ACADColor)
                         PrintLine(1, "Tile_" & j & "_" & "tHeightSTR" & "=" & .HeightSTR)
@@ -194,15 +186,15 @@ Partial Public Class frmPanelBuilder
                         PrintLine(1, "Tile_" & j & "_" & "tCG" & "=" & .sifData.CG)
                         PrintLine(1, "Tile_" & j & "_" & "tVO" & "=" & .sifData.VO)
                         PrintLine(1, "Tile_" & j & "_" & "tONCounter" & "=" & .TileON_Counter)
-                        PrintLine(1, "Tile_" & j & "_" & "tGtableCounter" & "=" & CInt(.GTable_Counter))
+                        PrintLine(1, "Tile_" & j & "_" & "tGtableCounter" & "=" & .GTable_Counter)
                         If .GTable_Counter > 0 Then
-                            For k = 1 To CInt(.GTable_Counter)
-                                PrintLine(1, "Tile_" & j & "_" & k & "_" & "tONGtableCounter" & "=" & CInt(.TileON_Level(k)))
+                            For k = 1 To .GTable_Counter
+                                PrintLine(1, "Tile_" & j & "_" & k & "_" & "tONGtableCounter" & "=" & .TileON_Level(k))
                             Next
                         End If
                         If .GTable_Counter > 0 Then
-                            For heightSection = 1 To CInt(.GTable_Counter)
-                                For k = 1 To CInt(.TileON_Level(heightSection))
+                            For heightSection = 1 To .GTable_Counter
+                                For k = 1 To .TileON_Level(heightSection)
                                     ' Entries with an empty ON are not written, so the k numbers
                                     ' in the keys can have gaps while tONGtableCounter still
                                     ' reports the full TileON_Level count.
@@ -236,9 +228,6 @@ Partial Public Class frmPanelBuilder
             Return True
 
         Finally
-            ' Runs on every exit, including the early returns and any exception. No Catch is
-            ' present, so errors still reach the caller after the file is closed and the list is
-            ' refreshed.
             FileClose(1)
 
             lstTypesList.Refresh()
@@ -370,7 +359,7 @@ Partial Public Class frmPanelBuilder
             If PtyValue(pty, j & "_Visible") <> "True" Then Exit For
             With cPanel(j)
                 .Visible = True
-                .Type = ConvertPanelType_STR_PT(cmm.ConvertStrToInt(PtyValue(pty, j & "_pType")))
+                .Type = ConvertPanelType_Num_PT(cmm.ConvertStrToInt(PtyValue(pty, j & "_pType")))
                 .pHeight = ConvertPanelHeight_STR_PH(PtyValue(pty, j & "_pHeightSTR"))
                 .PartNumber = PtyValue(pty, j & "_pPartNumber")
                 ' Door and sliding keys are written for those types only; missing keys read as

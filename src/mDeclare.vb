@@ -5,9 +5,6 @@ Imports System.IO   'v3.1
 Imports OBNOVO.HAPAD
 
 
-''' <summary>
-''' All members are Public and module-level, so every form and tile reads and writes the same state.
-''' </summary>
 Module mDeclare
 
     Public strVersion As String    'v3.1.3 Aug. 15, 2013
@@ -35,9 +32,6 @@ Module mDeclare
     Public EditFrame As Boolean
 
     Public cColor As New PBComm.cColorACAD
-    ''' <summary>
-    ''' An upper bound of 10 gives 11 elements, indices 0 to 10. ColorText matches it.
-    ''' </summary>
     Public ColorColor(10) As System.Drawing.Color '11=index
     Public ColorText(10) As String      'v3.1.2
 

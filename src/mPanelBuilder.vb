@@ -14,8 +14,8 @@ Module mPanelBuilder
         Dim StartI As Short
         StartI = InStr(LCase(PartNumberToChange), "xx")
         If StartI > 0 Then
-            ' The Mid statement never changes the string length. A one-character width replaces
-            ' only the first x, and a longer width is cut to two characters.
+            ' A one-character width replaces only the first x, and a longer width is cut to two
+            ' characters.
             Mid(PartNumberToChange, StartI, 2) = TheWidth
             FindPartNumber_Full = PartNumberToChange
         Else
@@ -58,7 +58,6 @@ Module mPanelBuilder
             ' A False result only beeps and returns, without a message.
             If Not printPreviewPanelType.LoadPrintPreview(PanelTypeBitmap, TileColorTextLabelTopstr, TileColorTextLabelstr, PreviewPanelType, strFabricLegend, 775, picTile, Text_Notes, cPanel(0).numberOfLch, pnlIndex, PreviewPanelTypeDescription, PanelOptionPreview, My.Resources.OBNOVO, strPathINI, runInsideProjectSpec, 530) Then
                 Beep()
-                printPreviewPanelType = Nothing
                 Exit Sub
             End If
 
@@ -104,16 +103,16 @@ Module mPanelBuilder
     ''' gives "".
     ''' </summary>
     Public Function PartNumber_XXChange(ByVal PartNumberToChange As String) As String
-        Dim PartNumberChanged As String
+        Dim sixthChar As String
 
         On Error Resume Next
 
         ' Strings shorter than six characters come back unchanged.
         If PartNumberToChange > "" Then
-            PartNumberChanged = Mid(PartNumberToChange, 6, 1)
+            sixthChar = Mid(PartNumberToChange, 6, 1)
             PartNumber_XXChange = PartNumberToChange
             ' Trim makes a space in position six count as not "x", so it is replaced as well.
-            If Trim(PartNumberChanged) <> "x" Then
+            If Trim(sixthChar) <> "x" Then
                 Mid(PartNumberToChange, 6, 1) = "x"
                 PartNumber_XXChange = PartNumberToChange
             End If
@@ -132,17 +131,14 @@ Module mPanelBuilder
     ''' Pads the option number to 15 columns before the tab. Returns "" when ONCounter is 0 or less.
     ''' </summary>
     Public Function OptionsOnToolTip(ByVal ONCounter As Integer, ByVal sON As String, ByVal sOD As String) As String
-        Dim output As String
-        Dim loX As Integer
-        Dim hiX As Integer
+        Dim column As Integer
+        Dim padding As Integer
         If ONCounter > 0 Then
-            loX = 15
-            hiX = sON.Length
+            column = 15
             ' Because of Abs, names longer than 15 characters are also padded. An 18-character
             ' name gets 3 spaces.
-            hiX = Math.Abs(loX - hiX)
-            output = sON & Space(hiX) & vbTab & sOD & vbCr
-            Return output
+            padding = Math.Abs(column - sON.Length)
+            Return sON & Space(padding) & vbTab & sOD & vbCr
         End If
         Return ""
     End Function

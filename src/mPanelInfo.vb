@@ -107,7 +107,7 @@ Module mPanelInfo
     ''' An undefined value shows a message box and returns PT_None, so the caller always gets a
     ''' defined type.
     ''' </summary>
-    Public Function ConvertPanelType_STR_PT(ByVal PanelType As Integer) As cHAPanel.PanelTypes
+    Public Function ConvertPanelType_Num_PT(ByVal PanelType As Integer) As cHAPanel.PanelTypes
         If Not [Enum].IsDefined(GetType(cHAPanel.PanelTypes), PanelType) Then
             MsgBox(CStr(PanelType) & " is not defined.")
             Return cHAPanel.PanelTypes.PT_None
@@ -150,19 +150,19 @@ Module mPanelInfo
     ''' </summary>
     Public Function FindPartNumber_Panel(ByVal TheFrameType As cHAPanel.PanelTypes, ByVal TheHeight As String, ByVal TheWidth As String) As String
         If TheFrameType = cHAPanel.PanelTypes.PT_Door Or TheFrameType = cHAPanel.PanelTypes.PT_Sliding Then TheWidth = "42"
-        Dim ICode As String
-        ICode = TheHeight & TheWidth
+        Dim sizeCode As String
+        sizeCode = TheHeight & TheWidth
         If TheFrameType = cHAPanel.PanelTypes.PT_Door Then
-            Return PN_Prefix & "D" & ICode
+            Return PN_Prefix & "D" & sizeCode
         ElseIf TheFrameType = cHAPanel.PanelTypes.PT_Sliding Then
-            Return "HH1" & ICode & "SD"
+            Return "HH1" & sizeCode & "SD"
         ElseIf TheFrameType = cHAPanel.PanelTypes.PT_OpenBase Then
-            Return "HRFF" & ICode & "P"
+            Return "HRFF" & sizeCode & "P"
         ElseIf TheFrameType = cHAPanel.PanelTypes.PT_Base Then
-            Return PN_Prefix & "F" & ICode & "P"
+            Return PN_Prefix & "F" & sizeCode & "P"
         Else
             ' Stacking frames, PT_None and any other type get the plain frame number.
-            Return PN_Prefix & "F" & ICode
+            Return PN_Prefix & "F" & sizeCode
         End If
     End Function
 

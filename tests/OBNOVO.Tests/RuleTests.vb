@@ -29,7 +29,7 @@ Public Class RuleTests
         Assert.Equal(DragButton.PBDragButton.PanelLocations.PL_None, ConvertLocation_STR_PL(""))
         Assert.Equal("In", ConvertTileLocation_Str(DragButton.PBDragButton.PanelLocations.Tile))
         Assert.Equal("Out", ConvertTileLocation_Str(DragButton.PBDragButton.PanelLocations.Panel))
-        Assert.Equal(cHAPanel.PanelTypes.PT_Stack, ConvertPanelType_STR_PT(5))
+        Assert.Equal(cHAPanel.PanelTypes.PT_Stack, ConvertPanelType_Num_PT(5))
     End Sub
 
     <Fact>
