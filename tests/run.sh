@@ -6,7 +6,6 @@ dotnet build OBNOVO.slnx -v q -nologo -clp:ErrorsOnly || exit 1
 out=tests/OBNOVO.Tests/bin/Debug/net48
 run=$(mktemp -d)
 export XDG_DATA_HOME="$run/data" MONO_IOMAP=all
-rm -f "$run/results.xml"
 timeout 900 xvfb-run -a -s "-screen 0 1024x768x24" mono "$out/xunit-runner/xunit.console.exe" "$out/OBNOVO.Tests.dll" \
   -parallel none -noshadow -xml "$run/results.xml" "$@"
 rc=$?

@@ -104,8 +104,7 @@ Public Class cCatalogReader
         Next
 
         Dim frm As New frmCatalogReader(partNumber, part(1), names.ToArray, texts, selected)
-        Dim answer As DialogResult = frm.ShowDialog()
-        If answer <> DialogResult.OK Then
+        If frm.ShowDialog() <> DialogResult.OK Then
             frm.Dispose()
             Exit Sub
         End If

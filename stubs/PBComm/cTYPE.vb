@@ -1,10 +1,10 @@
 ' Stand-in for the maker's PBComm library (not available): cTYPE holds the SIFData structure,
 ' the catalog data of a tile, of a panel and of the panel's top trim (keys of the catalog temp file).
-Public Class [cTYPE]   ' brackets: cTYPE is spelled like the CType keyword
+Public Class [cTYPE]
 
     Public Structure SIFData
         Public PD As String     'description
-        Public PL As String     'part number
+        Public PL As String     'list price
         Public WT As String     'weight
         Public PZ As String
         Public IM As String

@@ -3,7 +3,7 @@ Imports PBComm
 Imports DragButton.PBDragButton
 
 ''' <summary>
-''' J6 catalog options, J7 property page and pass-thru fabric tiles, J8 colours.
+''' Catalog options, the property page and pass-thru fabric tiles, colours.
 ''' </summary>
 Public Class CatalogPropertyColorTests
 
@@ -74,7 +74,7 @@ Public Class CatalogPropertyColorTests
     End Function
 
     <Fact>
-    Public Sub J6_TileCatalogOpensOnPlacement_PopupEditsEarlierChoices_QuestionMarksShowIncomplete()
+    Public Sub TileCatalogOpensOnPlacement_PopupEditsEarlierChoices_QuestionMarksShowIncomplete()
         Dim f = NewMainForm()
         Try
             PlaceFrame(f, cHAPanel.PanelTypes.PT_Base, cHAPanel.PanelHeights.PH_65)
@@ -107,7 +107,7 @@ Public Class CatalogPropertyColorTests
     End Sub
 
     <Fact>
-    Public Sub J6_FrameAndTopTrimCatalogFromTheirMarkers_HoverShowsOptions()
+    Public Sub FrameAndTopTrimCatalogFromTheirMarkers_HoverShowsOptions()
         Dim f = NewMainForm()
         Try
             PlaceFrame(f, cHAPanel.PanelTypes.PT_Door, cHAPanel.PanelHeights.PH_95)
@@ -132,7 +132,7 @@ Public Class CatalogPropertyColorTests
     End Sub
 
     <Fact>
-    Public Sub J7_DoorSwingChangedInPropertyGrid_UpdatesDoorLabel()
+    Public Sub DoorSwingChangedInPropertyGrid_UpdatesDoorLabel()
         Dim f = NewMainForm()
         Try
             PlaceFrame(f, cHAPanel.PanelTypes.PT_Door, cHAPanel.PanelHeights.PH_95)
@@ -147,7 +147,7 @@ Public Class CatalogPropertyColorTests
     End Sub
 
     <Fact>
-    Public Sub J7_PassThruKitOption_PutsFabricTilesOnBothPieces_GridSideMovesAndRemovesThem()
+    Public Sub PassThruKitOption_PutsFabricTilesOnBothPieces_GridSideMovesAndRemovesThem()
         Dim f = NewMainForm()
         Try
             PlaceFrame(f, cHAPanel.PanelTypes.PT_Base, cHAPanel.PanelHeights.PH_65)
@@ -193,7 +193,7 @@ Public Class CatalogPropertyColorTests
     End Sub
 
     <Fact>
-    Public Sub J8_EditColorPicker_DefaultColourBothWays_KeptInSettings()
+    Public Sub EditColorPicker_DefaultColourBothWays_KeptInSettings()
         Dim f = NewMainForm()
         Dim saved As Color = Global.OBNOVO.My.MySettings.Default.FabricColor
         Try

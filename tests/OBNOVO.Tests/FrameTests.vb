@@ -10,7 +10,7 @@ Public Class FrameTests
     End Sub
 
     <Fact>
-    Public Sub J2_BaseFrameIsPlacedWithPartNumberHeightsAndTopCap()
+    Public Sub BaseFrameIsPlacedWithPartNumberHeightsAndTopCap()
         Dim f = NewMainForm()
         Try
             ClickFrame(f, f.Ex_BaseFrame_P_3)
@@ -29,7 +29,7 @@ Public Class FrameTests
     End Sub
 
     <Fact>
-    Public Sub J3_AddOnFramesStackAndComeOffAgain()
+    Public Sub AddOnFramesStackAndComeOffAgain()
         Dim f = NewMainForm()
         Try
             ClickFrame(f, f.Ex_BaseFrame_P_0)

@@ -41,7 +41,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub J13_PreviewOfTwoSavedTypesThenPrint()
+    Public Sub PreviewOfTwoSavedTypesThenPrint()
         Dim f = NewMainForm()
         Dim cmm As New cComm
         Try

@@ -1,7 +1,7 @@
 Imports OBNOVO
 
 ''' <summary>
-''' The part number, conversion, level and catalog-file rules the jobs rest on.
+''' The part number, conversion, level and catalog-file rules the program rests on.
 ''' </summary>
 Public Class RuleTests
 

@@ -3,14 +3,14 @@ Imports OBNOVO
 Public Class StartTests
 
     <Fact>
-    Public Sub J1_MainWindowStartsWithPaletteTypesAndIniSettings()
+    Public Sub MainWindowStartsWithPaletteTypesAndIniSettings()
         ' ProjectPath=Projects in OBNOVO.ini: the folder beside the program.
-        Dim pty As String = IO.Path.Combine(AppPath(), "Projects", "J1.pty")
+        Dim pty As String = IO.Path.Combine(AppPath(), "Projects", "Start.pty")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(pty))
         IO.File.WriteAllText(pty, "")
         Dim f = NewMainForm()
         Try
-            Assert.Contains("J1.pty", f.lstTypesList.Items.Cast(Of String)())
+            Assert.Contains("Start.pty", f.lstTypesList.Items.Cast(Of String)())
             Assert.Equal("HRV", CatalogCode)
             Assert.Equal("Gray", ColorText(1))
             Assert.True(f.Tab_Page5.Visible)

@@ -69,8 +69,7 @@ Module TestUi
     ''' protected OnMouseDown etc., which raise the event as the mouse does.
     ''' </summary>
     Public Function Invoke(ByVal f As Object, ByVal name As String, ParamArray args() As Object) As Object
-        Dim m As MethodInfo = f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
-        Return m.Invoke(f, args)
+        Return f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(f, args)
     End Function
 
     Public Function Field(ByVal f As Object, ByVal name As String) As Object

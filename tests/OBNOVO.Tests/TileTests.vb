@@ -4,7 +4,7 @@ Imports DragButton.PBDragButton
 Public Class TileTests
 
     <Fact>
-    Public Sub J4_TilesSnapToTheirLevelWithPartNumbersAndGlassGetsItsBack()
+    Public Sub TilesSnapToTheirLevelWithPartNumbersAndGlassGetsItsBack()
         Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
         Try
             Dim a = DragTile(f, f.Ex_Tackable1, outsidePanelLeft + 2, Tile_Level1 + 2)
@@ -27,7 +27,7 @@ Public Class TileTests
     End Sub
 
     <Fact>
-    Public Sub J4_TilesOffThePanelsOrOnATakenPlaceAreRefused()
+    Public Sub TilesOffThePanelsOrOnATakenPlaceAreRefused()
         Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_0)
         Try
             Dim a = DragTile(f, f.Ex_Plains2, outsidePanelLeft, Tile_Level2)
@@ -47,7 +47,7 @@ Public Class TileTests
     End Sub
 
     <Fact>
-    Public Sub J4_DeleteAndClearAllTakeTilesOff_ADoorKeepsItsOwnUntilNew()
+    Public Sub DeleteAndClearAllTakeTilesOff_ADoorKeepsItsOwnUntilNew()
         Dim f = NewFormWithFrame(Function(x) x.Ex_Door)
         Try
             Invoke(f.Ex_StackingFrame_1, "OnMouseDown", Left())
@@ -70,7 +70,7 @@ Public Class TileTests
     End Sub
 
     <Fact>
-    Public Sub J4_APlacedTileDraggedAgainMovesWithItsBackPiece()
+    Public Sub APlacedTileDraggedAgainMovesWithItsBackPiece()
         Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
         Try
             Dim g = DragTile(f, f.Ex_FrostedGlass2, outsidePanelLeft, Tile_Level2)
@@ -94,7 +94,7 @@ Public Class TileTests
     End Sub
 
     <Fact>
-    Public Sub J5_MatchCopiesTheOutsideTilesInside()
+    Public Sub MatchCopiesTheOutsideTilesInside()
         Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
         Try
             DragTile(f, f.Ex_Tackable2, outsidePanelLeft, Tile_Level2)
@@ -112,7 +112,7 @@ Public Class TileTests
     End Sub
 
     <Fact>
-    Public Sub J9_SpecialTileTakesItsNumberThroughTheInputDialog()
+    Public Sub SpecialTileTakesItsNumberThroughTheInputDialog()
         Dim f = NewFormWithFrame(Function(x) x.Ex_BaseFrame_P_3)
         Try
             Dim s = DragTile(f, f.Ex_Special1, outsidePanelLeft, Tile_Level1)

@@ -3,7 +3,7 @@ Imports OBNOVO
 Public Class ViewOptionTests
 
     <Fact>
-    Public Sub J14_ViewTogglesChangeTheWindowAndComeBackAfterARestart()
+    Public Sub ViewTogglesChangeTheWindowAndComeBackAfterARestart()
         Dim f = NewMainForm()
         Dim pn As Boolean = f.btPN.Checked
         Dim status As Boolean = f.StatusBar.Visible
@@ -32,7 +32,7 @@ Public Class ViewOptionTests
     End Sub
 
     <Fact>
-    Public Sub J14_AboutShowsVersionAndCopyrightAndPathShowsTheProjectFolder()
+    Public Sub AboutShowsVersionAndCopyrightAndPathShowsTheProjectFolder()
         Dim f = NewMainForm()
         Try
             Dim seen As New List(Of String)
@@ -51,7 +51,7 @@ Public Class ViewOptionTests
     End Sub
 
     <Fact>
-    Public Sub J15_SifTagsAreAskedToggledAndKept()
+    Public Sub SifTagsAreAskedToggledAndKept()
         Dim f = NewMainForm()
         Try
             WithDialogs(Sub() f.mnuSIFTAG3.PerformClick(),
